@@ -1,0 +1,111 @@
+''' <summary>
+''' Columns come from properties of the given type that carry attributes, and a row's cells
+''' follow GetProperties order with one cell per matched property.
+''' </summary>
+Public Class ExportData
+    Private mExportItemList As New List(Of ExportDataItem)
+    Private mObjectType As Type
+
+    Public ReadOnly Property ExportItemList() As List(Of ExportDataItem)
+        Get
+            Return mExportItemList
+        End Get
+    End Property
+    Public Sub New(ByVal objType As Type)
+        mObjectType = objType
+        Dim mi() As System.Reflection.MemberInfo
+        mi = objType.GetProperties
+        Dim exAttr As Object
+        For Each m As System.Reflection.MemberInfo In mi
+            Dim e As New Exportable("", "", "")
+            exAttr = New Object
+            ' Each attribute on a property adds one column, and the cast requires every
+            ' attribute found, inherited ones included, to be Exportable.
+            For Each attr As Object In m.GetCustomAttributes(True)
+                Dim edi As ExportDataItem
+                Dim exattrib As Exportable = DirectCast(attr, Exportable)
+                edi.DisplayName = exattrib.DisplayName
+                edi.Format = exattrib.Format
+                ' Rows match on this attribute value, so it must equal the property's own name
+                ' for the column to get cells.
+                edi.PropertyName = exattrib.PropertyName
+                edi.Export = True
+                mExportItemList.Add(edi)
+            Next
+        Next
+
+    End Sub
+    Public Sub AddItem(ByVal edi As ExportDataItem)
+        mExportItemList.Add(edi)
+    End Sub
+    Public Sub SetItemValue(ByVal displayName As String, ByVal enabled As Boolean)
+        For Each edi As ExportDataItem In mExportItemList
+            ' Only the first item with this display name changes; any duplicates keep their
+            ' setting.
+            If edi.DisplayName = displayName Then
+                edi.Export = enabled
+                Exit For
+            End If
+        Next
+    End Sub
+    Public Sub ExportToCSV(ByVal fileName As String, _
+                           ByVal svc As StatViewCollection)
+        Dim myfilestream As System.IO.StreamWriter
+        ' Creates the file, or overwrites an existing one.
+        myfilestream = New System.IO.StreamWriter(fileName)
+        For Each expItem As ExportDataItem In mExportItemList
+            ' Every cell is followed by a comma, so the columns Name and Total give
+            ' "Name","Total", with a trailing comma.
+            myfilestream.Write("""" & expItem.DisplayName & """" & ",")
+        Next
+        myfilestream.Write(vbCrLf)
+        For Each stview As StatView In svc.StatItems
+            Dim pi() As System.Reflection.PropertyInfo
+            ' Each item must be an instance of the type given to the constructor, or GetValue
+            ' throws.
+            pi = mObjectType.GetProperties()
+            For Each p As System.Reflection.PropertyInfo In pi
+                For Each expItem As ExportDataItem In mExportItemList
+                    If p.Name = expItem.PropertyName Then
+                        Dim val As Object = p.GetValue(stview, Nothing)
+                        If Not val Is Nothing Then
+                            myfilestream.Write("""" & val.ToString() & """" & ",")
+                        Else
+                            ' A Nothing value still writes an empty quoted cell, so later
+                            ' cells stay in their columns.
+                            myfilestream.Write("""" & "" & """" & ",")
+                        End If
+                        Exit For
+                    End If
+                Next
+            Next
+            myfilestream.Write(vbCrLf)
+        Next
+        ' Close flushes the buffered text to disk.
+        myfilestream.Close()
+    End Sub
+    Public Sub ExportToCSV(ByVal fileName As String, _
+                          ByVal obj As AppObjects)
+        Dim myfilestream As System.IO.StreamWriter
+        myfilestream = New System.IO.StreamWriter(fileName)
+        For Each expItem As ExportDataItem In mExportItemList
+            myfilestream.Write("""" & expItem.DisplayName & """" & ",")
+        Next
+        myfilestream.Write(vbCrLf)
+        For Each stview As AppObject In obj.Items
+            Dim pi() As System.Reflection.PropertyInfo
+            pi = mObjectType.GetProperties()
+            For Each p As System.Reflection.PropertyInfo In pi
+                For Each expItem As ExportDataItem In mExportItemList
+                    If p.Name = expItem.PropertyName Then
+                        myfilestream.Write("""" & p.GetValue(stview, Nothing).ToString() & """" & ",")
+                        Exit For
+                    End If
+                Next
+
+            Next
+            myfilestream.Write(vbCrLf)
+        Next
+        myfilestream.Close()
+    End Sub
+End Class

@@ -1,0 +1,5 @@
+Imports StatManager.Scorebook.StatManagerScorebook
+Imports StatManager.ScorebookImport.Import
+Imports StatManager.ScorebookImport.Transformation
+Imports StatManager.Scorebook.SixFourThree
+Imports StatManager.JSON.Serialization

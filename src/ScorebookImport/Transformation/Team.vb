@@ -1,0 +1,4 @@
+Namespace ScorebookImport.Transformation
+
+
+End Namespace
