@@ -62,6 +62,7 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuOpen_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuOpen.Click
+        CloseDB()
         ShowChooseFile()
     End Sub
 

@@ -2,7 +2,7 @@ Imports VistaDB.Provider
 
 ''' <summary>
 ''' Team files for the tests: the sample team (src/Schema.sql and data/sample.sql) in a folder of
-''' its own, which also stands in for the program's shared data folder.
+''' its own, with the program's shared data folder (COMMON_APP_PATH) beside it.
 ''' </summary>
 Public Module TestData
 
@@ -16,9 +16,31 @@ Public Module TestData
 
     Public Function NewFolder() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), "smtest-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(dir)
-        COMMON_APP_PATH = dir
+        COMMON_APP_PATH = Path.Combine(dir, "app")
+        Directory.CreateDirectory(COMMON_APP_PATH)
         Return dir
+    End Function
+
+    ''' <summary>
+    ''' Runs an action that shows message boxes, answers each with its default button and returns
+    ''' their texts.
+    ''' </summary>
+    Public Function Messages(ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Using closer As New Timer() With {.Interval = 100}
+            AddHandler closer.Tick, Sub()
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                            Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                            If field IsNot Nothing Then
+                                                texts.Add(CStr(field.GetValue(f)))
+                                                f.Close()
+                                            End If
+                                        Next
+                                    End Sub
+            closer.Start()
+            action()
+        End Using
+        Return texts
     End Function
 
     ''' <summary>
