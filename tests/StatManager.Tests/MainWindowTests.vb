@@ -3,6 +3,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub MainWindowOpensWithItsMenuAndTheFileChooser()
         Dim chooserSeen As Boolean = False
+        DBConnection = Nothing
         Using closer As New Timer() With {.Interval = 200}
             AddHandler closer.Tick, Sub()
                                         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
