@@ -1,5 +1,25 @@
-Partial Class frmGameStats
+Imports ComponentFactory.Krypton.Toolkit
+Partial Public Class frmGameStats
     Inherits System.Windows.Forms.Form
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1975,5 +1995,211 @@ Partial Class frmGameStats
         Me.ResumeLayout(False)
 
     End Sub
+
+#Region "Form Layout Controls"
+    ''' <summary>
+    ''' Friend WithEvents lets any Handles clause in this partial class bind to these controls, and
+    ''' assigning a new control to a field moves those handlers onto it. Friend also exposes each
+    ''' field to the whole assembly, so renaming one can break code outside this form.
+    ''' </summary>
+    Friend WithEvents cmbGame As ComboBox
+    Friend WithEvents cmbPlayer As ComboBox
+    Friend WithEvents txtPA As TextBox
+    Friend WithEvents txtSB As TextBox
+    Friend WithEvents txtCS As TextBox
+    Friend WithEvents txtBB As TextBox
+    Friend WithEvents txtK As TextBox
+    Friend WithEvents txt1B As TextBox
+    Friend WithEvents txt2B As TextBox
+    Friend WithEvents txt3B As TextBox
+    Friend WithEvents txtHR As TextBox
+    Friend WithEvents txtR As TextBox
+    Friend WithEvents txtRBI As TextBox
+    Friend WithEvents txtHBP As TextBox
+    Friend WithEvents txtROE As TextBox
+    Friend WithEvents txtFC As TextBox
+    Friend WithEvents txtSAC As TextBox
+    Friend WithEvents txtPIP As TextBox
+    Friend WithEvents txtPBF As TextBox
+    Friend WithEvents txtPR As TextBox
+    Friend WithEvents txtPER As TextBox
+    Friend WithEvents txtPK As TextBox
+    Friend WithEvents txtPBB As TextBox
+    Friend WithEvents txtP1B As TextBox
+    Friend WithEvents txtPStrikes As TextBox
+    Friend WithEvents txtPBalls As TextBox
+    Friend WithEvents txtP2B As TextBox
+    Friend WithEvents txtPWP As TextBox
+    Friend WithEvents txtPHBP As TextBox
+    Friend WithEvents txtPFB As TextBox
+    Friend WithEvents txtPGB As TextBox
+    Friend WithEvents txtPHR As TextBox
+    Friend WithEvents txtP3B As TextBox
+    Friend WithEvents txtFPO As TextBox
+    Friend WithEvents txtFA As TextBox
+    Friend WithEvents txtFDP As TextBox
+    Friend WithEvents txtFE As TextBox
+    Friend WithEvents chkPCG As CheckBox
+    Friend WithEvents cmbPDecision As ComboBox
+    ''' <summary>
+    ''' The home and visitor run boxes are declared out of numeric order. Declaration order has no
+    ''' effect on tab order or layout, which come from TabIndex and the order in which controls are
+    ''' added.
+    ''' </summary>
+    Friend WithEvents txtHome1 As TextBox
+    Friend WithEvents txtVisitor9 As TextBox
+    Friend WithEvents txtVisitor8 As TextBox
+    Friend WithEvents txtVisitor2 As TextBox
+    Friend WithEvents txtVisitor3 As TextBox
+    Friend WithEvents txtVisitor4 As TextBox
+    Friend WithEvents txtVisitor7 As TextBox
+    Friend WithEvents txtVisitor6 As TextBox
+    Friend WithEvents txtVisitor5 As TextBox
+    Friend WithEvents txtVisitor1 As TextBox
+    Friend WithEvents txtHome9 As TextBox
+    Friend WithEvents txtHome8 As TextBox
+    Friend WithEvents txtHome2 As TextBox
+    Friend WithEvents txtHome3 As TextBox
+    Friend WithEvents txtHome4 As TextBox
+    Friend WithEvents txtHome7 As TextBox
+    Friend WithEvents txtHome6 As TextBox
+    Friend WithEvents txtHome5 As TextBox
+    Friend WithEvents txtHomeX As TextBox
+    Friend WithEvents txtVisitorX As TextBox
+    Friend WithEvents cmbPIP As ComboBox
+    Friend WithEvents cmbFInn As ComboBox
+    Friend WithEvents txtFInn As TextBox
+    Friend WithEvents txtFPB As TextBox
+    Friend WithEvents txtFSB As TextBox
+    Friend WithEvents txtFCS As TextBox
+    ''' <summary>
+    ''' Only these label, group and panel fields use Krypton types, which are resolved through the
+    ''' ComponentFactory.Krypton.Toolkit import above.
+    ''' </summary>
+    Friend WithEvents KryptonLabel2 As KryptonLabel
+    Friend WithEvents KryptonLabel1 As KryptonLabel
+    Friend WithEvents KryptonGroup1 As KryptonGroup
+    Friend WithEvents KryptonLabel3 As KryptonLabel
+    Friend WithEvents KryptonLabel13 As KryptonLabel
+    Friend WithEvents KryptonLabel12 As KryptonLabel
+    Friend WithEvents KryptonLabel11 As KryptonLabel
+    Friend WithEvents KryptonLabel10 As KryptonLabel
+    Friend WithEvents KryptonLabel9 As KryptonLabel
+    Friend WithEvents KryptonLabel8 As KryptonLabel
+    Friend WithEvents KryptonLabel7 As KryptonLabel
+    Friend WithEvents KryptonLabel6 As KryptonLabel
+    Friend WithEvents KryptonLabel5 As KryptonLabel
+    Friend WithEvents KryptonLabel4 As KryptonLabel
+    Friend WithEvents lblHome As KryptonLabel
+    Friend WithEvents lblVisitor As KryptonLabel
+    Friend WithEvents KryptonPanel2 As KryptonPanel
+#End Region
+
+    Friend WithEvents pnlCheckBoxPanel As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents btnFielding As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnPitching As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnBatting As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonCheckSet1 As ComponentFactory.Krypton.Toolkit.KryptonCheckSet
+    Friend WithEvents pnlBatting As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents KryptonLabel28 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel27 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel26 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel25 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel24 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel23 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel22 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel21 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel20 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel19 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel18 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel17 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel16 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel15 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel14 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents pnlPitching As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents KryptonLabel47 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel46 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel45 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel44 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel43 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel42 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel41 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel40 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel39 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel38 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel37 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel36 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel35 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel34 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel33 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel32 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel30 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel29 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel31 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel48 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents pnlFielding As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents KryptonLabel56 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel55 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel54 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel53 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel52 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel51 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel50 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel49 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel58 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonGroup2 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents chkPApp As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents lblHomeScore As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblVisitorScore As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtLOB As System.Windows.Forms.TextBox
+    Friend WithEvents KryptonLabel57 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnHitPlacement As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents pnlHitPlacement As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents HitPlacementControl1 As StatManager.HitPlacementControl
+    Friend WithEvents lblInstructions As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents rdFlyBall As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents rdGroundBall As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents lblHitType As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnAddHitPlacementItem As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents txtGIDP As System.Windows.Forms.TextBox
+    Friend WithEvents KryptonLabel59 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtPBK As System.Windows.Forms.TextBox
+    Friend WithEvents KryptonLabel60 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents chkBS As System.Windows.Forms.CheckBox
+    Friend WithEvents KryptonLabel61 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtBatting5 As System.Windows.Forms.TextBox
+    Friend WithEvents lblBatting5 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtBatting4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblBatting4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtBatting3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblBatting3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtBatting2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblBatting2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtBatting1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblBatting1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtPitching5 As System.Windows.Forms.TextBox
+    Friend WithEvents lblPitching5 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtPitching4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblPitching4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtPitching3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSF As System.Windows.Forms.TextBox
+    Friend WithEvents KryptonLabel62 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtPitching2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblPitching3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtPitching1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblPitching2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPitching1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtFielding5 As System.Windows.Forms.TextBox
+    Friend WithEvents lblFielding5 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtFielding4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblFielding4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtFielding3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblFielding3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtFielding2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblFielding2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents txtFielding1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblFielding1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
 
 End Class

@@ -25,6 +25,7 @@ Partial Class frmMain
         Me.mnuClose = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuExit = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuStats = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuGameStats = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuCustomFields = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuOnline = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuStatManagerOnline = New System.Windows.Forms.ToolStripMenuItem()
@@ -63,9 +64,14 @@ Partial Class frmMain
         '
         'mnuStats
         '
-        Me.mnuStats.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuCustomFields})
+        Me.mnuStats.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuGameStats, Me.mnuCustomFields})
         Me.mnuStats.Name = "mnuStats"
         Me.mnuStats.Text = "&Stats"
+        '
+        'mnuGameStats
+        '
+        Me.mnuGameStats.Name = "mnuGameStats"
+        Me.mnuGameStats.Text = "&Game Stats"
         '
         'mnuCustomFields
         '
@@ -110,6 +116,7 @@ Partial Class frmMain
     Friend WithEvents mnuClose As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuExit As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuStats As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuGameStats As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuCustomFields As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuOnline As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuStatManagerOnline As System.Windows.Forms.ToolStripMenuItem

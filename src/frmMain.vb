@@ -73,6 +73,10 @@ Public Class frmMain
         Me.Close()
     End Sub
 
+    Private Sub mnuGameStats_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuGameStats.Click
+        mChildFormManager.AddChildForm(New frmGameStats())
+    End Sub
+
     Private Sub mnuCustomFields_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCustomFields.Click
         mChildFormManager.AddChildForm(New frmCustomFields())
     End Sub

@@ -1,0 +1,45 @@
+Imports VistaDB.Provider
+
+Public Class GameLineupTests
+
+    Private Shared Function CountRows(ByVal where As String) As Integer
+        Return CInt(New VistaDBCommand("SELECT COUNT(*) FROM GameLineup WHERE " & where, DBConnection).ExecuteScalar())
+    End Function
+
+    <Fact>
+    Public Sub LoadsSavesCopiesAndRemovesAGamesLineup()
+        OpenSample()
+        Dim gl As New GameLineups(DBConnection)
+        gl.GetLineups(1)
+        Dim start As GameLineups.GameStartingLineup = gl.GetStartingLineup()
+        Assert.Equal("Jake Miller", start.BattingOrder(0))
+        Assert.Equal("C", start.BattingPosition(1))
+        Assert.Equal("Cole Turner", start.FieldingPositions(9))
+        Dim report() As String = gl.GetLineupReportData()
+        Assert.Equal(New String() {"Luis Garcia", "1B", "1", "7"}, report.Skip(32).Take(4).ToArray())
+
+        ' Inning 2 lists every player (blank rows for the ones not yet placed); a copy of inning 1 fills it.
+        Assert.Equal(10, gl.InningList(2).Count)
+        gl.CopyInning(2)
+        gl.InningList(2).First(Function(x) x.PlayerID = 10).BatOrder = 10
+        gl.InningList(2).First(Function(x) x.PlayerID = 10).Position = "EH"
+        gl.Update()
+        Assert.Equal(10, CountRows("gl_game_id = 1 AND gl_inning = 2"))
+        Assert.Equal(9, CountRows("gl_game_id = 1 AND gl_inning = 1"))
+
+        Dim again As New GameLineups(DBConnection)
+        again.GetLineups(1)
+        Dim byInning() As GameLineups.GameLineupByInning = again.GetLineupByInningReportData()
+        Assert.Equal("Jake Miller", byInning(0).PlayerName)
+        Assert.Equal("P", byInning(0).FieldingPosition(1))
+        Dim max As GameLineups.GameLineupByInning = byInning.First(Function(x) x.PlayerName = "Max Foster")
+        Assert.Equal(New Integer() {99, 10}, max.BattingOrder.Take(2).ToArray())
+
+        again.RemoveItem(again.InningList(2).First(Function(x) x.PlayerID = 10))
+        Assert.Equal(9, CountRows("gl_game_id = 1 AND gl_inning = 2"))
+        again.RemoveInning(2)
+        Assert.Equal(0, CountRows("gl_game_id = 1 AND gl_inning = 2"))
+        Assert.Equal(9, CountRows("gl_game_id = 1 AND gl_inning = 1"))
+        Assert.Equal(9, CountRows("gl_game_id = 2"))
+    End Sub
+End Class
