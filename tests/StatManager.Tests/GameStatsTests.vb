@@ -15,6 +15,25 @@ Public Class GameStatsTests
     End Sub
 
     <Fact>
+    Public Sub GameStatsOpensFromTheStatsMenu()
+        OpenSample()
+        Using closer As New Timer() With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each c As Form In Application.OpenForms.OfType(Of frmChooseFile2)().ToArray()
+                                            c.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            Dim frm As New frmMain()
+            frm.Show()
+            Application.DoEvents()
+            frm.mnuGameStats.PerformClick()
+            Assert.Equal("4", frm.MdiChildren.OfType(Of frmGameStats)().Single().txtPA.Text)
+            frm.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub StatsTypedForAPlayerAreSavedAndShownAgain()
         OpenSample()
         Dim f As frmGameStats = OpenForm()
@@ -73,5 +92,66 @@ Public Class GameStatsTests
         f.Close()
         Dim g As New Game(1, DBConnection)
         Assert.Equal("1,5,2,0,0,1,0,0,0,0", g.HomeScoreString)
+    End Sub
+End Class
+
+Public Class GameStatsRulesTests
+
+    <Fact>
+    Public Sub StatReadsStartsAndSavesItsRow()
+        OpenSample()
+        DBConnection.Open()
+        Dim count As Func(Of Integer) = Function() CInt(New VistaDB.Provider.VistaDBCommand("SELECT COUNT(*) FROM Stats", DBConnection).ExecuteScalar())
+        Dim before As Integer = count()
+        Dim existing As New Stat(1, 1, DBConnection)
+        Assert.Equal({4, 1, 21, 1}, {existing.PA, existing.PWins, existing.PInningsPitched.TotalOuts, existing.FInningsPlayed.Innings \ 9})
+
+        Dim fresh As New Stat(1, 10, DBConnection)
+        Assert.Equal(0, fresh.ID)
+        fresh.Update()
+        Assert.Equal(before, count())
+        fresh.FInningsPlayed = New Inning(3, 0)
+        fresh.Fielding5 = 2
+        fresh.HitPlacementString = "1,2,3"
+        fresh.Update()
+        fresh.FE = 1
+        fresh.Update()
+        Assert.Equal(before + 1, count())
+        Dim reread As New Stat(1, 10, DBConnection)
+        Assert.Equal({9, 2, 1}, {reread.FInningsPlayed.TotalOuts, reread.Fielding5, reread.FE})
+        Assert.Equal("1,2,3", reread.HitPlacementString)
+    End Sub
+
+    <Fact>
+    Public Sub InningRollsOutsIntoInningsAndNeverGoesNegative()
+        Dim i As New Inning(2, 4)
+        Assert.Equal({"3", "1", "3.1"}, {i.DisplayInning, i.DisplayOuts, i.ToString()})
+        Assert.Equal({"2", "2"}, {New Inning(8).DisplayInning, New Inning(8).DisplayOuts})
+        Assert.Equal(0, New Inning(0, -2).TotalOuts)
+    End Sub
+
+    <Fact>
+    Public Sub HitPlacementStringAndScaling()
+        Dim items As New HitPlacementItems("100,200,2;bad;1,2;300,x,1;500,500,1")
+        Assert.Equal("100,200,2;500,500,1", items.HitPlacementDataString)
+        Assert.Equal(HitPlacementItem.HitPlacementType.FlyBall, items.m(0).Type)
+        items.SetValuesAbsoluteToActual(New Size(310, 250))
+        items.SetValuesAbsoluteToActual(New Size(310, 250))
+        Assert.Equal({31, 50, 155, 125}, {items.m(0).X, items.m(0).Y, items.m(1).X, items.m(1).Y})
+        items.SetValuesActualToAbsolute(New Size(310, 250))
+        Assert.Equal("100,200,2;500,500,1", items.HitPlacementDataString)
+        Assert.Empty(New HitPlacementItems("").m)
+    End Sub
+
+    <Fact>
+    Public Sub SetValueGivesZeroForTextThatIsNotAWholeNumber()
+        Dim v As Integer = 9
+        For Each text As String In {"abc", "", "2.6", Nothing, "99999999999"}
+            v = 9
+            frmGameStats.SetValue(v, text)
+            Assert.Equal(0, v)
+        Next
+        frmGameStats.SetValue(v, " 7 ")
+        Assert.Equal(7, v)
     End Sub
 End Class
