@@ -2,8 +2,8 @@
 ''' The hit placement chart. It draws its items over its BackgroundImage (a filled circle for a
 ''' ground ball, a ring for a fly ball, a cross for a line drive). After AddItemStart the next left
 ''' click places one item of that type at the click point (ViewandAddOneOnly first removes the
-''' others) and raises ItemAdded; ViewOnly never adds. Items are held in the control's pixels and
-''' move with it when it is resized.
+''' others) and raises ItemAdded; a right click removes the item under it. ViewOnly never adds or
+''' removes. Items are held in the control's pixels and move with it when it is resized.
 ''' </summary>
 Public Class HitPlacementControl
     Inherits UserControl
@@ -86,6 +86,18 @@ Public Class HitPlacementControl
     Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
         MyBase.OnMouseClick(e)
         If e.Button = MouseButtons.Left Then AddItemAt(e.X, e.Y)
+        If e.Button = MouseButtons.Right Then RemoveItemAt(e.X, e.Y)
+    End Sub
+
+    ''' <summary>What a right click at (x, y) does: removes the item drawn there, if any (not in ViewOnly).</summary>
+    Public Sub RemoveItemAt(ByVal x As Integer, ByVal y As Integer)
+        If DisplayType = HitPlacementDisplayType.ViewOnly Then Exit Sub
+        If mItems.IsAbsolute Then
+            mItems.SetValuesAbsoluteToActual(Size)
+            mItemsSize = Size
+        End If
+        mItems.m.Remove(mItems.m.FirstOrDefault(Function(i) Math.Abs(i.X - x) <= 5 AndAlso Math.Abs(i.Y - y) <= 5))
+        Invalidate()
     End Sub
 
     Protected Overrides Sub OnResize(ByVal e As EventArgs)

@@ -909,7 +909,7 @@ Partial Public Class frmGameStats
         '
         'lblBatting5
         '
-        Me.lblBatting5.Location = New System.Drawing.Point(217, 127)
+        Me.lblBatting5.Location = New System.Drawing.Point(217, 152)
         Me.lblBatting5.Name = "lblBatting5"
         Me.lblBatting5.Size = New System.Drawing.Size(10, 17)
         Me.lblBatting5.TabIndex = 26
@@ -925,7 +925,7 @@ Partial Public Class frmGameStats
         '
         'lblBatting4
         '
-        Me.lblBatting4.Location = New System.Drawing.Point(217, 103)
+        Me.lblBatting4.Location = New System.Drawing.Point(217, 127)
         Me.lblBatting4.Name = "lblBatting4"
         Me.lblBatting4.Size = New System.Drawing.Size(10, 17)
         Me.lblBatting4.TabIndex = 24
@@ -941,7 +941,7 @@ Partial Public Class frmGameStats
         '
         'lblBatting3
         '
-        Me.lblBatting3.Location = New System.Drawing.Point(217, 78)
+        Me.lblBatting3.Location = New System.Drawing.Point(217, 102)
         Me.lblBatting3.Name = "lblBatting3"
         Me.lblBatting3.Size = New System.Drawing.Size(10, 17)
         Me.lblBatting3.TabIndex = 22
@@ -957,7 +957,7 @@ Partial Public Class frmGameStats
         '
         'lblBatting2
         '
-        Me.lblBatting2.Location = New System.Drawing.Point(217, 52)
+        Me.lblBatting2.Location = New System.Drawing.Point(217, 77)
         Me.lblBatting2.Name = "lblBatting2"
         Me.lblBatting2.Size = New System.Drawing.Size(10, 17)
         Me.lblBatting2.TabIndex = 20
@@ -973,7 +973,7 @@ Partial Public Class frmGameStats
         '
         'lblBatting1
         '
-        Me.lblBatting1.Location = New System.Drawing.Point(217, 29)
+        Me.lblBatting1.Location = New System.Drawing.Point(217, 53)
         Me.lblBatting1.Name = "lblBatting1"
         Me.lblBatting1.Size = New System.Drawing.Size(10, 17)
         Me.lblBatting1.TabIndex = 18

@@ -73,7 +73,9 @@ Public Class GameStatsTests
         Assert.Equal({"2", "5"}, {f.txtHR.Text, f.txtRBI.Text})
         Dim hit As HitPlacementItem = f.HitPlacementControl1.HitPlacementItems.m.Single()
         Assert.Equal({155, 62}, {hit.X, hit.Y})
+        f.HitPlacementControl1.RemoveItemAt(158, 60)
         f.Close()
+        Assert.Equal("", New Stat(2, 10, DBConnection).HitPlacementString)
     End Sub
 
     <Fact>
