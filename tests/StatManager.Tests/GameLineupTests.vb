@@ -1,6 +1,7 @@
 Imports VistaDB.Provider
 
 Public Class GameLineupTests
+    Inherits ClosesTeamFile
 
     Private Shared Function CountRows(ByVal where As String) As Integer
         Return CInt(New VistaDBCommand("SELECT COUNT(*) FROM GameLineup WHERE " & where, DBConnection).ExecuteScalar())

@@ -1,6 +1,17 @@
 Imports System.Drawing
 
+''' <summary>Closes the team file a test opened, so later tests find none open.</summary>
+Public MustInherit Class ClosesTeamFile
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If DBConnection IsNot Nothing Then DBConnection.Close()
+        DBConnection = Nothing
+    End Sub
+End Class
+
 Public Class GameStatsTests
+    Inherits ClosesTeamFile
 
     Private Shared Function OpenForm() As frmGameStats
         Dim f As New frmGameStats()
@@ -98,6 +109,7 @@ Public Class GameStatsTests
 End Class
 
 Public Class GameStatsRulesTests
+    Inherits ClosesTeamFile
 
     <Fact>
     Public Sub StatReadsStartsAndSavesItsRow()
