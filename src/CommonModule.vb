@@ -5,6 +5,7 @@ Public Module CommonModule
     Public DBConnection As VistaDBConnection
     Public TeamVariables As New Hashtable()
     Public mAppSettings As AppSettings = AppSettings.Load(COMMON_APP_PATH & "\AppSettings.xml")
+    Public mReports As New Reports()
 
     ''' <summary>
     ''' Raised whenever the open team file changes, so the online copy can be sent again.

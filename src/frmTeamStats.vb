@@ -23,11 +23,11 @@ Partial Public Class frmTeamStats
     ''' Removes this form from the manager's list, so ChildFormManager must be set before the form
     ''' can close.
     ''' </summary>
-    Private Sub frmTeamStats_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmTeamStats_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         mChildFormManager.RemoveFormFromList(Me)
     End Sub
 
-    Private Sub frmTeamStats_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmTeamStats_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The filter needs its connection before ShowFilter fills in its choices.
         Filter1.DBConn = DBConnection
         Filter1.ShowFilter()
