@@ -39,11 +39,13 @@ Public Class ExportData
         mExportItemList.Add(edi)
     End Sub
     Public Sub SetItemValue(ByVal displayName As String, ByVal enabled As Boolean)
-        For Each edi As ExportDataItem In mExportItemList
+        For i As Integer = 0 To mExportItemList.Count - 1
+            Dim edi As ExportDataItem = mExportItemList(i)
             ' Only the first item with this display name changes; any duplicates keep their
-            ' setting.
+            ' setting. The item is a copy, so it is stored back.
             If edi.DisplayName = displayName Then
                 edi.Export = enabled
+                mExportItemList(i) = edi
                 Exit For
             End If
         Next
@@ -54,9 +56,9 @@ Public Class ExportData
         ' Creates the file, or overwrites an existing one.
         myfilestream = New System.IO.StreamWriter(fileName)
         For Each expItem As ExportDataItem In mExportItemList
-            ' Every cell is followed by a comma, so the columns Name and Total give
-            ' "Name","Total", with a trailing comma.
-            myfilestream.Write("""" & expItem.DisplayName & """" & ",")
+            ' Every ticked column's cell is followed by a comma, so the columns Name and Total
+            ' give "Name","Total", with a trailing comma; an unticked column is left out.
+            If expItem.Export Then myfilestream.Write("""" & expItem.DisplayName & """" & ",")
         Next
         myfilestream.Write(vbCrLf)
         For Each stview As StatView In svc.StatItems
@@ -67,6 +69,7 @@ Public Class ExportData
             For Each p As System.Reflection.PropertyInfo In pi
                 For Each expItem As ExportDataItem In mExportItemList
                     If p.Name = expItem.PropertyName Then
+                        If Not expItem.Export Then Exit For
                         Dim val As Object = p.GetValue(stview, Nothing)
                         If Not val Is Nothing Then
                             myfilestream.Write("""" & val.ToString() & """" & ",")
@@ -89,7 +92,7 @@ Public Class ExportData
         Dim myfilestream As System.IO.StreamWriter
         myfilestream = New System.IO.StreamWriter(fileName)
         For Each expItem As ExportDataItem In mExportItemList
-            myfilestream.Write("""" & expItem.DisplayName & """" & ",")
+            If expItem.Export Then myfilestream.Write("""" & expItem.DisplayName & """" & ",")
         Next
         myfilestream.Write(vbCrLf)
         For Each stview As AppObject In obj.Items
@@ -98,7 +101,7 @@ Public Class ExportData
             For Each p As System.Reflection.PropertyInfo In pi
                 For Each expItem As ExportDataItem In mExportItemList
                     If p.Name = expItem.PropertyName Then
-                        myfilestream.Write("""" & p.GetValue(stview, Nothing).ToString() & """" & ",")
+                        If expItem.Export Then myfilestream.Write("""" & p.GetValue(stview, Nothing).ToString() & """" & ",")
                         Exit For
                     End If
                 Next

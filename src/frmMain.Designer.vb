@@ -26,6 +26,9 @@ Partial Class frmMain
         Me.mnuExit = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuStats = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuCustomFields = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuQuickStats = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTeamStats = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuExport = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuOnline = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuStatManagerOnline = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuCheckUpdate = New System.Windows.Forms.ToolStripMenuItem()
@@ -63,7 +66,7 @@ Partial Class frmMain
         '
         'mnuStats
         '
-        Me.mnuStats.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuCustomFields})
+        Me.mnuStats.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuCustomFields, Me.mnuQuickStats, Me.mnuTeamStats, Me.mnuExport})
         Me.mnuStats.Name = "mnuStats"
         Me.mnuStats.Text = "&Stats"
         '
@@ -71,6 +74,12 @@ Partial Class frmMain
         '
         Me.mnuCustomFields.Name = "mnuCustomFields"
         Me.mnuCustomFields.Text = "&Custom Fields"
+        Me.mnuQuickStats.Name = "mnuQuickStats"
+        Me.mnuQuickStats.Text = "&Quick Stats"
+        Me.mnuTeamStats.Name = "mnuTeamStats"
+        Me.mnuTeamStats.Text = "&Team Stats"
+        Me.mnuExport.Name = "mnuExport"
+        Me.mnuExport.Text = "&Export..."
         '
         'mnuOnline
         '
@@ -111,6 +120,9 @@ Partial Class frmMain
     Friend WithEvents mnuExit As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuStats As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuCustomFields As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuQuickStats As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTeamStats As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExport As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuOnline As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuStatManagerOnline As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuCheckUpdate As System.Windows.Forms.ToolStripMenuItem

@@ -77,6 +77,18 @@ Public Class frmMain
         mChildFormManager.AddChildForm(New frmCustomFields())
     End Sub
 
+    Private Sub mnuQuickStats_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuQuickStats.Click
+        mChildFormManager.AddChildForm(New frmQuickStats())
+    End Sub
+
+    Private Sub mnuTeamStats_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuTeamStats.Click
+        mChildFormManager.AddChildForm(New frmTeamStats())
+    End Sub
+
+    Private Sub mnuExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuExport.Click
+        mChildFormManager.AddChildForm(New frmExport())
+    End Sub
+
     Private Sub mnuStatManagerOnline_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuStatManagerOnline.Click
         ShowSMOForm()
     End Sub

@@ -1,6 +1,223 @@
 Partial Class frmQuickStats
     Inherits System.Windows.Forms.Form
 
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents KryptonLabel69 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel70 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel71 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel72 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel73 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel74 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel26 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    ''' <summary>
+    ''' This third group also holds its labels on its inner Panel, like the other two groups.
+    ''' </summary>
+    Friend WithEvents KryptonGroup1 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents FCS As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents FLDP As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents FSB As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents FPB As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents FE As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents FDP As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents FA As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents FPO As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents FTC As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents FInn As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel75 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel83 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel84 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel85 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel86 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel87 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel88 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel89 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel90 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel91 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents LOB As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel28 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel29 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents OPS As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PGFRatio As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel31 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PBS As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel30 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PBK As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel36 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel34 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PHold As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel32 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PWHIP As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents FRange As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel33 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents GIDP As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel35 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents G As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel27 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    ''' <summary>
+    ''' The numbered labels come in pairs, such as lblBatting5 with lblBatting5Val. Nothing in the
+    ''' types ties a label to its Val partner, so keep the number suffixes in step when adding,
+    ''' removing or renumbering a pair.
+    ''' </summary>
+    Friend WithEvents lblBatting5Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblBatting5 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblBatting4Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblBatting4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblBatting3Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblBatting3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblBatting2Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblBatting2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblBatting1Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblBatting1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    ''' <summary>
+    ''' The fielding pairs follow the same suffix scheme as the batting pairs: each numbered label
+    ''' has a matching Val label.
+    ''' </summary>
+    Friend WithEvents lblFielding5Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblFielding5 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblFielding4Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblFielding4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblFielding3Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblFielding3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblFielding2Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblFielding2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblFielding1Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblFielding1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    ''' <summary>
+    ''' The pitching pairs use the same numbered scheme, so the same care with suffixes applies
+    ''' here.
+    ''' </summary>
+    Friend WithEvents lblPitching5Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPitching5 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPitching4Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPitching4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPitching3Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPitching3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPitching2Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPitching2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPitching1Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPitching1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents SF As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel38 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonPanel2 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents KryptonPanel3 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    ''' <summary>
+    ''' A KryptonDropButton opens the KryptonContextMenu set on it when its drop-down part is
+    ''' pressed. If no menu is set, pressing it shows nothing.
+    ''' </summary>
+    Friend WithEvents btnReports As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    ''' <summary>
+    ''' A KryptonContextMenu shows entries only through item groups such as KryptonContextMenuItems.
+    ''' A KryptonContextMenuItem added straight to the menu, outside a group, is laid out
+    ''' differently from the items in cmiQuickStats.
+    ''' </summary>
+    Friend WithEvents cmQuickStats As ComponentFactory.Krypton.Toolkit.KryptonContextMenu
+    Friend WithEvents cmiQuickStats As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItems
+    ''' <summary>
+    ''' Each item is WithEvents, so a menu choice reaches this form only through a Handles clause or
+    ''' AddHandler on that item's events.
+    ''' </summary>
+    Friend WithEvents KryptonContextMenuItem2 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents KryptonContextMenuItem3 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents KryptonContextMenuItem4 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents KryptonContextMenuItem5 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents KryptonContextMenuItem6 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+
+
+    Friend WithEvents Filter1 As StatManager.Filter
+    Friend WithEvents pnlgrpBatting As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonLabel21 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel20 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel19 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel18 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel17 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel16 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel15 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel14 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel13 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel12 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel11 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel10 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel9 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel8 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel7 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel6 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel5 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel23 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel22 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents SBP As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents OBP As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents SLG As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents AVG As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents XB As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents TB As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents OB As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents SAC As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents CS As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents SB As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents FC As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents ROE As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HR As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents R As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RBI As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HBP As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Triples As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Doubles As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Singles As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents H As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents K As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents BB As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents AB As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PA As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel24 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel49 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents KryptonLabel25 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents pnlgrpPitching As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents PERA As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PCG As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PSaves As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PLosses As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PWins As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PWP As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PStrikes As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PBalls As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PHBP As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PGB As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents P2B As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents P3B As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PHR As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PFB As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents P1B As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PBB As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PK As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PER As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PR As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PBF As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PIP As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PApp As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel53 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel54 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel55 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel56 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel57 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel58 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel59 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel60 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel61 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel62 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel63 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel64 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel65 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel66 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel67 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel68 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.

@@ -1,132 +1,12 @@
+Imports Microsoft.Reporting.WinForms
+Imports VB = Microsoft.VisualBasic
+Imports System.Drawing.Drawing2D
 Imports ComponentFactory.Krypton.Toolkit
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmQuickStats
     Inherits System.Windows.Forms.Form
     Implements IChildForm
-
-    'Required by the Windows Form Designer
-    Private components As System.ComponentModel.IContainer
-
-    Friend WithEvents KryptonLabel69 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel70 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel71 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel72 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel73 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel74 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel26 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    ''' <summary>
-    ''' This third group also holds its labels on its inner Panel, like the other two groups.
-    ''' </summary>
-    Friend WithEvents KryptonGroup1 As ComponentFactory.Krypton.Toolkit.KryptonGroup
-    Friend WithEvents FCS As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents FLDP As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents FSB As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents FPB As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents FE As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents FDP As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents FA As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents FPO As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents FTC As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents FInn As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel75 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel83 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel84 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel85 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel86 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel87 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel88 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel89 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel90 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel91 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents LOB As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel28 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel29 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents OPS As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents PGFRatio As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel31 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents PBS As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel30 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents PBK As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel36 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel34 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents PHold As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel32 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents PWHIP As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents FRange As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel33 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents GIDP As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel35 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents G As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel27 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    ''' <summary>
-    ''' The numbered labels come in pairs, such as lblBatting5 with lblBatting5Val. Nothing in the
-    ''' types ties a label to its Val partner, so keep the number suffixes in step when adding,
-    ''' removing or renumbering a pair.
-    ''' </summary>
-    Friend WithEvents lblBatting5Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblBatting5 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblBatting4Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblBatting4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblBatting3Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblBatting3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblBatting2Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblBatting2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblBatting1Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblBatting1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    ''' <summary>
-    ''' The fielding pairs follow the same suffix scheme as the batting pairs: each numbered label
-    ''' has a matching Val label.
-    ''' </summary>
-    Friend WithEvents lblFielding5Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblFielding5 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblFielding4Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblFielding4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblFielding3Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblFielding3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblFielding2Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblFielding2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblFielding1Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblFielding1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    ''' <summary>
-    ''' The pitching pairs use the same numbered scheme, so the same care with suffixes applies
-    ''' here.
-    ''' </summary>
-    Friend WithEvents lblPitching5Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblPitching5 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblPitching4Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblPitching4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblPitching3Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblPitching3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblPitching2Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblPitching2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblPitching1Val As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents lblPitching1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents SF As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonLabel38 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonPanel2 As ComponentFactory.Krypton.Toolkit.KryptonPanel
-    Friend WithEvents KryptonPanel3 As ComponentFactory.Krypton.Toolkit.KryptonPanel
-    ''' <summary>
-    ''' A KryptonDropButton opens the KryptonContextMenu set on it when its drop-down part is
-    ''' pressed. If no menu is set, pressing it shows nothing.
-    ''' </summary>
-    Friend WithEvents btnReports As ComponentFactory.Krypton.Toolkit.KryptonDropButton
-    ''' <summary>
-    ''' A KryptonContextMenu shows entries only through item groups such as KryptonContextMenuItems.
-    ''' A KryptonContextMenuItem added straight to the menu, outside a group, is laid out
-    ''' differently from the items in cmiQuickStats.
-    ''' </summary>
-    Friend WithEvents cmQuickStats As ComponentFactory.Krypton.Toolkit.KryptonContextMenu
-    Friend WithEvents cmiQuickStats As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItems
-    ''' <summary>
-    ''' Each item is WithEvents, so a menu choice reaches this form only through a Handles clause or
-    ''' AddHandler on that item's events.
-    ''' </summary>
-    Friend WithEvents KryptonContextMenuItem2 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
-    Friend WithEvents KryptonContextMenuItem3 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
-    Friend WithEvents KryptonContextMenuItem4 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
-    Friend WithEvents KryptonContextMenuItem5 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
-    Friend WithEvents KryptonContextMenuItem6 As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
 
     ''' <summary>
     ''' These three fields start as Nothing and stay Nothing until code assigns them. Any member
@@ -145,5 +25,119 @@ Partial Public Class frmQuickStats
     ''' through it must not run before then.
     ''' </summary>
     Private mChildFormManager As ChildFormManager
+
+    ''' <summary>
+    ''' The filter gets its choices from the open team file, the custom labels their names, and the
+    ''' report menu items their Click handler; then the labels show the filter's totals.
+    ''' </summary>
+    Private Sub frmQuickStats_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        AddHandler Me.FormClosed, AddressOf frmQuickStats_FormClosed
+        LoadCustomStats()
+        Filter1.DBConn = DBConnection
+        Filter1.ShowFilter()
+        For Each lTempItem As KryptonContextMenuItem In cmiQuickStats.Items
+            AddHandler lTempItem.Click, AddressOf ContextMenuItemClick
+        Next
+        RefreshData()
+    End Sub
+
+    ''' <summary>
+    ''' Each custom label pair (lblBatting1 with lblBatting1Val ...) shows only when TeamVariables
+    ''' names its stat, with that name as the caption.
+    ''' </summary>
+    Private Sub LoadCustomStats()
+        For Each lGroup As String In New String() {"Batting", "Pitching", "Fielding"}
+            For i As Integer = 1 To 5
+                Dim lName As String = CStr(TeamVariables(lGroup & i))
+                Dim lCaption As Control = Me.Controls.Find("lbl" & lGroup & i, True)(0)
+                lCaption.Text = lName & ":"
+                lCaption.Visible = lName <> ""
+                Me.Controls.Find("lbl" & lGroup & i & "Val", True)(0).Visible = lName <> ""
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Reads the filter's stats with a total row and shows the total: each value label is named
+    ''' after the StatView property it shows (the custom ones lblBatting1Val ... after Batting1 ...).
+    ''' </summary>
+    Private Sub RefreshData()
+        mStats = New StatViewCollection(DBConnection)
+        mStats.ShowTotalRow = True
+        mStats.GetStats(Filter1.StatViewFilter)
+        mCurrentStat = mStats(mStats.Count - 1)
+        For Each lLabel As Control In pnlgrpBatting.Panel.Controls.Cast(Of Control).Concat(pnlgrpPitching.Panel.Controls.Cast(Of Control)).Concat(KryptonGroup1.Panel.Controls.Cast(Of Control))
+            Dim lName As String = lLabel.Name
+            If lName.StartsWith("lbl") Then lName = If(lName.EndsWith("Val"), lName.Substring(3, lName.Length - 6), "")
+            Dim lProperty As System.Reflection.PropertyInfo = GetType(StatView).GetProperty(lName)
+            If lProperty Is Nothing Then Continue For
+            Dim lValue As Object = lProperty.GetValue(mCurrentStat, Nothing)
+            If TypeOf lValue Is Single Then
+                lLabel.Text = CSng(lValue).ToString(If(lName = "PERA" OrElse lName = "PWHIP" OrElse lName = "PGFRatio" OrElse lName = "FRange", "0.00", "0.000"))
+            Else
+                lLabel.Text = lValue.ToString()
+            End If
+        Next
+    End Sub
+
+    Private Sub Filter1_FilterChanged() Handles Filter1.FilterChanged
+        RefreshData()
+    End Sub
+
+    ''' <summary>
+    ''' Each report menu item's Tag holds the report's file name; the viewer goes to the child form
+    ''' manager, as on frmTeamStats.
+    ''' </summary>
+    Private Sub ContextMenuItemClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim lReport As Report = mReports.GetReportByFileName(CStr(DirectCast(sender, KryptonContextMenuItem).Tag))
+        mChildFormManager.AddChildForm(New frmReportViewer(lReport))
+    End Sub
+
+#Region "IChildForm"
+    Public ReadOnly Property AllowMultiple() As Boolean Implements IChildForm.AllowMultiple
+        Get
+            Return False
+        End Get
+    End Property
+
+    Public Property ChildFormManager() As ChildFormManager Implements IChildForm.ChildFormManager
+        Get
+            Return mChildFormManager
+        End Get
+        Set(ByVal value As ChildFormManager)
+            mChildFormManager = value
+        End Set
+    End Property
+
+    Public ReadOnly Property DisplayName() As String Implements IChildForm.DisplayName
+        Get
+            Return Me.Text
+        End Get
+    End Property
+
+    Public ReadOnly Property MultipleFormName() As String Implements IChildForm.MultipleFormName
+        Get
+            Return ""
+        End Get
+    End Property
+
+    Public ReadOnly Property ToolStrip() As System.Windows.Forms.ToolStrip Implements IChildForm.ToolStrip
+        Get
+            Return Nothing
+        End Get
+    End Property
+#End Region
+
+    ''' <summary>
+    ''' FormClosed is raised only after a close can no longer be cancelled, so the form is taken off
+    ''' the list only when it is really going away. The signature matches FormClosedEventHandler,
+    ''' and there is no Handles clause, so this runs only when it is attached with AddHandler.
+    ''' </summary>
+    Private Sub frmQuickStats_FormClosed(sender As Object, e As FormClosedEventArgs)
+        ' Passing Me lets the manager find this exact instance. The list is meant to hold only
+        ' windows that are still open, so this call is what takes a closed quick statistics screen
+        ' off it.
+        mChildFormManager.RemoveFormFromList(Me)
+    End Sub
 
 End Class
