@@ -2,6 +2,12 @@ Imports System.Reflection
 
 ''' <summary>Export writes a CSV of the chosen data with only the ticked fields.</summary>
 Public Class ExportTests
+    Implements IDisposable
+
+    ''' <summary>Leaves no team file open for the tests that follow.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        DBConnection = Nothing
+    End Sub
 
     ''' <summary>Clicks Save, answering the save dialog with fileName.</summary>
     Private Shared Sub SaveAs(ByVal f As frmExport, ByVal fileName As String)

@@ -6,6 +6,12 @@ Imports GroupBy = StatManager.StatViewFilter.StatViewFilterGroupBy
 ''' 10 only game 2), and the grouping, filter and derived-figure rules under them.
 ''' </summary>
 Public Class StatsTests
+    Implements IDisposable
+
+    ''' <summary>Leaves no team file open for the tests that follow.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        DBConnection = Nothing
+    End Sub
 
     Private Shared Function ShowChild(ByVal frm As IChildForm) As ChildFormManager
         Dim main As New Form With {.IsMdiContainer = True}
