@@ -21,8 +21,10 @@ Public Class Filter
     Private mFilling As Boolean
     Friend pnlChoices As New FlowLayoutPanel With {.Dock = DockStyle.Fill}
     Friend cmbPlayer, cmbGame, cmbOpponent, cmbLocation, cmbSeason, cmbGroupBy As KryptonComboBox
-    Friend dtpBegin As New DateTimePicker With {.ShowCheckBox = True, .Checked = False, .Format = DateTimePickerFormat.Short, .Width = 110}
-    Friend dtpEnd As New DateTimePicker With {.ShowCheckBox = True, .Checked = False, .Format = DateTimePickerFormat.Short, .Width = 110}
+    Friend chkBegin As New KryptonCheckBox With {.Text = "From:", .AutoSize = False, .Size = New Size(65, 22)}
+    Friend chkEnd As New KryptonCheckBox With {.Text = "To:", .AutoSize = False, .Size = New Size(65, 22)}
+    Friend dtpBegin As New DateTimePicker With {.Format = DateTimePickerFormat.Short, .Width = 110}
+    Friend dtpEnd As New DateTimePicker With {.Format = DateTimePickerFormat.Short, .Width = 110}
     Friend WithEvents btnRefresh As New KryptonButton With {.Text = "Refresh", .Size = New Size(80, 25)}
 
     Public Property DBConn As VistaDBConnection
@@ -42,23 +44,25 @@ Public Class Filter
     Public Sub New()
         cmbPlayer = AddChoice("Player:") : cmbGame = AddChoice("Game:") : cmbOpponent = AddChoice("Opponent:")
         cmbLocation = AddChoice("Location:") : cmbSeason = AddChoice("Season:") : cmbGroupBy = AddChoice("Group By:")
-        AddRow("From:", dtpBegin) : AddRow("To:", dtpEnd)
+        AddRow(chkBegin, dtpBegin) : AddRow(chkEnd, dtpEnd)
         pnlChoices.Controls.Add(btnRefresh)
         AddHandler dtpBegin.ValueChanged, AddressOf ChoiceChanged
         AddHandler dtpEnd.ValueChanged, AddressOf ChoiceChanged
+        AddHandler chkBegin.CheckedChanged, AddressOf ChoiceChanged
+        AddHandler chkEnd.CheckedChanged, AddressOf ChoiceChanged
         Controls.Add(pnlChoices)
     End Sub
 
     Private Function AddChoice(ByVal caption As String) As KryptonComboBox
         Dim cmb As New KryptonComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Width = 170}
         AddHandler cmb.SelectedIndexChanged, AddressOf ChoiceChanged
-        AddRow(caption, cmb)
+        AddRow(New KryptonLabel With {.Text = caption, .AutoSize = False, .Size = New Size(65, 22), .TextAlign = ContentAlignment.MiddleRight}, cmb)
         Return cmb
     End Function
 
-    Private Sub AddRow(ByVal caption As String, ByVal ctl As Control)
+    Private Sub AddRow(ByVal caption As Control, ByVal ctl As Control)
         Dim row As New FlowLayoutPanel With {.AutoSize = True, .WrapContents = False}
-        row.Controls.Add(New KryptonLabel With {.Text = caption, .AutoSize = False, .Size = New Size(65, 22), .TextAlign = ContentAlignment.MiddleRight})
+        row.Controls.Add(caption)
         row.Controls.Add(ctl)
         pnlChoices.Controls.Add(row)
     End Sub
@@ -78,7 +82,7 @@ Public Class Filter
             cmbGroupBy.Items.Add(StatViewFilter.GroupByString(g))
         Next
         cmbGroupBy.SelectedIndex = 0
-        dtpBegin.Checked = False : dtpEnd.Checked = False
+        chkBegin.Checked = False : chkEnd.Checked = False
         Dim show = Sub(c As Control, v As Boolean) c.Parent.Visible = v
         show(cmbPlayer, ShowPlayer) : show(cmbGame, ShowGame) : show(cmbOpponent, ShowOpponent) : show(cmbLocation, ShowLocation)
         show(cmbSeason, ShowSeason) : show(cmbGroupBy, ShowGroupBy) : show(dtpBegin, ShowDate) : show(dtpEnd, ShowDate)
@@ -115,8 +119,8 @@ Public Class Filter
         SetIDs(StatViewFilter.LocationID, cmbLocation)
         SetIDs(StatViewFilter.SeasonID, cmbSeason)
         If ShowGroupBy Then StatViewFilter.GroupBy = CType(cmbGroupBy.SelectedIndex, StatViewFilter.StatViewFilterGroupBy)
-        StatViewFilter.BeginDate = If(dtpBegin.Checked, dtpBegin.Value.Date, Date.MinValue)
-        StatViewFilter.EndDate = If(dtpEnd.Checked, dtpEnd.Value.Date.AddDays(1).AddTicks(-1), Date.MaxValue)
+        StatViewFilter.BeginDate = If(chkBegin.Checked, dtpBegin.Value.Date, Date.MinValue)
+        StatViewFilter.EndDate = If(chkEnd.Checked, dtpEnd.Value.Date.AddDays(1).AddTicks(-1), Date.MaxValue)
     End Sub
 
     Private Sub ChoiceChanged(ByVal sender As Object, ByVal e As EventArgs)

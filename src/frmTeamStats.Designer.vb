@@ -190,9 +190,9 @@ Partial Class frmTeamStats
         '
         Me.btnReports.Anchor = CType(System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.btnReports.KryptonContextMenu = Me.cmTeamStats
-        Me.btnReports.Location = New System.Drawing.Point(804, 4)
+        Me.btnReports.Location = New System.Drawing.Point(784, 4)
         Me.btnReports.Name = "btnReports"
-        Me.btnReports.Size = New System.Drawing.Size(90, 28)
+        Me.btnReports.Size = New System.Drawing.Size(110, 28)
         Me.btnReports.Splitter = False
         Me.btnReports.Values.Image = My.Resources.Resources.report
         Me.btnReports.Values.Text = "Reports"

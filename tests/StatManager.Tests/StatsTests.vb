@@ -172,8 +172,9 @@ Public Class StatsTests
         Assert.Equal(1, changes)
         Assert.False(f.StatViewFilter.OpponentID.AllValues)
         Assert.Equal(2, f.StatViewFilter.OpponentID.IDList.Single().ID)
-        f.dtpBegin.Checked = True
         f.dtpBegin.Value = #4/12/2026#
+        Assert.Equal(Date.MinValue, f.StatViewFilter.BeginDate)
+        f.chkBegin.Checked = True
         Assert.Equal(#4/12/2026#, f.StatViewFilter.BeginDate)
         f.cmbOpponent.SelectedIndex = 0
         Assert.True(f.StatViewFilter.OpponentID.AllValues)
