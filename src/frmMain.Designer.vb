@@ -27,6 +27,9 @@ Partial Class frmMain
         Me.mnuStats = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuGameStats = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuCustomFields = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuQuickStats = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuTeamStats = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuExport = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuOnline = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuStatManagerOnline = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuCheckUpdate = New System.Windows.Forms.ToolStripMenuItem()
@@ -64,7 +67,7 @@ Partial Class frmMain
         '
         'mnuStats
         '
-        Me.mnuStats.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuGameStats, Me.mnuCustomFields})
+        Me.mnuStats.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuGameStats, Me.mnuQuickStats, Me.mnuTeamStats, Me.mnuCustomFields, Me.mnuExport})
         Me.mnuStats.Name = "mnuStats"
         Me.mnuStats.Text = "&Stats"
         '
@@ -77,6 +80,12 @@ Partial Class frmMain
         '
         Me.mnuCustomFields.Name = "mnuCustomFields"
         Me.mnuCustomFields.Text = "&Custom Fields"
+        Me.mnuQuickStats.Name = "mnuQuickStats"
+        Me.mnuQuickStats.Text = "&Quick Stats"
+        Me.mnuTeamStats.Name = "mnuTeamStats"
+        Me.mnuTeamStats.Text = "&Team Stats"
+        Me.mnuExport.Name = "mnuExport"
+        Me.mnuExport.Text = "&Export..."
         '
         'mnuOnline
         '
@@ -118,6 +127,9 @@ Partial Class frmMain
     Friend WithEvents mnuStats As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuGameStats As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuCustomFields As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuQuickStats As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTeamStats As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuExport As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuOnline As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuStatManagerOnline As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuCheckUpdate As System.Windows.Forms.ToolStripMenuItem
