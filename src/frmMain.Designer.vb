@@ -29,12 +29,14 @@ Partial Class frmMain
         Me.mnuOnline = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuStatManagerOnline = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuCheckUpdate = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuScorebook = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuLiveScorebook = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFile, Me.mnuStats, Me.mnuOnline})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFile, Me.mnuStats, Me.mnuOnline, Me.mnuScorebook})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1000, 24)
@@ -88,6 +90,17 @@ Partial Class frmMain
         Me.mnuCheckUpdate.Name = "mnuCheckUpdate"
         Me.mnuCheckUpdate.Text = "Check for &Updates"
         '
+        'mnuScorebook
+        '
+        Me.mnuScorebook.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuLiveScorebook})
+        Me.mnuScorebook.Name = "mnuScorebook"
+        Me.mnuScorebook.Text = "S&corebook"
+        '
+        'mnuLiveScorebook
+        '
+        Me.mnuLiveScorebook.Name = "mnuLiveScorebook"
+        Me.mnuLiveScorebook.Text = "&Live Scorebook"
+        '
         'frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -114,4 +127,6 @@ Partial Class frmMain
     Friend WithEvents mnuOnline As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuStatManagerOnline As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuCheckUpdate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuScorebook As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLiveScorebook As System.Windows.Forms.ToolStripMenuItem
 End Class

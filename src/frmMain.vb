@@ -35,6 +35,7 @@ Public Class frmMain
         Dim fileOpen As Boolean = DBConnection IsNot Nothing
         mnuClose.Enabled = fileOpen
         mnuStats.Enabled = fileOpen
+        mnuScorebook.Enabled = fileOpen
         If fileOpen Then
             Me.Text = APP_NAME & " - " & CStr(TeamVariables("TeamName"))
         Else
@@ -75,6 +76,10 @@ Public Class frmMain
 
     Private Sub mnuCustomFields_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCustomFields.Click
         mChildFormManager.AddChildForm(New frmCustomFields())
+    End Sub
+
+    Private Sub mnuLiveScorebook_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuLiveScorebook.Click
+        mChildFormManager.AddChildForm(New frmScorebookImport())
     End Sub
 
     Private Sub mnuStatManagerOnline_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuStatManagerOnline.Click

@@ -1,6 +1,7 @@
 Imports StatManager.Scorebook.StatManagerScorebook
 Imports StatManager.ScorebookImport.SixFourThree
 Imports StatManager.ScorebookImport
+Imports Player = StatManager.Scorebook.StatManagerScorebook.Player
 
 Public Class frmScorebookImport
     Implements IChildForm
@@ -12,7 +13,12 @@ Public Class frmScorebookImport
 
         If Not String.IsNullOrEmpty(OpenFileDialog1.FileName) Then
             Dim g As ScorebookImport.SixFourThree.Game = x.Deserialize(OpenFileDialog1.FileName)
+            sd = New Driver
+            sd.Game = Transformation.Team.ToScorebookGame(g)
+            sd.StartGame()
 
+            UpdateRoster()
+            UpdateVals()
         End If
     End Sub
 
@@ -81,7 +87,7 @@ Public Class frmScorebookImport
         sd = New Driver
 
         ' SelectedValue is the game ID because the combo box's ValueMember is "ID".
-        Dim g As Game = New Game(Me.cmbGames.SelectedValue, DBConnection)
+        Dim g As BusinessObjects.Game = New BusinessObjects.Game(Me.cmbGames.SelectedValue, DBConnection)
         sd.ImportFromDB(g)
         sd.StartGame()
 
@@ -523,13 +529,13 @@ Public Class frmScorebookImport
     Private Sub btnHBP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHBP.Click
         mHitResult = "1B"
         mBatterActionType = Driver.BatterActionType.Single1B
-        mHitResultDone = True
+        mOnBaseDone = True
     End Sub
 
     Private Sub btnDropped3Strike_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDropped3Strike.Click
         mHitResult = "1B"
         mBatterActionType = Driver.BatterActionType.Dropped3rdStrike
-        mHitResultDone = True
+        mOnBaseDone = True
     End Sub
 
     Private Sub lblBatter_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles lblBatter.Paint

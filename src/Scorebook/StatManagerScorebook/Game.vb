@@ -88,7 +88,7 @@ Public Class GameInningAtBat
     ''' <summary>
     ''' Letters, one per pitch: B ball, S strike, F foul, A put in play.
     ''' </summary>
-    Public PitchSequence As String
+    Public PitchSequence As String = ""
     Public Result As String
     Public HitX As Integer
     Public HitY As Integer
