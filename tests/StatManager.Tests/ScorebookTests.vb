@@ -2,6 +2,13 @@ Imports System.Reflection
 Imports StatManager.Scorebook.StatManagerScorebook
 
 Public Class ScorebookTests
+    Implements IDisposable
+
+    ''' <summary>Leaves no team file open for the tests after these.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If DBConnection IsNot Nothing Then DBConnection.Close()
+        DBConnection = Nothing
+    End Sub
 
     ''' <summary>
     ''' Clicks start, which waits on its prompts, and gives one answer per timer tick once the last
