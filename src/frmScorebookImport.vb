@@ -19,6 +19,7 @@ Public Class frmScorebookImport
 
             UpdateRoster()
             UpdateVals()
+            ShowPanel(pnlAtBat)
         End If
     End Sub
 
@@ -93,6 +94,7 @@ Public Class frmScorebookImport
 
         UpdateRoster()
         UpdateVals()
+        ShowPanel(pnlAtBat)
 
     End Sub
 

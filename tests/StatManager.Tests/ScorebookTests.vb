@@ -112,6 +112,10 @@ Public Class ScorebookTests
         f.cmiPositions_CF.PerformClick()
         Assert.Equal("#17     CF", f.lblPosition.Text)
         Assert.Equal("#21     ", LineupItem(f, "Ryan Hayes").lblLine2.Text)
+
+        ' Starting a game brings the at-bat panel, with the batter, to the front.
+        f.KryptonButton1.PerformClick()
+        Assert.Equal(0, f.KryptonPanel3.Controls.GetChildIndex(f.pnlAtBat))
         f.Close()
     End Sub
 
