@@ -35,6 +35,7 @@ Public Class frmMain
         Dim fileOpen As Boolean = DBConnection IsNot Nothing
         mnuClose.Enabled = fileOpen
         mnuStats.Enabled = fileOpen
+        mnuScorebook.Enabled = fileOpen
         If fileOpen Then
             Me.Text = APP_NAME & " - " & CStr(TeamVariables("TeamName"))
         Else
@@ -92,6 +93,10 @@ Public Class frmMain
 
     Private Sub mnuExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuExport.Click
         mChildFormManager.AddChildForm(New frmExport())
+    End Sub
+
+    Private Sub mnuLiveScorebook_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuLiveScorebook.Click
+        mChildFormManager.AddChildForm(New frmScorebookImport())
     End Sub
 
     Private Sub mnuStatManagerOnline_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuStatManagerOnline.Click
