@@ -68,6 +68,8 @@ Public Class ScorebookTests
         ' A single: location, result, then the batter safe at first.
         Play(f, f.KryptonButton8, Sub() f.HitPlacementControl1.AddItemAt(40, 40), Sub() f.btn1B.PerformClick(), Sub() f.BaseActionTracker1.btnFirstSafe.PerformClick())
         Assert.Equal({"Eastside Eagles 1", "Eastside Eagles 2"}, {f.lblOnFirst.Text, f.lblBatter.Text})
+        ' The next batter starts with a new count.
+        Assert.Equal({"0", "0"}, {f.lblBalls.Text, f.lblStrikes.Text})
         Assert.Equal({"Inn1T", "2 BSFFA 1B ", "3   "}, f.lstActions.Items.Cast(Of String)().ToArray())
 
         ' Hit by pitch: the runner on first is forced to second.
@@ -272,6 +274,9 @@ Public Class ScorebookTests
         Assert.Same(h(1), d.CurrentHomePosition(3))
         Assert.Null(d.CurrentHomePosition(2))
         Assert.Equal({3, 0}, {h(1).CurrentPosition, h(2).CurrentPosition})
+        ' The first player on the roster can be moved too.
+        d.ChangePosition(h(0), 2)
+        Assert.Same(h(0), d.CurrentHomePosition(2))
     End Sub
 
     <Fact>

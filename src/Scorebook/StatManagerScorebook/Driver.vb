@@ -277,6 +277,8 @@ Public Class Driver
         Return BattingOrder.Item(iBattingOrder + 1)
     End Function
     Private Sub NextBatter()
+        CountBalls = 0
+        CountStrikes = 0
         CurrentBatter = FindNextBatter()
         NextGameInningAtBat()
     End Sub
@@ -620,7 +622,7 @@ Public Class Driver
             End If
         Next
 
-        For i = 1 To (Game.HomeTeam.Roster.Count - 1)
+        For i = 0 To (Game.HomeTeam.Roster.Count - 1)
             par = Game.HomeTeam.Roster(i)
             If par Is pl Then
                 ' The displaced player gets CurrentPosition 0 but is not placed in any other slot.
@@ -637,7 +639,7 @@ Public Class Driver
         Next
 
         'Let see the guest
-        For i = 1 To (Game.VisitingTeam.Roster.Count - 1)
+        For i = 0 To (Game.VisitingTeam.Roster.Count - 1)
             par = Game.VisitingTeam.Roster(i)
             If par Is pl Then
                 'found the right player now swap
