@@ -7,7 +7,7 @@ Public Class frmScorebookImport
     Implements IChildForm
 
     Private Sub btnOpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenFile.Click
-        Me.OpenFileDialog1.ShowDialog()
+        If Me.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Dim x As SixFourThreeSerializer = New SixFourThreeSerializer
 

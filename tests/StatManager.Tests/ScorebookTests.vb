@@ -165,6 +165,24 @@ Public Class ScorebookTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub CancellingTheOpenFileDialogOpensNothing()
+        OpenSample()
+        Dim f As New frmScorebookImport()
+        f.Show()
+        Dim batter As String = f.lblBatter.Text
+        Using t As New Timer() With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   CType(GetType(FileDialog).GetField("cancelButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f.OpenFileDialog1), Button).PerformClick()
+                               End Sub
+            t.Start()
+            f.btnOpenFile.PerformClick()
+        End Using
+        Assert.Equal(batter, f.lblBatter.Text)
+        f.Close()
+    End Sub
+
     ''' <summary>Both teams bat 1 to 9 at positions 1 to 9, with one player on the bench.</summary>
     Private Shared Function NewDriver() As Driver
         Dim d As New Driver
