@@ -18,7 +18,7 @@
 '   POST /BackupAPI/UploadNewTeamFile   multipart, file part = gzipped team file; answers the team list
 '   POST /BackupAPI/UploadTeamFile      the same plus form field teamID; replaces that team's file
 '   GET  /updates/update.xml            <update><version/><url/><size/></update>
-'   GET  /updates/StatManager-Setup.exe the setup file named by update.xml
+'   GET  /updates/StatManager-Setup.exe the setup file named by update.xml (sent slowly, 8 KB per 0.1 s)
 ' Data folder: team-{id}.vdb3 (plain SQLite team files), teams.json (the index), StatManager-Setup.exe.
 Module WebServer
     Private Const INDEX_FILE As String = "teams.json"
@@ -123,7 +123,7 @@ Module WebServer
                 "  <size>" & New FileInfo(Path.Combine(DataDir, SETUP_FILE)).Length & "</size>" & vbCrLf & "</update>" & vbCrLf
             Send(ctx, 200, "text/xml; charset=utf-8", Encoding.UTF8.GetBytes(xml))
         ElseIf p.Equals("/updates/" & SETUP_FILE, ic) Then
-            Send(ctx, 200, "application/octet-stream", File.ReadAllBytes(Path.Combine(DataDir, SETUP_FILE)))
+            Send(ctx, 200, "application/octet-stream", File.ReadAllBytes(Path.Combine(DataDir, SETUP_FILE)), 8192)
         ElseIf p.StartsWith("/BackupAPI/", ic) Then
             If Not Authorized(req) Then
                 ctx.Response.AddHeader("WWW-Authenticate", "Basic realm=""Team Backup""")
@@ -352,13 +352,19 @@ Module WebServer
     End Sub
 
     ' Every answer has a Content-Length (the client sizes its buffer from it) and a Date header.
-    Private Sub Send(ctx As HttpListenerContext, status As Integer, contentType As String, body As Byte())
+    ' With a chunk size the body goes out in pieces 0.1 s apart, like a download over a real line.
+    Private Sub Send(ctx As HttpListenerContext, status As Integer, contentType As String, body As Byte(), Optional chunk As Integer = 0)
         Dim res = ctx.Response
         res.StatusCode = status
         res.ContentType = contentType
         res.Headers("Date") = DateTime.UtcNow.ToString("r", Globalization.CultureInfo.InvariantCulture)
         res.ContentLength64 = body.Length
-        res.OutputStream.Write(body, 0, body.Length)
+        If chunk = 0 Then chunk = Math.Max(body.Length, 1)
+        For i = 0 To body.Length - 1 Step chunk
+            If i > 0 Then Threading.Thread.Sleep(100)
+            res.OutputStream.Write(body, i, Math.Min(chunk, body.Length - i))
+            res.OutputStream.Flush()
+        Next
         res.OutputStream.Close()
         Console.WriteLine("{0} {1} {2} -> {3} ({4} bytes)", DateTime.Now.ToString("HH:mm:ss"), ctx.Request.HttpMethod, "http://" & ctx.Request.Headers("Host") & ctx.Request.Url.PathAndQuery, status, body.Length)
     End Sub

@@ -1,0 +1,254 @@
+Imports System.Net
+Imports StatManager.StatManagerOnline
+
+''' <summary>
+''' The stand-in web server (stubs/WebServer) on a free port with its own data folder, reached
+''' through the default proxy as the program reaches it through http_proxy.
+''' </summary>
+Public Class OnlineServer
+    Implements IDisposable
+    Public Const USER_NAME As String = "coach"
+    Public Const PASSWORD As String = "s3cret"
+    Public ReadOnly DataFolder As String = Path.Combine(Path.GetTempPath(), "smweb-" & Guid.NewGuid().ToString("N"))
+    Private mServer As New Diagnostics.Process()
+    Private mOldProxy As IWebProxy = WebRequest.DefaultWebProxy
+
+    Public Sub New(Optional ByVal version As String = "9.9.9.9")
+        Dim l As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Dim ready As New Threading.ManualResetEvent(False)
+        Dim args As String = String.Format("""{0}"" {1} ""{2}"" {3} {4} {5}", RepoPath("stubs/WebServer/bin/Debug/net48/WebServer.exe"), port, DataFolder, USER_NAME, PASSWORD, version)
+        mServer.StartInfo = New Diagnostics.ProcessStartInfo("mono", args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        AddHandler mServer.OutputDataReceived, Sub(s, e) If e.Data IsNot Nothing AndAlso e.Data.Contains("listening") Then ready.Set()
+        mServer.Start()
+        mServer.BeginOutputReadLine()
+        Assert.True(ready.WaitOne(20000), "the stand-in server did not start")
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        WebRequest.DefaultWebProxy = mOldProxy
+        mServer.Kill()
+        mServer.WaitForExit()
+    End Sub
+End Class
+
+''' <summary>
+''' Stat Manager Online (J12) and Check for Updates (J13) through the program's own classes
+''' against the stand-in server.
+''' </summary>
+Public Class OnlineTests
+    Implements IDisposable
+
+    Private mMessages As New List(Of String)
+    Private mCloser As New Timer() With {.Interval = 100}
+
+    Public Sub New()
+        ' Message boxes are modal: they are read and closed (answering neither Yes nor OK).
+        AddHandler mCloser.Tick, Sub()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                         If f.GetType().Name = "MessageBoxForm" Then
+                                             mMessages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                             f.Close()
+                                         End If
+                                     Next
+                                 End Sub
+        mCloser.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        mCloser.Dispose()
+        If mStatMgrOnlineController IsNot Nothing Then mStatMgrOnlineController.Dispose()
+        mStatMgrOnlineController = Nothing
+        DBConnection = Nothing
+    End Sub
+
+    Private Shared Function Secure(ByVal text As String) As System.Security.SecureString
+        Dim s As New System.Security.SecureString()
+        For Each c As Char In text
+            s.AppendChar(c)
+        Next
+        Return s
+    End Function
+
+    Private Shared Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim until As Date = Now.AddSeconds(20)
+        While Not condition() AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.True(condition())
+    End Sub
+
+    ''' <summary>A new controller with the settings of the current folder and no saved login.</summary>
+    Private Shared Function NewController() As StatMgrOnlineController
+        mAppSettings = AppSettings.Load(COMMON_APP_PATH & "\AppSettings.xml")
+        mStatMgrOnlineController = New StatMgrOnlineController()
+        WaitFor(Function() mStatMgrOnlineController.LoginStatus = StatMgrOnlineController.StatMgrLoginStatus.NotSetUp)
+        Return mStatMgrOnlineController
+    End Function
+
+    Private Shared Function LoggedIn() As StatMgrOnlineController
+        Dim smo As StatMgrOnlineController = NewController()
+        smo.UpdateUserPwd(OnlineServer.USER_NAME, Secure(OnlineServer.PASSWORD))
+        smo.LoginAndUpdateTeams()
+        Assert.Equal(StatMgrOnlineController.StatMgrLoginStatus.LoggedIn, smo.LoginStatus)
+        Return smo
+    End Function
+
+    ''' <summary>Puts the sample team on the account, as another computer would; returns its GUID.</summary>
+    Private Shared Function UploadSample() As String
+        Dim tl As New TeamListJSON()
+        Assert.Equal(0, New StatMgrOnlineWebClient(OnlineServer.USER_NAME, Secure(OnlineServer.PASSWORD)).AddNewTeam(NewSampleFile(), tl))
+        Return tl.Teams.Single().TeamGUID
+    End Function
+
+    <Fact>
+    Public Sub LoginRefusesAWrongPasswordThenListsTheAccountsTeams()
+        Using srv As New OnlineServer()
+            UploadSample()
+            NewController()
+            Dim f As New frmStatManagerOnline()
+            f.Show()
+            f.txtUserName.Text = OnlineServer.USER_NAME
+            f.txtPassword.Text = "wrong"
+            f.btnLogin.PerformClick()
+            WaitFor(Function() f.lblLogin.Text = "Login Failed.  Please update your username and/or password")
+            Assert.Null(mStatMgrOnlineController.TeamList)
+            f.txtPassword.Text = OnlineServer.PASSWORD
+            f.btnLogin.PerformClick()
+            WaitFor(Function() f.lblLogin.Text = "Logged In" AndAlso f.lstTeams.Items.Count = 1)
+            Assert.Equal("Riverside Hawks", f.lstTeams.GetItemText(f.lstTeams.Items(0)))
+            f.lstTeams.SelectedIndex = -1
+            f.lstTeams.SelectedIndex = 0
+            Assert.Equal("Pat Morgan", f.lblManager.Text)
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UploadsTheOpenFileThenTheChooserListsAndOpensIt()
+        Using srv As New OnlineServer()
+            Dim localFile As String = OpenSample()
+            LoggedIn()
+            Dim f As New frmStatManagerOnline()
+            f.Show()
+            f.KryptonButton2.PerformClick()
+            Assert.Equal("Your file has been successfully uploaded to Stat Manager Online!", mMessages.Single())
+            Assert.Equal("Riverside Hawks", f.lstTeams.GetItemText(f.lstTeams.Items(0)))
+            ' The open file is now the copy fetched back from the service; the local one is kept as .backup.
+            Dim guid As String = mStatMgrOnlineController.CurrentFile
+            Dim online As String = COMMON_APP_PATH & "\" & guid & ".vdb3"
+            Assert.Equal(online, DBConnection.DataSource)
+            Assert.Equal(File.ReadAllBytes(Path.Combine(srv.DataFolder, "team-1.vdb3")), File.ReadAllBytes(online))
+            Assert.True(File.Exists(localFile & ".backup") AndAlso Not File.Exists(localFile))
+            f.Close()
+
+            DBConnection = Nothing
+            Dim c As New frmChooseFile2()
+            c.Show()
+            c.btnStatMgrOnline.PerformClick()
+            Assert.Equal("Riverside Hawks", c.cmbStatManagerOnlineFiles.Text)
+            c.KryptonButton2.PerformClick()
+            Assert.True(c.IsDisposed)
+            Assert.Equal(online, DBConnection.DataSource)
+            Assert.Equal("Riverside Hawks", TeamVariables("TeamName"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BackgroundWorkFetchesTheAccountsTeamAndSendsTheChangedFile()
+        Using srv As New OnlineServer()
+            Dim guid As String = UploadSample()
+            Dim smo As StatMgrOnlineController = LoggedIn()
+            Dim online As String = COMMON_APP_PATH & "\" & guid & ".vdb3"
+            Assert.True(File.Exists(online))
+            Assert.Equal(guid, mAppSettings.StatMgrOnlineFileList.Single().GUID)
+
+            ' The upload thread's check sends nothing until the open online file changes.
+            smo.CurrentFile = guid
+            DBConnection = OpenDB(online)
+            Dim before As Byte() = File.ReadAllBytes(Path.Combine(srv.DataFolder, "team-1.vdb3"))
+            smo.CheckForChangesAndUploadTeamFile()
+            Assert.Equal(before, File.ReadAllBytes(Path.Combine(srv.DataFolder, "team-1.vdb3")))
+            Threading.Thread.Sleep(1100)
+            Dim p As New Player(DBConnection) With {.Number = "99", .FirstName = "New", .LastName = "Player"}
+            p.Update()
+            smo.CheckForChangesAndUploadTeamFile()
+            Assert.Equal(File.ReadAllBytes(online), File.ReadAllBytes(Path.Combine(srv.DataFolder, "team-1.vdb3")))
+            ' The saved file list takes the time of the new upload.
+            Dim tl As New TeamListJSON()
+            Call New StatMgrOnlineWebClient(OnlineServer.USER_NAME, Secure(OnlineServer.PASSWORD)).GetTeams(tl)
+            Assert.Equal(tl.Teams.Single().LastUpdated, AppSettings.Load(COMMON_APP_PATH & "\AppSettings.xml").StatMgrOnlineFileList.Single().LastUpdate.ToUniversalTime())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TeamFileListKeepsItsEntryAndFetchesAMissingCopyAgain()
+        Using srv As New OnlineServer()
+            Dim guid As String = UploadSample()
+            Dim smo As StatMgrOnlineController = LoggedIn()
+            Dim online As String = COMMON_APP_PATH & "\" & guid & ".vdb3"
+            File.WriteAllText(online, "local")
+            smo.LoginAndUpdateTeams()
+            Assert.Equal("local", File.ReadAllText(online))
+            Assert.Equal(1, mAppSettings.StatMgrOnlineFileList.Count)
+            File.Delete(online)
+            smo.LoginAndUpdateTeams()
+            Assert.Equal(File.ReadAllBytes(Path.Combine(srv.DataFolder, "team-1.vdb3")), File.ReadAllBytes(online))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SavedLoginComesBackThroughTheSettingsFile()
+        Using srv As New OnlineServer()
+            NewFolder()
+            NewController().UpdateUserPwd(OnlineServer.USER_NAME, Secure(OnlineServer.PASSWORD))
+            Dim saved As String = File.ReadAllText(COMMON_APP_PATH & "\AppSettings.xml")
+            Assert.DoesNotContain(OnlineServer.USER_NAME, saved)
+            Assert.DoesNotContain(OnlineServer.PASSWORD, saved)
+            mStatMgrOnlineController.Dispose()
+            mAppSettings = AppSettings.Load(COMMON_APP_PATH & "\AppSettings.xml")
+            mStatMgrOnlineController = New StatMgrOnlineController()
+            Assert.Equal(OnlineServer.USER_NAME, mStatMgrOnlineController.userName)
+            WaitFor(Function() mStatMgrOnlineController.LoginStatus = StatMgrOnlineController.StatMgrLoginStatus.LoggedIn)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CheckForUpdatesDownloadsTheOfferedVersionOrSaysItIsCurrent()
+        Dim current As String
+        Using srv As New OnlineServer("9.9.9.9")
+            mUpdateChecker = New UpdateChecker()
+            Dim progress As New List(Of Integer)
+            Dim complete As Boolean = False
+            AddHandler mUpdateChecker.DownloadProgress, Sub(pct) progress.Add(pct)
+            AddHandler mUpdateChecker.DownloadComplete, Sub() complete = True
+            Dim f As New frmCheckUpdate()
+            f.Show()
+            current = f.lblCurrentVersion.Text
+            Assert.Equal("9.9.9.9", f.lblAvailableVersion.Text)
+            Assert.False(f.lblCurrent.Visible)
+            f.btnDownload.PerformClick()
+            Assert.True(f.pnlProgress.Visible)
+            WaitFor(Function() mMessages.Count > 0 AndAlso complete)
+            Threading.Thread.Sleep(200)
+            Assert.Equal("Would you like to close Stat Manager and install the update?", mMessages.Single())
+            Assert.Equal(100, f.ProgressBar1.Value)
+            Assert.Contains(progress, Function(pct) pct > 0 AndAlso pct < 100)
+            Assert.Equal(File.ReadAllBytes(Path.Combine(srv.DataFolder, "StatManager-Setup.exe")), File.ReadAllBytes(Path.GetTempPath() & "StatManager-Setup.exe"))
+            f.Close()
+        End Using
+        Using srv As New OnlineServer(current)
+            mUpdateChecker = New UpdateChecker()
+            Dim f As New frmCheckUpdate()
+            f.Show()
+            Assert.True(f.lblCurrent.Visible)
+            Assert.False(f.btnDownload.Visible)
+            f.Close()
+        End Using
+        Assert.Empty(mMessages.Skip(1))
+    End Sub
+End Class
