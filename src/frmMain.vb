@@ -104,8 +104,9 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuCheckUpdate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuCheckUpdate.Click
-        Using frm As New frmCheckUpdate()
-            frm.ShowDialog(Me)
-        End Using
+        ' Shown modeless: the install offer ends the program with Application.Exit, which under
+        ' Mono ends only the innermost message loop.
+        Dim frm As New frmCheckUpdate()
+        frm.Show(Me)
     End Sub
 End Class
