@@ -66,4 +66,46 @@ Namespace BusinessObjects
             Return Date.MinValue
         End Function
     End Class
+
+    ''' <summary>
+    ''' What every collection of business objects shares: the items GetObjects read, and deleting
+    ''' one by id from the team file and from the items.
+    ''' </summary>
+    Public MustInherit Class AppObjectList
+        Inherits AppObjects
+        Protected mConnection As VistaDBConnection
+        Protected mItems As New ArrayList
+
+        Protected Sub New(ByVal conn As VistaDBConnection)
+            mConnection = conn
+        End Sub
+
+        ''' <summary>The object with this id, read from the team file.</summary>
+        Protected MustOverride Function Load(ByVal id As Integer) As AppObject
+
+        Public Overrides Sub DeleteObject(ByVal id As Integer)
+            Load(id).Delete()
+            For i As Integer = mItems.Count - 1 To 0 Step -1
+                If CType(mItems(i), AppObject).ID = id Then mItems.RemoveAt(i)
+            Next
+        End Sub
+
+        Default Public Overrides ReadOnly Property Item(ByVal i As Integer) As AppObject
+            Get
+                Return CType(mItems(i), AppObject)
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property Items() As ArrayList
+            Get
+                Return mItems
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property Count() As Integer
+            Get
+                Return mItems.Count
+            End Get
+        End Property
+    End Class
 End Namespace

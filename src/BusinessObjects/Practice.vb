@@ -80,12 +80,10 @@ Namespace BusinessObjects
     End Class
 
     Public Class Practices
-        Inherits AppObjects
-        Private mConnection As VistaDBConnection
-        Private mItems As New ArrayList
+        Inherits AppObjectList
 
         Public Sub New(ByVal conn As VistaDBConnection)
-            mConnection = conn
+            MyBase.New(conn)
         End Sub
 
         ''' <summary>Reads all practices, by date, into a new Items list.</summary>
@@ -95,30 +93,8 @@ Namespace BusinessObjects
             mItems = list
         End Sub
 
-        Public Overrides Sub DeleteObject(ByVal id As Integer)
-            Dim o As New Practice(id, mConnection)
-            o.Delete()
-            For i As Integer = mItems.Count - 1 To 0 Step -1
-                If CType(mItems(i), Practice).ID = id Then mItems.RemoveAt(i)
-            Next
-        End Sub
-
-        Default Public Overrides ReadOnly Property Item(ByVal i As Integer) As AppObject
-            Get
-                Return CType(mItems(i), AppObject)
-            End Get
-        End Property
-
-        Public Overrides ReadOnly Property Items() As ArrayList
-            Get
-                Return mItems
-            End Get
-        End Property
-
-        Public Overrides ReadOnly Property Count() As Integer
-            Get
-                Return mItems.Count
-            End Get
-        End Property
+        Protected Overrides Function Load(ByVal id As Integer) As AppObject
+            Return New Practice(id, mConnection)
+        End Function
     End Class
 End Namespace
