@@ -11,7 +11,7 @@ export MONO_IOMAP=all
 export XDG_DATA_HOME="$(mktemp -d)"
 runner="$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48" -name xunit.console.exe | head -1)"
 log="$(mktemp)"
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/StatManager.Tests/bin/Debug/net48/StatManager.Tests.dll -noshadow -parallel none 2>&1 | tee "$log"
+timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/StatManager.Tests/bin/Debug/net48/StatManager.Tests.dll -noshadow -parallel none 2>&1 | tee "$log"
 status=${PIPESTATUS[0]}
 summary="$(grep -E 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' "$log" | tail -1)"
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$summary")
