@@ -149,36 +149,18 @@ Namespace ComponentFactory.Krypton.Toolkit
 
 #Region "Values (one value with the owner's Text)"
 
-    ' Values of labels, check boxes and radio buttons. Text is the owner's Text.
+    ' Values of labels, check boxes and radio buttons: a button's values and an extra text.
     Public Class LabelValues
-        Private ReadOnly mOwner As Control
+        Inherits ButtonValues
 
         Friend Sub New(owner As Control)
-            mOwner = owner
+            MyBase.New(owner)
         End Sub
 
-        Public Property Text As String
-            Get
-                Return mOwner.Text
-            End Get
-            Set(value As String)
-                mOwner.Text = value
-            End Set
-        End Property
-
         Public Property ExtraText As String = ""
-
-        Public Property Image As Image
-            Get
-                Return OwnerImage.GetImage(mOwner)
-            End Get
-            Set(value As Image)
-                OwnerImage.SetImage(mOwner, value)
-            End Set
-        End Property
     End Class
 
-    ' Values of buttons. Text is the owner's Text.
+    ' Values of buttons (and, through LabelValues, of labels). Text is the owner's Text.
     Public Class ButtonValues
         Private ReadOnly mOwner As Control
 
