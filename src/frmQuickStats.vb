@@ -140,4 +140,44 @@ Partial Public Class frmQuickStats
         mChildFormManager.RemoveFormFromList(Me)
     End Sub
 
+    Private Sub btnReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReports.Click
+
+    End Sub
+
+    Private Sub cmQuickStats_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cmQuickStats.Opening
+
+    End Sub
+
+    Private Sub H_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles H.Paint
+
+    End Sub
+
+    Private Sub KryptonGroup1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles KryptonGroup1.Paint
+
+    End Sub
+
+    Private Sub KryptonLabel25_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles KryptonLabel25.Paint
+
+    End Sub
+
+    Private Sub KryptonLabel26_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles KryptonLabel26.Paint
+
+    End Sub
+
+    Private Sub KryptonLabel3_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles KryptonLabel3.Paint
+
+    End Sub
+
+    Private Sub KryptonLabel5_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles KryptonLabel5.Paint
+
+    End Sub
+
+    Private Sub OPS_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles OPS.Paint
+
+    End Sub
+
+    Private Sub TB_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TB.Paint
+
+    End Sub
+
 End Class
