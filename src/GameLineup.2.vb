@@ -184,8 +184,7 @@ Public Class GameLineups
         End If
     End Function
     ''' <summary>
-    ''' Uses inning-1 rows only, leaving out rows whose bat order is 255. At least one such row must
-    ''' exist, or indexing rItems(-1) throws.
+    ''' Uses inning-1 rows only, leaving out rows whose bat order is 255.
     ''' </summary>
     Public Function GetStartingLineup() As GameStartingLineup
         Dim lineup As New GameStartingLineup
@@ -194,7 +193,6 @@ Public Class GameLineups
         rItems = rItems.FindAll(AddressOf FindPlayerInBattingOrderPerInning)
 
         rItems.Sort(AddressOf SortByBattingOrder)
-        Dim lastBatOrder As Integer = rItems(rItems.Count - 1).BatOrder
         ' ReDim gives sixteen batting slots and 21 fielding slots. Bat orders 1 to 15 fill slots 0
         ' to 14, and any other bat order is not listed.
         ReDim lineup.BattingOrder(15)
@@ -208,7 +206,6 @@ Public Class GameLineups
                     lineup.BattingOrder(i - 1) = rItem.PlayerName
                     lineup.BattingNumber(i - 1) = rItem.PlayerNumber
                     lineup.BattingPosition(i - 1) = rItem.Position
-                    lineup.FieldingPositions(0) = rItem.PlayerName
                 End If
             Next
         Next
@@ -284,7 +281,7 @@ Public Class GameLineups
                     lastID = -1    'force the first player
                 End If
                 Dim subOrder As Integer = 0
-                For j As Integer = 1 To rItems.Count - 1
+                For j As Integer = If(lastID = -1, 0, 1) To rItems.Count - 1
                     ' Consecutive rows for the same player are collapsed, so only a change of
                     ' player opens a new entry.
                     If rItems(j).PlayerID <> lastID Then
@@ -403,6 +400,7 @@ Public Class GameLineups
                                             & ", @position" _
                                             & ", " & .BatOrder & ")"
                         mComm.ExecuteNonQuery()
+                        .Exists = True
                     End If
 
                 End If
@@ -443,6 +441,7 @@ Public Class GameLineups
 
     Public Sub CopyInning(ByVal inn As Integer)
         Dim saveCurrInning As Integer = mCurrentInning
+        mCurrentInning = inn
         ' FindAll returns a separate list, so RemoveItem taking rows out of mItems does not
         ' disturb this loop.
         Dim items As List(Of GameLineup) = mItems.FindAll(AddressOf FindByInning)
@@ -465,6 +464,7 @@ Public Class GameLineups
                             & " AND gl_inning=" & inning
         mComm.ExecuteNonQuery()
 
+        mCurrentInning = inning
         mItems.RemoveAll(AddressOf FindByInning)
         If wasClosed Then
             mConnection.Close()
@@ -530,7 +530,7 @@ Public Class GameLineups
             mCurrentInning = i
             lastItemList = mItems.FindAll(AddressOf FindByInning)
             If lastItemList.Count > 0 Then
-                For j As Integer = i To inn
+                For j As Integer = i + 1 To inn
                     CopyInning(lastItemList, j)
                 Next
                 Exit For

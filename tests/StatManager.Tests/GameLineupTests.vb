@@ -16,6 +16,7 @@ Public Class GameLineupTests
         Assert.Equal("Jake Miller", start.BattingOrder(0))
         Assert.Equal("C", start.BattingPosition(1))
         Assert.Equal("Cole Turner", start.FieldingPositions(9))
+        Assert.Null(start.FieldingPositions(0))
         Dim report() As String = gl.GetLineupReportData()
         Assert.Equal(New String() {"Luis Garcia", "1B", "1", "7"}, report.Skip(32).Take(4).ToArray())
 
@@ -35,6 +36,8 @@ Public Class GameLineupTests
         Assert.Equal("P", byInning(0).FieldingPosition(1))
         Dim max As GameLineups.GameLineupByInning = byInning.First(Function(x) x.PlayerName = "Max Foster")
         Assert.Equal(New Integer() {99, 10}, max.BattingOrder.Take(2).ToArray())
+        ' Slot 10 has no inning-1 row, so the EH who enters in inning 2 is entry 1.
+        Assert.Equal(New String() {"", "Max Foster", "EH", "2"}, again.GetLineupReportData().Skip(147).Take(4).ToArray())
 
         again.RemoveItem(again.InningList(2).First(Function(x) x.PlayerID = 10))
         Assert.Equal(9, CountRows("gl_game_id = 1 AND gl_inning = 2"))
@@ -42,5 +45,37 @@ Public Class GameLineupTests
         Assert.Equal(0, CountRows("gl_game_id = 1 AND gl_inning = 2"))
         Assert.Equal(9, CountRows("gl_game_id = 1 AND gl_inning = 1"))
         Assert.Equal(9, CountRows("gl_game_id = 2"))
+    End Sub
+
+    <Fact>
+    Public Sub StartingLineupOfAGameWithNoLineupIsBlank()
+        OpenSample()
+        Dim gl As New GameLineups(DBConnection)
+        gl.GetLineups(3)
+        Assert.Null(gl.GetStartingLineup().BattingOrder(0))
+    End Sub
+
+    ''' <summary>
+    ''' Copies and removals work on the inning asked, not on the one last looked at, and saving
+    ''' twice stores each row once.
+    ''' </summary>
+    <Fact>
+    Public Sub CopiesRemovesAndSavesTheInningAsked()
+        OpenSample()
+        Dim gl As New GameLineups(DBConnection)
+        gl.GetLineups(1)
+        gl.GetStartingLineup()
+        gl.CopyInning(2)
+        gl.Update()
+        gl.Update()
+        gl.CopyInningForward(3)
+        gl.Update()
+        For inning As Integer = 1 To 3
+            Assert.Equal(9, CountRows("gl_game_id = 1 AND gl_inning = " & inning))
+        Next
+        gl.CopyInning(4)
+        gl.RemoveInning(4)
+        gl.Update()
+        Assert.Equal(0, CountRows("gl_game_id = 1 AND gl_inning = 4"))
     End Sub
 End Class
