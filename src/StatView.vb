@@ -250,7 +250,7 @@ Public Class StatView
     End Property
     <Exportable("PWHIP", "", "PWHIP")> Public ReadOnly Property PWHIP() As Single
         Get
-            Return BatAVG(PIPOuts / 3, P1B + P2B + P3B + PHR + PBB)
+            Return BatAVG(PIPOuts, 3 * (P1B + P2B + P3B + PHR + PBB))
         End Get
     End Property
     Public ReadOnly Property PSingles() As Integer

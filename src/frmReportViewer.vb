@@ -1,14 +1,16 @@
 Imports Microsoft.Reporting.WinForms
 
 ''' <summary>
-''' Shows one report: its data is the team file's stats read for the report's grouping, with the
-''' report's total row, handed to the report viewer as the data source "StatView".
+''' Shows one report: its data is the team file's stats read with the Filter above it (the choices
+''' the report's FilterOptions name) for the report's grouping, with the report's total row, handed
+''' to the report viewer as the data source "StatView".
 ''' </summary>
 Public Class frmReportViewer
     Inherits System.Windows.Forms.Form
     Implements IChildForm
 
     Friend WithEvents ReportViewer1 As New ReportViewer With {.Dock = DockStyle.Fill}
+    Friend WithEvents Filter1 As New Filter With {.Dock = DockStyle.Top, .Height = 100}
     Private mReport As Report
     Private mChildFormManager As ChildFormManager
 
@@ -18,12 +20,25 @@ Public Class frmReportViewer
         Me.Icon = ICON_ICON
         Me.ClientSize = New Size(800, 500)
         Me.Controls.Add(ReportViewer1)
+        Me.Controls.Add(Filter1)
     End Sub
 
     Private Sub frmReportViewer_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        Filter1.DBConn = DBConnection
+        Filter1.ShowGroupBy = mReport.FilterOptionsGroupBy : Filter1.ShowSortBy = mReport.FilterOptionsSortBy
+        Filter1.ShowPlayer = mReport.FilterOptionsPlayer : Filter1.ShowGame = mReport.FilterOptionsGame
+        Filter1.ShowOpponent = mReport.FilterOptionsOpponent : Filter1.ShowSeason = mReport.FilterOptionsSeason
+        Filter1.ShowLocation = mReport.FilterOptionsLocation : Filter1.ShowDate = mReport.FilterOptionsDate
+        Filter1.ShowFilter()
+        Filter1.StatViewFilter.GroupBy = CType(mReport.GroupBy, StatViewFilter.StatViewFilterGroupBy)
+        Filter1_FilterChanged()
+    End Sub
+
+    ''' <summary>Reads the report again with the filter's choices, keeping its grouping and total row.</summary>
+    Private Sub Filter1_FilterChanged() Handles Filter1.FilterChanged
         Dim lStats As New StatViewCollection(DBConnection)
         lStats.ShowTotalRow = mReport.ShowTotalRow
-        lStats.GetStats(New StatViewFilter With {.GroupBy = CType(mReport.GroupBy, StatViewFilter.StatViewFilterGroupBy)})
+        lStats.GetStats(Filter1.StatViewFilter)
         ReportViewer1.LocalReport.DisplayName = mReport.ReportName
         ReportViewer1.LocalReport.ReportEmbeddedResource = mReport.ReportFileName
         ReportViewer1.LocalReport.DataSources.Clear()

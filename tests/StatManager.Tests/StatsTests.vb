@@ -83,7 +83,7 @@ Public Class StatsTests
     End Sub
 
     <Fact>
-    Public Sub EachReportsMenuItemOpensAViewerWithItsData()
+    Public Sub EachReportsMenuItemOpensAViewerWithItsDataAndFilter()
         OpenSample()
         Dim team As New frmTeamStats()
         Dim cfm As ChildFormManager = ShowChild(team)
@@ -94,8 +94,13 @@ Public Class StatsTests
             Dim viewer As frmReportViewer = CType(cfm.Forms.Last(), frmReportViewer)
             Application.DoEvents()
             Assert.Equal(item.Text, viewer.Text)
-            Dim rows As Integer = viewer.ReportViewer1.Controls.OfType(Of DataGridView)().Single().Rows.Count
-            Assert.Equal(If(CStr(item.Tag) = "StatSheet.rdlc", 19, 11), rows)
+            Dim grid As DataGridView = viewer.ReportViewer1.Controls.OfType(Of DataGridView)().Single()
+            Assert.Equal(If(CStr(item.Tag) = "StatSheet.rdlc", 19, 11), grid.Rows.Count)
+            ' The viewer's own filter offers the report's choices; game 1 keeps its grouping and total row.
+            Assert.True(viewer.Filter1.cmbSeason.Parent.Visible)
+            Assert.False(viewer.Filter1.cmbGroupBy.Parent.Visible)
+            viewer.Filter1.cmbGame.SelectedIndex = 1
+            Assert.Equal(If(CStr(item.Tag) = "StatSheet.rdlc", 9, 10), grid.Rows.Count)
         Next
         Assert.Equal(12, cfm.Forms.Count)
     End Sub
@@ -199,7 +204,7 @@ Public Class StatsTests
         Assert.Equal(0.75!, s.SBP)
         Assert.Equal("6.2", s.PIPString)
         Assert.Equal(4 * 7 / (20 / 3), s.PERA, 4)
-        Assert.Equal(1.0!, s.PWHIP)
+        Assert.Equal(7 / (20 / 3), s.PWHIP, 4)
         Assert.Equal(1.5!, s.PGFRatio)
         Assert.Equal(8, s.FTC)
         Assert.Equal(0.875!, s.FLDP)
