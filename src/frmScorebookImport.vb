@@ -156,7 +156,7 @@ Public Class frmScorebookImport
         Me.lblStrikes.Text = sd.CountStrikes
 
         Me.lblBalls.Text = sd.CountBalls
-        Me.lblInning.Text = sd.CurrentInning
+        Me.lblInning.Text = (sd.CurrentInning + 1) \ 2
 
         Me.lblBatter.Text = sd.CurrentBatter.PlayerName
         If sd.CurrentPitcher Is Nothing Then
@@ -264,6 +264,7 @@ Public Class frmScorebookImport
 
         If Not sd.CurrentOnThird Is Nothing Then
             ShowPanel(pnlRunnerAction)
+            Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentOnThird.PlayerName & "?"
             Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Third, sd.CurrentOnThird.PlayerName)
             WaitForBool(mBaseActionDone)
             thirdRunner = mBaseAction
@@ -271,6 +272,7 @@ Public Class frmScorebookImport
 
         If Not sd.CurrentOnSecond Is Nothing Then
             ShowPanel(pnlRunnerAction)
+            Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentOnSecond.PlayerName & "?"
             Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Second, sd.CurrentOnSecond.PlayerName)
             WaitForBool(mBaseActionDone)
             secondRunner = mBaseAction
@@ -278,14 +280,13 @@ Public Class frmScorebookImport
 
         If Not sd.CurrentOnFirst Is Nothing Then
             ShowPanel(pnlRunnerAction)
+            Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentOnFirst.PlayerName & "?"
             Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_First, sd.CurrentOnFirst.PlayerName)
             WaitForBool(mBaseActionDone)
             firstRunner = mBaseAction
         End If
 
-        ' mHitResult is not set on this path. BatterAction receives the value left by the last hit
-        ' or on-base entry, or Nothing if there was none. mBatterActionType comes from the
-        ' fielding recorder.
+        ' mHitResult and mBatterActionType come from the fielding recorder.
         sd.BatterAction(mHitResult, Me.HitPlacementControl1.HitPlacementItems.m(0).X, Me.HitPlacementControl1.HitPlacementItems.m(0).Y, mBatterActionType, batter, firstRunner, secondRunner, thirdRunner)
         UpdateVals()
 
@@ -358,6 +359,7 @@ Public Class frmScorebookImport
         ' next StartAction overwrites it.
         If Not sd.CurrentOnThird Is Nothing Then
             ShowPanel(pnlRunnerAction)
+            Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentOnThird.PlayerName & "?"
             Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Third, sd.CurrentOnThird.PlayerName)
             WaitForBool(mBaseActionDone)
             thirdRunner = mBaseAction
@@ -365,6 +367,7 @@ Public Class frmScorebookImport
 
         If Not sd.CurrentOnSecond Is Nothing Then
             ShowPanel(pnlRunnerAction)
+            Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentOnSecond.PlayerName & "?"
             Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Second, sd.CurrentOnSecond.PlayerName)
             WaitForBool(mBaseActionDone)
             secondRunner = mBaseAction
@@ -372,6 +375,7 @@ Public Class frmScorebookImport
 
         If Not sd.CurrentOnFirst Is Nothing Then
             ShowPanel(pnlRunnerAction)
+            Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentOnFirst.PlayerName & "?"
             Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_First, sd.CurrentOnFirst.PlayerName)
             WaitForBool(mBaseActionDone)
             firstRunner = mBaseAction
@@ -379,6 +383,7 @@ Public Class frmScorebookImport
 
         ' The batter is always prompted, starting from home, even with the bases empty.
         ShowPanel(pnlRunnerAction)
+        Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentBatter.PlayerName & "?"
         Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Home, sd.CurrentBatter.PlayerName)
         WaitForBool(mBaseActionDone)
         batter = mBaseAction
@@ -517,6 +522,7 @@ Public Class frmScorebookImport
 
     Private Sub FieldingRecorder1_FieldRecorderComplete(ByVal fieldingString As String, ByVal fielderList As System.Collections.Generic.Queue(Of Integer), ByVal action As StatManager.Scorebook.StatManagerScorebook.Driver.BatterActionType) Handles FieldingRecorder1.FieldRecorderComplete
         mFieldingRecorderDone = True
+        mHitResult = fieldingString
         mBatterActionType = action
     End Sub
 
@@ -529,8 +535,8 @@ Public Class frmScorebookImport
     End Sub
 
     Private Sub btnHBP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHBP.Click
-        mHitResult = "1B"
-        mBatterActionType = Driver.BatterActionType.Single1B
+        mHitResult = "HBP"
+        mBatterActionType = Driver.BatterActionType.HBP
         mOnBaseDone = True
     End Sub
 

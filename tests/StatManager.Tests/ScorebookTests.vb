@@ -70,23 +70,32 @@ Public Class ScorebookTests
         Assert.Equal({"Eastside Eagles 1", "Eastside Eagles 2"}, {f.lblOnFirst.Text, f.lblBatter.Text})
         ' The next batter starts with a new count.
         Assert.Equal({"0", "0"}, {f.lblBalls.Text, f.lblStrikes.Text})
-        Assert.Equal({"Inn1T", "2 BSFFA 1B ", "3   "}, f.lstActions.Items.Cast(Of String)().ToArray())
+        Assert.Equal({"Inn1T", "2 BSFFA 1B ->S1 ", "3   "}, f.lstActions.Items.Cast(Of String)().ToArray())
 
         ' Hit by pitch: the runner on first is forced to second.
         Play(f, f.btnNonHit, Sub() f.btnHBP.PerformClick())
         Assert.Equal({"Eastside Eagles 2", "Eastside Eagles 1", "Eastside Eagles 3"}, {f.lblOnFirst.Text, f.lblOnSecond.Text, f.lblBatter.Text})
 
         ' A 6-4-3 ground out: location, fielders, then the runner from second to third and the one from first out at second.
-        Dim fielding As String = Nothing
+        Dim fielding As String = Nothing, prompt As String = Nothing
         Play(f, f.KryptonButton7, Sub() f.HitPlacementControl1.AddItemAt(30, 30), Sub() f.FieldingRecorder1.btn6.PerformClick(),
              Sub() f.FieldingRecorder1.btn4.PerformClick(), Sub() f.FieldingRecorder1.btn3.PerformClick(),
              Sub()
                  fielding = f.FieldingRecorder1.lblFieldValues.Text
                  f.FieldingRecorder1.btnOK.PerformClick()
              End Sub,
-             Sub() f.BaseActionTracker1.btnThirdSafe.PerformClick(), Sub() f.BaseActionTracker1.btnSecondOut.PerformClick())
-        Assert.Equal("6-4-3", fielding)
+             Sub() f.BaseActionTracker1.btnThirdSafe.PerformClick(),
+             Sub()
+                 prompt = f.KryptonLabel20.Text
+                 f.BaseActionTracker1.btnSecondOut.PerformClick()
+             End Sub)
+        Assert.Equal({"6-4-3", "What happened to player Eastside Eagles 2?"}, {fielding, prompt})
         Assert.Equal({"2", "Eastside Eagles 1", "", "", "Eastside Eagles 4"}, {f.lblOuts.Text, f.lblOnThird.Text, f.lblOnSecond.Text, f.lblOnFirst.Text, f.lblBatter.Text})
+
+        ' A strikeout ends the top of the 1st. The log shows the HBP, the fielding and the runners.
+        For i As Integer = 1 To 3 : f.KryptonButton3.PerformClick() : Next
+        Assert.Equal({"3 A HBP ->S2 ->S1 ", "4 A 6-4-3 ->S3 ->O2 ", "5 SSS K ", "Inn1B", "6   "}, f.lstActions.Items.Cast(Of String)().Skip(2).ToArray())
+        Assert.Equal("1", f.lblInning.Text)
         f.Close()
     End Sub
 
@@ -268,6 +277,23 @@ Public Class ScorebookTests
         d.BatterAction("8F", 0, 0, Driver.BatterActionType.FlyOut, Driver.RunnerActionType.NoAction, Driver.RunnerActionType.NoAction, Driver.RunnerActionType.NoAction, Driver.RunnerActionType.AdvancedHome)
         Assert.Equal({2, 0, 1}, {d.CurrentInning, d.Outs, pitcher.GameStats.P_R})
         Assert.Null(d.CurrentOnThird)
+    End Sub
+
+    <Fact>
+    Public Sub ADoublePlayPutsOutTheBatterAndADroppedThirdStrikeDoesNot()
+        Dim d As Driver = NewDriver()
+        Dim v = d.Game.VisitingTeam.Roster
+        d.CurrentOnFirst = v(5)
+        d.CurrentOnSecond = v(6)
+        d.CurrentOnThird = v(7)
+        d.BatterAction("6-4-3 DP", 0, 0, Driver.BatterActionType.DoublePlay, Driver.RunnerActionType.NoAction, Driver.RunnerActionType.OutAtSecond, Driver.RunnerActionType.AdvancedToThird, Driver.RunnerActionType.AdvancedHome)
+        Assert.Equal({Nothing, Nothing, v(6)}, {d.CurrentOnFirst, d.CurrentOnSecond, d.CurrentOnThird})
+        Assert.Equal(2, d.Outs)
+
+        ' The batter reaches first on a dropped third strike: a strikeout, but no out.
+        d.BatterAction("K", 0, 0, Driver.BatterActionType.Dropped3rdStrike, Driver.RunnerActionType.AdvancedToFirst, Driver.RunnerActionType.NoAction, Driver.RunnerActionType.NoAction, Driver.RunnerActionType.NoAction)
+        Assert.Equal({2, 1, 1}, {d.Outs, v(1).GameStats.H_K, d.CurrentPitcher.GameStats.P_K})
+        Assert.Same(v(1), d.CurrentOnFirst)
     End Sub
 
     <Fact>

@@ -443,8 +443,8 @@ Public Class Driver
         If Not CurrentPitcher Is Nothing Then
             CurrentPitcher.GameStats.P_BF += 1
         End If
-        ' GIDP records one out here. DoublePlay and TriplePlay have no case and record none. Any
-        ' other outs must come from the runner actions.
+        ' GIDP, DoublePlay and TriplePlay record the batter's out here. Any other outs must come
+        ' from the runner actions.
         Select Case ba
             Case BatterActionType.FlyOut
                 ' this assumes we only have one run senario
@@ -464,12 +464,13 @@ Public Class Driver
                 b1 = False
                 CurrentBatter.GameStats.H_GIDP += 1
             Case BatterActionType.Dropped3rdStrike
-                Me.Out()
                 b1 = False
                 CurrentBatter.GameStats.H_K += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_K += 1
                 End If
+            Case BatterActionType.DoublePlay, BatterActionType.TriplePlay
+                Me.Out()
             Case BatterActionType.SacFly
                 Me.Out()
                 b1 = False
@@ -537,6 +538,7 @@ Public Class Driver
             Exit Sub
         End If
         ria.PlayerID = p.PlayerGUID
+        gameInningAtBat.RunnerActions.Add(ria)
         Select Case ra
             Case RunnerActionType.AdvancedToFirst
                 CurrentOnFirst = p
