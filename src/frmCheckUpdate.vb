@@ -40,6 +40,7 @@ Public Class frmCheckUpdate
     Private Sub btnDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDownload.Click
         pnlProgress.Visible = True
         btnDownload.Visible = False
+        myUpdateChecker.PctDone = 0
         t = New Thread(AddressOf myUpdateChecker.GetUpdate)
         Timer1.Start()
         t.Start()

@@ -66,9 +66,9 @@ Public Class frmChooseFile2
             pnlStatManagerOnlineNag.Visible = False
             btnStatMgrOnline.Visible = True
 
-            ' If already logged in, the status-changed event will not fire again, so the combo is
+            ' Once the login has ended, the status-changed event will not fire again, so the combo is
             ' filled directly before subscribing.
-            If mStatMgrOnlineController.LoginStatus = StatManager.StatManagerOnline.StatMgrOnlineController.StatMgrLoginStatus.LoggedIn Then
+            If mStatMgrOnlineController.LoginStatus <> StatManager.StatManagerOnline.StatMgrOnlineController.StatMgrLoginStatus.Connecting Then
                 LoginStatusChanged(mStatMgrOnlineController)
 
             End If
@@ -212,7 +212,7 @@ Public Class frmChooseFile2
                         ".vdb3"
 
                     mStatMgrOnlineController.CurrentFile = cmbStatManagerOnlineFiles.SelectedValue
-                    mStatMgrOnlineController.CurrentTeamName = CType(cmbStatManagerOnlineFiles.SelectedItem, StatManager.StatManagerOnline.TeamJSON).TeamName
+                    mStatMgrOnlineController.CurrentTeamName = cmbStatManagerOnlineFiles.SelectedItem.TeamName
 
                 ElseIf openType = OpenTypes.NewFile Then
                     SaveFileDialog1.FileName = ""

@@ -8,7 +8,7 @@ Imports StatManager.StatManagerOnline
 Public Class OnlineServer
     Implements IDisposable
     Public Const USER_NAME As String = "coach"
-    Public Const PASSWORD As String = "s3cret"
+    Public Const PASSWORD As String = "pa/ss"
     Public ReadOnly DataFolder As String = Path.Combine(Path.GetTempPath(), "smweb-" & Guid.NewGuid().ToString("N"))
     Private mServer As New Diagnostics.Process()
     Private mOldProxy As IWebProxy = WebRequest.DefaultWebProxy
@@ -129,7 +129,7 @@ Public Class OnlineTests
     End Sub
 
     <Fact>
-    Public Sub UploadsTheOpenFileThenTheChooserListsAndOpensIt()
+    Public Sub UploadsTheOpenFileAsOneNamedEntryThenTheChooserListsAndOpensIt()
         Using srv As New OnlineServer()
             Dim localFile As String = OpenSample()
             LoggedIn()
@@ -144,6 +144,7 @@ Public Class OnlineTests
             Assert.Equal(online, DBConnection.DataSource)
             Assert.Equal(File.ReadAllBytes(Path.Combine(srv.DataFolder, "team-1.vdb3")), File.ReadAllBytes(online))
             Assert.True(File.Exists(localFile & ".backup") AndAlso Not File.Exists(localFile))
+            Assert.Equal("Riverside Hawks", AppSettings.Load(COMMON_APP_PATH & "\AppSettings.xml").StatMgrOnlineFileList.Single().TeamName)
             f.Close()
 
             DBConnection = Nothing
@@ -202,7 +203,7 @@ Public Class OnlineTests
     End Sub
 
     <Fact>
-    Public Sub SavedLoginComesBackThroughTheSettingsFile()
+    Public Sub SavedLoginComesBackWholeThroughTheSettingsFile()
         Using srv As New OnlineServer()
             NewFolder()
             NewController().UpdateUserPwd(OnlineServer.USER_NAME, Secure(OnlineServer.PASSWORD))
@@ -213,12 +214,19 @@ Public Class OnlineTests
             mAppSettings = AppSettings.Load(COMMON_APP_PATH & "\AppSettings.xml")
             mStatMgrOnlineController = New StatMgrOnlineController()
             Assert.Equal(OnlineServer.USER_NAME, mStatMgrOnlineController.userName)
+            ' The password's "/" comes back whole, so the saved login works.
             WaitFor(Function() mStatMgrOnlineController.LoginStatus = StatMgrOnlineController.StatMgrLoginStatus.LoggedIn)
         End Using
     End Sub
 
     <Fact>
-    Public Sub CheckForUpdatesDownloadsTheOfferedVersionOrSaysItIsCurrent()
+    Public Sub UploadWithNoTeamListReturnsFalse()
+        NewFolder()
+        Assert.False(GetType(StatMgrOnlineController).GetMethod("UploadTeamFile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(NewController(), Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub CheckForUpdatesDownloadsTheOfferedVersionEachTimeOrSaysItIsCurrent()
         Dim current As String
         Using srv As New OnlineServer("9.9.9.9")
             mUpdateChecker = New UpdateChecker()
@@ -240,6 +248,13 @@ Public Class OnlineTests
             Assert.Contains(progress, Function(pct) pct > 0 AndAlso pct < 100)
             Assert.Equal(File.ReadAllBytes(Path.Combine(srv.DataFolder, "StatManager-Setup.exe")), File.ReadAllBytes(Path.GetTempPath() & "StatManager-Setup.exe"))
             f.Close()
+            ' A second check in the same run starts its download from 0.
+            f = New frmCheckUpdate()
+            f.Show()
+            f.btnDownload.PerformClick()
+            Assert.InRange(mUpdateChecker.PctDone, 0, 99)
+            WaitFor(Function() mMessages.Count = 2)
+            f.Close()
         End Using
         Using srv As New OnlineServer(current)
             mUpdateChecker = New UpdateChecker()
@@ -249,6 +264,6 @@ Public Class OnlineTests
             Assert.False(f.btnDownload.Visible)
             f.Close()
         End Using
-        Assert.Empty(mMessages.Skip(1))
+        Assert.Empty(mMessages.Skip(2))
     End Sub
 End Class
