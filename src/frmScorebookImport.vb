@@ -303,12 +303,11 @@ Public Class frmScorebookImport
         WaitForBool(mOnBaseDone)
 
         Dim firstRunner As Driver.RunnerActionType = Driver.RunnerActionType.NoAction
-        Dim secondRunner As Driver.RunnerActionType = Driver.RunnerActionType.NoAction
-        Dim thirdRunner As Driver.RunnerActionType = Driver.RunnerActionType.NoAction
+        Dim secondRunner As Driver.RunnerActionType = Driver.RunnerActionType.AdvancedToSecond
+        Dim thirdRunner As Driver.RunnerActionType = Driver.RunnerActionType.AdvancedToThird
         Dim batter As Driver.RunnerActionType = Driver.RunnerActionType.NoAction
 
-        ' Runners on second and third are advanced only when first is occupied. Each of those two
-        ' bases is checked on its own.
+        ' As on a walk, a runner moves only when forced; every other runner keeps his base.
         If Not sd.CurrentOnFirst Is Nothing Then
             firstRunner = Driver.RunnerActionType.AdvancedToSecond
 
@@ -317,7 +316,7 @@ Public Class frmScorebookImport
             End If
 
 
-            If Not sd.CurrentOnThird Is Nothing Then
+            If Not sd.CurrentOnSecond Is Nothing AndAlso Not sd.CurrentOnThird Is Nothing Then
                 thirdRunner = Driver.RunnerActionType.AdvancedHome
             End If
         End If

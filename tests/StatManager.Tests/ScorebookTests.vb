@@ -92,9 +92,14 @@ Public Class ScorebookTests
         Assert.Equal({"6-4-3", "What happened to player Eastside Eagles 2?"}, {fielding, prompt})
         Assert.Equal({"2", "Eastside Eagles 1", "", "", "Eastside Eagles 4"}, {f.lblOuts.Text, f.lblOnThird.Text, f.lblOnSecond.Text, f.lblOnFirst.Text, f.lblBatter.Text})
 
-        ' A strikeout ends the top of the 1st. The log shows the HBP, the fielding and the runners.
+        ' Hit by pitch twice: the unforced runner on third holds, then the bases are loaded and no run scores.
+        Play(f, f.btnNonHit, Sub() f.btnHBP.PerformClick())
+        Play(f, f.btnNonHit, Sub() f.btnHBP.PerformClick())
+        Assert.Equal({"Eastside Eagles 5", "Eastside Eagles 4", "Eastside Eagles 1"}, {f.lblOnFirst.Text, f.lblOnSecond.Text, f.lblOnThird.Text})
+
+        ' A strikeout ends the top of the 1st. The log shows the HBP, the fielding and the runners from where they stood.
         For i As Integer = 1 To 3 : f.KryptonButton3.PerformClick() : Next
-        Assert.Equal({"3 A HBP ->S2 ->S1 ", "4 A 6-4-3 ->S3 ->O2 ", "5 SSS K ", "Inn1B", "6   "}, f.lstActions.Items.Cast(Of String)().Skip(2).ToArray())
+        Assert.Equal({"3 A HBP S1->S2 ->S1 ", "4 A 6-4-3 S2->S3 S1->O2 ", "5 A HBP S3->S3 ->S1 ", "6 A HBP S3->S3 S1->S2 ->S1 ", "7 SSS K ", "Inn1B", "8   "}, f.lstActions.Items.Cast(Of String)().Skip(2).ToArray())
         Assert.Equal("1", f.lblInning.Text)
         f.Close()
     End Sub
@@ -271,6 +276,8 @@ Public Class ScorebookTests
         Assert.Equal({Nothing, v(0), v(7)}, {d.CurrentOnFirst, d.CurrentOnSecond, d.CurrentOnThird})
         Assert.Equal({1, 1, 1}, {v(0).GameStats.H_2B, v(0).GameStats.H_PA, pitcher.GameStats.P_2B})
         Assert.Same(v(1), d.CurrentBatter)
+        ' Each runner's move is logged from the base he stood on; the batter's from nowhere.
+        Assert.Equal("2 A 2B S2->SH S1->S2 S2-> S1->S3 ->S2 ", d.Game.GameInnings(0).InningDetails(0).ToActionString())
 
         ' The batter's out is the third: the runners' actions are skipped and the half-inning ends.
         d.Outs = 2

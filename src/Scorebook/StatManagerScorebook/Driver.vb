@@ -397,9 +397,9 @@ Public Class Driver
 
         ' The lead runner is processed first. If two runners are sent to the same base, the later
         ' one overwrites it.
-        ProcessRunnerAction(ThirdAction, tempOnThird, CurrentGameInningAtBat)
-        ProcessRunnerAction(SecondAction, tempOnSecond, CurrentGameInningAtBat)
-        ProcessRunnerAction(FirstAction, tempOnFirst, CurrentGameInningAtBat)
+        ProcessRunnerAction(ThirdAction, tempOnThird, CurrentGameInningAtBat, "S3")
+        ProcessRunnerAction(SecondAction, tempOnSecond, CurrentGameInningAtBat, "S2")
+        ProcessRunnerAction(FirstAction, tempOnFirst, CurrentGameInningAtBat, "S1")
 
     End Sub
     ''' <summary>
@@ -423,9 +423,9 @@ Public Class Driver
         CurrentOnThird = Nothing
 
         If Outs < 3 Then
-            ProcessRunnerAction(ThirdAction, tempOnThird, CurrentGameInningAtBat)
-            ProcessRunnerAction(SecondAction, tempOnSecond, CurrentGameInningAtBat)
-            ProcessRunnerAction(FirstAction, tempOnFirst, CurrentGameInningAtBat)
+            ProcessRunnerAction(ThirdAction, tempOnThird, CurrentGameInningAtBat, "S3")
+            ProcessRunnerAction(SecondAction, tempOnSecond, CurrentGameInningAtBat, "S2")
+            ProcessRunnerAction(FirstAction, tempOnFirst, CurrentGameInningAtBat, "S1")
             ProcessRunnerAction(batterBaseAction, CurrentBatter, CurrentGameInningAtBat)
         End If
         If Outs >= 3 Then
@@ -530,7 +530,7 @@ Public Class Driver
     ''' <summary>
     ''' Applies one runner's outcome. An empty base or NoAction returns before anything is recorded.
     ''' </summary>
-    Private Sub ProcessRunnerAction(ByVal ra As RunnerActionType, ByVal p As Player, ByVal gameInningAtBat As GameInningAtBat)
+    Private Sub ProcessRunnerAction(ByVal ra As RunnerActionType, ByVal p As Player, ByVal gameInningAtBat As GameInningAtBat, Optional ByVal startLocation As String = "")
         Dim bOnBase As Boolean = True
         Dim bOut As Boolean = False
         Dim ria As New RunnerAction
@@ -538,6 +538,7 @@ Public Class Driver
             Exit Sub
         End If
         ria.PlayerID = p.PlayerGUID
+        ria.StartLocation = startLocation
         gameInningAtBat.RunnerActions.Add(ria)
         Select Case ra
             Case RunnerActionType.AdvancedToFirst
