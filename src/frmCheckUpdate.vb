@@ -63,6 +63,10 @@ Public Class frmCheckUpdate
 
             End If
 
+        ElseIf Not t.IsAlive AndAlso myUpdateChecker.PctDone < 100 Then
+            ' The download failed or ended early.
+            Timer1.Stop()
+            MsgBox("An error occured while attempting to check for updates.  Please visit http://www.scorebook.example to get the latest version", MsgBoxStyle.Critical)
         End If
     End Sub
 End Class

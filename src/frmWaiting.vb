@@ -25,18 +25,20 @@ Public Class frmWaiting
         Dim lThread As New Threading.Thread(m_MethodToCall)
 
         lThread.Start()
-        ' Blocks until the passed method returns.
-        lThread.Join()
+        ' Waits until the passed method returns, keeping the form painted.
+        Do While Not lThread.Join(50)
+            Application.DoEvents()
+        Loop
         mReadyToStop = True
     End Sub
 
     Private Sub UpdateProgressBarValue()
-        Do While (mReadyToStop)
-            pbProgressBar.Value += 20
+        Do While (Not mReadyToStop)
+            Me.Invoke(New MethodInvoker(Sub() pbProgressBar.Value = (pbProgressBar.Value + 20) Mod 120))
             System.Threading.Thread.Sleep(250)
         Loop
 
-        Me.Close()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
     End Sub
 
 

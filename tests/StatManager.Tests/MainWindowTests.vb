@@ -24,4 +24,19 @@ Public Class MainWindowTests
             frm.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub WaitingFormShowsProgressWhileTheWorkRunsAndClosesAfterIt()
+        Dim seen As Integer = -1
+        Dim f As New frmWaiting(Sub()
+                                    Threading.Thread.Sleep(1000)
+                                    seen = Application.OpenForms.OfType(Of frmWaiting)().Single().pbProgressBar.Value
+                                End Sub, "Waiting", "Working")
+        Assert.InRange(seen, 40, 100)
+        Dim until As Date = Now.AddSeconds(10)
+        While Not f.IsDisposed AndAlso Now < until
+            Application.DoEvents()
+        End While
+        Assert.True(f.IsDisposed)
+    End Sub
 End Class

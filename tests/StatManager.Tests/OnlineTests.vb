@@ -255,6 +255,20 @@ Public Class OnlineTests
             Assert.InRange(mUpdateChecker.PctDone, 0, 99)
             WaitFor(Function() mMessages.Count = 2)
             f.Close()
+            Assert.True(mUpdateChecker.GetUpdate())
+            ' A download cut short writes no file and says so; one that fails ends with no exception.
+            complete = False
+            File.WriteAllText(Path.Combine(srv.DataFolder, "StatManager-Setup.exe"), "short")
+            f = New frmCheckUpdate()
+            f.Show()
+            f.btnDownload.PerformClick()
+            WaitFor(Function() mMessages.Count = 3)
+            Assert.StartsWith("An error occured", mMessages(2))
+            Assert.False(complete)
+            Assert.False(File.Exists(Path.GetTempPath() & "StatManager-Setup.exe"))
+            f.Close()
+            File.Delete(Path.Combine(srv.DataFolder, "StatManager-Setup.exe"))
+            Assert.False(mUpdateChecker.GetUpdate())
         End Using
         Using srv As New OnlineServer(current)
             mUpdateChecker = New UpdateChecker()
@@ -264,6 +278,6 @@ Public Class OnlineTests
             Assert.False(f.btnDownload.Visible)
             f.Close()
         End Using
-        Assert.Empty(mMessages.Skip(2))
+        Assert.Empty(mMessages.Skip(3))
     End Sub
 End Class
