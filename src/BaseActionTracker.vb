@@ -122,6 +122,8 @@ Public Class BaseActionTracker
                 g.DrawLine(actionPen, homePoint, secondPoint)
                 g.DrawLine(actionPen, secondPoint, thirdPoint)
         End Select
+        g.Dispose()
+        actionPen.Dispose()
     End Sub
 
     Private Sub btnFirstOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirstOut.Click

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Columns come from properties of the given type that carry attributes, and a row's cells
-''' follow GetProperties order with one cell per matched property.
+''' Columns come from properties of the given type that carry Exportable attributes, and a
+''' row's cells follow GetProperties order with one cell per matched property.
 ''' </summary>
 Public Class ExportData
     Private mExportItemList As New List(Of ExportDataItem)
@@ -19,9 +19,9 @@ Public Class ExportData
         For Each m As System.Reflection.MemberInfo In mi
             Dim e As New Exportable("", "", "")
             exAttr = New Object
-            ' Each attribute on a property adds one column, and the cast requires every
-            ' attribute found, inherited ones included, to be Exportable.
-            For Each attr As Object In m.GetCustomAttributes(True)
+            ' Each Exportable attribute on a property, inherited ones included, adds one column;
+            ' other attributes are passed over.
+            For Each attr As Object In m.GetCustomAttributes(GetType(Exportable), True)
                 Dim edi As ExportDataItem
                 Dim exattrib As Exportable = DirectCast(attr, Exportable)
                 edi.DisplayName = exattrib.DisplayName
@@ -52,63 +52,61 @@ Public Class ExportData
     End Sub
     Public Sub ExportToCSV(ByVal fileName As String, _
                            ByVal svc As StatViewCollection)
-        Dim myfilestream As System.IO.StreamWriter
-        ' Creates the file, or overwrites an existing one.
-        myfilestream = New System.IO.StreamWriter(fileName)
-        For Each expItem As ExportDataItem In mExportItemList
-            ' Every ticked column's cell is followed by a comma, so the columns Name and Total
-            ' give "Name","Total", with a trailing comma; an unticked column is left out.
-            If expItem.Export Then myfilestream.Write("""" & expItem.DisplayName & """" & ",")
-        Next
-        myfilestream.Write(vbCrLf)
-        For Each stview As StatView In svc.StatItems
-            Dim pi() As System.Reflection.PropertyInfo
-            ' Each item must be an instance of the type given to the constructor, or GetValue
-            ' throws.
-            pi = mObjectType.GetProperties()
-            For Each p As System.Reflection.PropertyInfo In pi
-                For Each expItem As ExportDataItem In mExportItemList
-                    If p.Name = expItem.PropertyName Then
-                        If Not expItem.Export Then Exit For
-                        Dim val As Object = p.GetValue(stview, Nothing)
-                        If Not val Is Nothing Then
-                            myfilestream.Write("""" & val.ToString() & """" & ",")
-                        Else
-                            ' A Nothing value still writes an empty quoted cell, so later
-                            ' cells stay in their columns.
-                            myfilestream.Write("""" & "" & """" & ",")
-                        End If
-                        Exit For
-                    End If
-                Next
+        ' Creates the file, or overwrites an existing one. Using closes it on an error too.
+        Using myfilestream As New System.IO.StreamWriter(fileName)
+            For Each expItem As ExportDataItem In mExportItemList
+                ' Every ticked column's cell is followed by a comma, so the columns Name and Total
+                ' give "Name","Total", with a trailing comma; an unticked column is left out.
+                If expItem.Export Then myfilestream.Write("""" & expItem.DisplayName & """" & ",")
             Next
             myfilestream.Write(vbCrLf)
-        Next
-        ' Close flushes the buffered text to disk.
-        myfilestream.Close()
+            For Each stview As StatView In svc.StatItems
+                Dim pi() As System.Reflection.PropertyInfo
+                ' Each item must be an instance of the type given to the constructor, or GetValue
+                ' throws.
+                pi = mObjectType.GetProperties()
+                For Each p As System.Reflection.PropertyInfo In pi
+                    For Each expItem As ExportDataItem In mExportItemList
+                        If p.Name = expItem.PropertyName Then
+                            If Not expItem.Export Then Exit For
+                            Dim val As Object = p.GetValue(stview, Nothing)
+                            If Not val Is Nothing Then
+                                myfilestream.Write("""" & val.ToString().Replace("""", """""") & """" & ",")
+                            Else
+                                ' A Nothing value still writes an empty quoted cell, so later
+                                ' cells stay in their columns.
+                                myfilestream.Write("""" & "" & """" & ",")
+                            End If
+                            Exit For
+                        End If
+                    Next
+                Next
+                myfilestream.Write(vbCrLf)
+            Next
+            ' End Using flushes the buffered text to disk and closes the file.
+        End Using
     End Sub
     Public Sub ExportToCSV(ByVal fileName As String, _
                           ByVal obj As AppObjects)
-        Dim myfilestream As System.IO.StreamWriter
-        myfilestream = New System.IO.StreamWriter(fileName)
-        For Each expItem As ExportDataItem In mExportItemList
-            If expItem.Export Then myfilestream.Write("""" & expItem.DisplayName & """" & ",")
-        Next
-        myfilestream.Write(vbCrLf)
-        For Each stview As AppObject In obj.Items
-            Dim pi() As System.Reflection.PropertyInfo
-            pi = mObjectType.GetProperties()
-            For Each p As System.Reflection.PropertyInfo In pi
-                For Each expItem As ExportDataItem In mExportItemList
-                    If p.Name = expItem.PropertyName Then
-                        If expItem.Export Then myfilestream.Write("""" & p.GetValue(stview, Nothing).ToString() & """" & ",")
-                        Exit For
-                    End If
-                Next
-
+        Using myfilestream As New System.IO.StreamWriter(fileName)
+            For Each expItem As ExportDataItem In mExportItemList
+                If expItem.Export Then myfilestream.Write("""" & expItem.DisplayName & """" & ",")
             Next
             myfilestream.Write(vbCrLf)
-        Next
-        myfilestream.Close()
+            For Each stview As AppObject In obj.Items
+                Dim pi() As System.Reflection.PropertyInfo
+                pi = mObjectType.GetProperties()
+                For Each p As System.Reflection.PropertyInfo In pi
+                    For Each expItem As ExportDataItem In mExportItemList
+                        If p.Name = expItem.PropertyName Then
+                            If expItem.Export Then myfilestream.Write("""" & p.GetValue(stview, Nothing).ToString().Replace("""", """""") & """" & ",")
+                            Exit For
+                        End If
+                    Next
+
+                Next
+                myfilestream.Write(vbCrLf)
+            Next
+        End Using
     End Sub
 End Class

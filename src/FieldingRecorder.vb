@@ -55,6 +55,8 @@ Public Class FieldingRecorder
             fieldingComponent = " TP"
         ElseIf btnSAC.Checked Then
             fieldingComponent = " SAC"
+        ElseIf btnSacFly.Checked Then
+            fieldingComponent = " SF"
         End If
 
         Dim strDisplayFieled As String = ""
@@ -72,7 +74,7 @@ Public Class FieldingRecorder
    
     End Sub
 
-    Private Sub btnFlyOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFlyOut.Click, btnSAC.Click, btnTriplePlay.Click, btnDoublePlay.Click
+    Private Sub btnFlyOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFlyOut.Click, btnSAC.Click, btnTriplePlay.Click, btnDoublePlay.Click, btnSacFly.Click
 
         UpdateFielderText()
 

@@ -345,6 +345,7 @@ Public Class GameLineups
                 mItems.Add(Item)
             End With
         End While
+        rData.Close()
         mPlayers = New Players(mConnection)
         mPlayers.GetObjects()
     End Sub

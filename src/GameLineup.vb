@@ -114,6 +114,6 @@ End Class
 Public Class GameLineupComparerBySubOrder
     Implements IComparer(Of GameLineup)
     Public Function Compare(ByVal x As GameLineup, ByVal y As GameLineup) As Integer Implements System.Collections.Generic.IComparer(Of GameLineup).Compare
-        Return CInt(x.Inning < y.Inning)
+        Return x.Inning.CompareTo(y.Inning)
     End Function
 End Class

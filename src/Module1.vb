@@ -39,10 +39,11 @@ Public Module Module1
                 wasConnectionOpen = True
             End If
             Dim cmd As New VistaDBCommand("select ga_id from games", DBConnection)
-            Dim gameReader As VistaDBDataReader = cmd.ExecuteReader()
-            While gameReader.Read()
-                FixGameStats(CInt(gameReader.Item("ga_id")))
-            End While
+            Using gameReader As VistaDBDataReader = cmd.ExecuteReader()
+                While gameReader.Read()
+                    FixGameStats(CInt(gameReader.Item("ga_id")))
+                End While
+            End Using
         Catch ex As Exception
 
         End Try
@@ -68,6 +69,7 @@ Public Module Module1
             End If
             lastPlayerId = CInt(gameReader.Item("st_player_id"))
         End While
+        gameReader.Close()
 
         If ids.Count > 0 Then
             Dim ids_to_del As String = ""

@@ -5,7 +5,7 @@ Imports System.Reflection
 ''' one Stats row (ShowAll), or the total row. Each writable Integer property is a counter read
 ''' from the column "st_" + its name in lower case (the innings as outs: st_pip_outs, st_finn_outs)
 ''' and summed into the group; the other figures are derived as PlayerStat derives them. Public
-''' properties carry only Exportable attributes (ExportData casts every attribute).
+''' properties carry only Exportable attributes.
 ''' </summary>
 Public Class StatView
     Private Shared ReadOnly Counters() As PropertyInfo = GetType(StatView).GetProperties().Where(Function(p) p.CanWrite AndAlso p.PropertyType Is GetType(Integer)).ToArray()

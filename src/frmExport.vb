@@ -130,7 +130,10 @@ Public Class frmExport
         ' The panel lays out once after all checkboxes are added.
         Me.pnlExportFields.SuspendLayout()
         ' A new selection replaces mExportData, so the previous checkboxes and their choices are
-        ' dropped.
+        ' dropped, and the checkboxes disposed.
+        For Each c As Control In Me.pnlExportFields.Controls.OfType(Of Control)().ToArray()
+            c.Dispose()
+        Next
         Me.pnlExportFields.Controls.Clear()
 
         Select Case Me.cmbData.Text

@@ -17,6 +17,9 @@ Public Class GameLineupData
 
     Public Sub SetData(lineup As List(Of LineupPlayer))
         Me.SuspendLayout()
+        For Each c As Control In Me.Controls.OfType(Of Control)().ToArray()
+            c.Dispose()
+        Next
         Me.Controls.Clear()
         Dim di As LineupDataItem
         For Each lp As LineupPlayer In lineup

@@ -45,4 +45,15 @@ Public Class ExportTests
         Assert.StartsWith("""Evan Brooks"",""" & #4/11/2026#.ToShortDateString() & " vs Eastside Eagles"",""Eastside Eagles"",""Riverside Park"",""2026"",""1"",""1"",", lines(1))
         f.Close()
     End Sub
+
+    Private Class TaggedRow
+        <Exportable("Name", "", "Name"), ComponentModel.Description("the player's name")> Public Property Name As String
+    End Class
+
+    ''' <summary>Other attributes on an exported property add no column and stop nothing.</summary>
+    <Fact>
+    Public Sub OtherAttributesAreLeftOutOfTheColumns()
+        Dim ed As New ExportData(GetType(TaggedRow))
+        Assert.Equal({"Name"}, ed.ExportItemList.Select(Function(i) i.DisplayName).ToArray())
+    End Sub
 End Class

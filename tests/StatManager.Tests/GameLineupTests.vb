@@ -55,6 +55,21 @@ Public Class GameLineupTests
         Assert.Null(gl.GetStartingLineup().BattingOrder(0))
     End Sub
 
+    ''' <summary>A slot's players are listed by the inning they enter, whatever order they were set in.</summary>
+    <Fact>
+    Public Sub ReportListsASlotsPlayersByInning()
+        OpenSample()
+        Dim gl As New GameLineups(DBConnection)
+        gl.GetLineups(3)
+        Dim reliever As GameLineup = gl.InningList(2).First(Function(x) x.PlayerID = 2)
+        reliever.BatOrder = 1
+        reliever.Position = "P"
+        Dim starter As GameLineup = gl.InningList(1).First(Function(x) x.PlayerID = 1)
+        starter.BatOrder = 1
+        starter.Position = "C"
+        Assert.Equal({starter.PlayerName, "C", "1", starter.PlayerNumber, reliever.PlayerName, "P", "2", reliever.PlayerNumber}, gl.GetLineupReportData().Take(8).ToArray())
+    End Sub
+
     ''' <summary>
     ''' Copies and removals work on the inning asked, not on the one last looked at, and saving
     ''' twice stores each row once.
