@@ -216,7 +216,7 @@ Partial Class frmChooseFile2
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.Filter = "Team Database Files (*.vdb3, *.vdb4)|*.vdb3|All files (*.*)|*.*"
+        Me.OpenFileDialog1.Filter = "Team Database Files (*.vdb3, *.vdb4)|*.vdb3;*.vdb4|All files (*.*)|*.*"
         '
         'SaveFileDialog1
         '

@@ -46,6 +46,17 @@ Public Class frmChooseFile2
     ''' file list from the app settings is bound by GUID.
     ''' </summary>
     Private Sub LoginStatusChanged(ByVal smoc As StatManager.StatManagerOnline.StatMgrOnlineController)
+        ' Raised off the UI thread, the change is handled on it. A form that is closing is not
+        ' invoked on.
+        If cmbStatManagerOnlineFiles.InvokeRequired AndAlso Not Me.Disposing AndAlso Not Me.IsDisposed Then
+            Try
+                Me.Invoke(New Action(Of StatManager.StatManagerOnline.StatMgrOnlineController)(AddressOf LoginStatusChanged), smoc)
+            Catch
+
+            End Try
+            Exit Sub
+
+        End If
         If smoc.LoginStatus = StatManager.StatManagerOnline.StatMgrOnlineController.StatMgrLoginStatus.Connecting Then
             cmbStatManagerOnlineFiles.Text = "Loading..."
 
@@ -294,7 +305,7 @@ Public Class frmChooseFile2
     End Sub
 
     Private Sub lstExisting_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstExisting.DoubleClick
-        OpenFile(OpenTypes.ExistingFile, CStr(lstExisting.SelectedValue))
+        OpenFile(OpenTypes.ExistingFile, "")
     End Sub
 
     Private Sub lstExisting_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstExisting.SelectedIndexChanged

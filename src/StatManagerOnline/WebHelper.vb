@@ -81,18 +81,29 @@ Public Class WebHelper
 
             ' get the server response time
             '-----------------------------
-            i.ServerResponseTime = CDate(wres.Headers("Date"))
+            i.ServerResponseTime = Date.Parse(wres.Headers("Date"), Globalization.CultureInfo.InvariantCulture)
 
             Dim l As Integer
             Dim br As Integer
-            Dim chunk As Integer = CInt(wres.ContentLength) + 1
+            Dim chunk As Integer = CInt(wres.ContentLength)
             Dim offset As Integer = 0
 
             br = CInt(wres.ContentLength)
-            ReDim buffer(chunk - 1)
+            ReDim buffer(Math.Max(chunk, 0) - 1)
             responseStream = wres.GetResponseStream()
+            If wres.ContentLength < 0 Then
+                ' A chunked answer has no length (-1): it is read to its end.
+                Dim ms As New MemoryStream()
+                responseStream.CopyTo(ms)
+                buffer = ms.ToArray()
+            End If
             While offset < wres.ContentLength
                 l = responseStream.Read(buffer, offset, CInt(IIf(br > 4096, 4096, br)))
+                If l = 0 Then
+                    ' The connection ended before the whole content came.
+                    i.ReturnCode = 999
+                    Exit While
+                End If
                 offset += l
                 br -= l
             End While
@@ -107,6 +118,7 @@ Public Class WebHelper
                 Return i
             End If
             i.ReturnCode = CType(ex.Response, HttpWebResponse).StatusCode
+            ex.Response.Close()
 
             Return i
         End Try
@@ -129,6 +141,7 @@ Public Class WebHelper
         Dim data As System.IO.Stream = New MemoryStream()
 
         Dim boundaryBytes As Byte() = System.Text.Encoding.ASCII.GetBytes(Convert.ToString(ControlChars.CrLf & "--") & boundary & ControlChars.CrLf)
+        Dim closingBytes As Byte() = System.Text.Encoding.ASCII.GetBytes(Convert.ToString(ControlChars.CrLf & "--") & boundary & "--" & ControlChars.CrLf)
         Dim formDataTemplate As String = Convert.ToString(ControlChars.CrLf + "--") & boundary & Convert.ToString(ControlChars.CrLf & "Content-Disposition: form-data; name=""{0}"";") & Convert.ToString(ControlChars.CrLf & ControlChars.CrLf) & "{1}"
         If Not (nvc Is Nothing) Then
             For Each key As String In nvc.Keys
@@ -141,7 +154,7 @@ Public Class WebHelper
 
         data.Write(boundaryBytes, 0, boundaryBytes.Length)
 
-        Dim headerTemplate As String = "Content-Disposition: form-data; name=""{0}""; filename=""{1}""" + ControlChars.CrLf + " Content-Type: application/octet-stream" + ControlChars.CrLf + ControlChars.CrLf
+        Dim headerTemplate As String = "Content-Disposition: form-data; name=""{0}""; filename=""{1}""" + ControlChars.CrLf + "Content-Type: application/octet-stream" + ControlChars.CrLf + ControlChars.CrLf
 
         If Not files Is Nothing Then
 
@@ -161,7 +174,8 @@ Public Class WebHelper
                     data.Write(fileBuffer, 0, bytesRead)
                     bytesRead = fileStream.Read(fileBuffer, 0, fileBuffer.Length)
                 End While
-                data.Write(boundaryBytes, 0, boundaryBytes.Length)
+                Dim endBytes As Byte() = If(x = files.Length - 1, closingBytes, boundaryBytes)
+                data.Write(endBytes, 0, endBytes.Length)
                 fileStream.Close()
             Next
 
@@ -193,20 +207,20 @@ Public Class WebHelper
         End If
 
         wr.ContentLength = data.Length
-        Dim rqstr As System.IO.Stream = wr.GetRequestStream()
-        data.Position = 0
-        Dim tempBuffer As Byte() = New Byte(data.Length - 1) {}
-        data.Read(tempBuffer, 0, tempBuffer.Length)
-        data.Close()
-        rqstr.Write(tempBuffer, 0, tempBuffer.Length)
-        rqstr.Close()
-
-
-        ' get the response
-        '-----------------
-        Dim responseStream As Stream = Nothing
-        Dim buffer As Byte() = Nothing
         Try
+            Dim rqstr As System.IO.Stream = wr.GetRequestStream()
+            data.Position = 0
+            Dim tempBuffer As Byte() = New Byte(data.Length - 1) {}
+            data.Read(tempBuffer, 0, tempBuffer.Length)
+            data.Close()
+            rqstr.Write(tempBuffer, 0, tempBuffer.Length)
+            rqstr.Close()
+
+
+            ' get the response
+            '-----------------
+            Dim responseStream As Stream = Nothing
+            Dim buffer As Byte() = Nothing
             ' get the response
             Dim wres As HttpWebResponse = DirectCast(wr.GetResponse(), HttpWebResponse)
             If wres Is Nothing Then
@@ -215,16 +229,24 @@ Public Class WebHelper
 
             ' get the server response time
             '-----------------------------
-            i.ServerResponseTime = CDate(wres.Headers("Date"))
+            i.ServerResponseTime = Date.Parse(wres.Headers("Date"), Globalization.CultureInfo.InvariantCulture)
 
             Dim offset As Integer = 0
             Dim l As Integer, br As Integer
             br = CInt(wres.ContentLength)
-            ReDim buffer(CInt(((wres.ContentLength - 1))))
+            ReDim buffer(CInt(((Math.Max(wres.ContentLength, 0) - 1))))
             responseStream = wres.GetResponseStream()
+            If wres.ContentLength < 0 Then
+                ' A chunked answer has no length (-1): it is read to its end.
+                Dim ms As New MemoryStream()
+                responseStream.CopyTo(ms)
+                buffer = ms.ToArray()
+            End If
             While offset < wres.ContentLength
                 l = responseStream.Read(buffer, offset, CInt(IIf(br > 2048, 2048, br)))
                 If l = 0 Then
+                    ' The connection ended before the whole content came.
+                    i.ReturnCode = 999
                     Exit While
                 End If
                 offset += l
@@ -242,6 +264,7 @@ Public Class WebHelper
             End If
 
             i.ReturnCode = CType(ex.Response, HttpWebResponse).StatusCode
+            ex.Response.Close()
 
             Return i
         End Try
@@ -292,18 +315,29 @@ Public Class WebHelper
 
             ' get the server response time
             '-----------------------------
-            i.ServerResponseTime = CDate(wres.Headers("Date"))
+            i.ServerResponseTime = Date.Parse(wres.Headers("Date"), Globalization.CultureInfo.InvariantCulture)
 
             Dim l As Integer
             Dim br As Integer
-            Dim chunk As Integer = CInt(wres.ContentLength) + 1
+            Dim chunk As Integer = CInt(wres.ContentLength)
             Dim offset As Integer = 0
 
             br = CInt(wres.ContentLength)
-            ReDim buffer(chunk - 1)
+            ReDim buffer(Math.Max(chunk, 0) - 1)
             responseStream = wres.GetResponseStream()
+            If wres.ContentLength < 0 Then
+                ' A chunked answer has no length (-1): it is read to its end.
+                Dim ms As New MemoryStream()
+                responseStream.CopyTo(ms)
+                buffer = ms.ToArray()
+            End If
             While offset < wres.ContentLength
                 l = responseStream.Read(buffer, offset, CInt(IIf(br > 4096, 4096, br)))
+                If l = 0 Then
+                    ' The connection ended before the whole content came.
+                    i.ReturnCode = 999
+                    Exit While
+                End If
                 offset += l
                 br -= l
             End While
@@ -318,6 +352,7 @@ Public Class WebHelper
                 Return i
             End If
             i.ReturnCode = CType(ex.Response, HttpWebResponse).StatusCode
+            ex.Response.Close()
 
             Return i
         End Try

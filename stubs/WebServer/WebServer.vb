@@ -258,8 +258,8 @@ Module WebServer
     End Sub
 
     ' Splits a multipart body into (header block, content) pairs. The program's client writes each
-    ' delimiter as CRLF--boundary and ends without the closing "--"; a standard form starts with
-    ' --boundary, so a CRLF is put in front of the body first.
+    ' delimiter as CRLF--boundary and ends with the closing CRLF--boundary--; a standard form starts
+    ' with --boundary, so a CRLF is put in front of the body first.
     Private Function ParseMultipart(body As Byte(), boundary As String) As List(Of KeyValuePair(Of String, Byte()))
         Dim result As New List(Of KeyValuePair(Of String, Byte()))
         Dim data = New Byte() {13, 10}.Concat(body).ToArray()

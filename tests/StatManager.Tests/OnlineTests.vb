@@ -156,6 +156,15 @@ Public Class OnlineTests
             Assert.True(c.IsDisposed)
             Assert.Equal(online, DBConnection.DataSource)
             Assert.Equal("Riverside Hawks", TeamVariables("TeamName"))
+
+            ' The recent list's online entry opens on a double-click.
+            DBConnection = Nothing
+            c = New frmChooseFile2()
+            c.Show()
+            c.lstExisting.SelectedIndex = 0
+            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c.lstExisting, {EventArgs.Empty})
+            Assert.True(c.IsDisposed)
+            Assert.Equal(online, DBConnection.DataSource)
         End Using
     End Sub
 
@@ -187,7 +196,7 @@ Public Class OnlineTests
     End Sub
 
     <Fact>
-    Public Sub TeamFileListKeepsItsEntryAndFetchesAMissingCopyAgain()
+    Public Sub TeamFileListKeepsItsEntryAndFetchesAMissingOrNewerCopy()
         Using srv As New OnlineServer()
             Dim guid As String = UploadSample()
             Dim smo As StatMgrOnlineController = LoggedIn()
@@ -197,6 +206,18 @@ Public Class OnlineTests
             Assert.Equal("local", File.ReadAllText(online))
             Assert.Equal(1, mAppSettings.StatMgrOnlineFileList.Count)
             File.Delete(online)
+            smo.LoginAndUpdateTeams()
+            Assert.Equal(File.ReadAllBytes(Path.Combine(srv.DataFolder, "team-1.vdb3")), File.ReadAllBytes(online))
+
+            ' Another computer sends a newer copy. The open file is kept when the user does not say Yes.
+            Threading.Thread.Sleep(1100)
+            Assert.Equal(0, New StatMgrOnlineWebClient(OnlineServer.USER_NAME, Secure(OnlineServer.PASSWORD)).AddNewTeam(online, New TeamListJSON()))
+            File.WriteAllText(online, "local")
+            smo.CurrentFile = guid
+            smo.LoginAndUpdateTeams()
+            Assert.Contains("later update available", mMessages.Single())
+            Assert.Equal("local", File.ReadAllText(online))
+            smo.CurrentFile = ""
             smo.LoginAndUpdateTeams()
             Assert.Equal(File.ReadAllBytes(Path.Combine(srv.DataFolder, "team-1.vdb3")), File.ReadAllBytes(online))
         End Using
@@ -223,6 +244,57 @@ Public Class OnlineTests
     Public Sub UploadWithNoTeamListReturnsFalse()
         NewFolder()
         Assert.False(GetType(StatMgrOnlineController).GetMethod("UploadTeamFile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(NewController(), Nothing))
+    End Sub
+
+    ''' <summary>
+    ''' Points the program at a local server that answers each request with the given text and
+    ''' then ends its side of the connection.
+    ''' </summary>
+    Private Shared Sub AnswerWith(ByVal answer As String)
+        Dim l As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim t As New Threading.Thread(Sub()
+                                          Do
+                                              Dim c As Sockets.Socket = l.AcceptSocket()
+                                              Threading.Thread.Sleep(500)
+                                              c.Receive(New Byte(1048575) {})
+                                              c.Send(Text.Encoding.ASCII.GetBytes(answer))
+                                              c.Shutdown(Sockets.SocketShutdown.Send)
+                                          Loop
+                                      End Sub) With {.IsBackground = True}
+        t.Start()
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & CType(l.LocalEndpoint, IPEndPoint).Port)
+    End Sub
+
+    <Fact>
+    Public Sub NoServerAChunkedAnswerOrOneCutShortEndTheRequest()
+        Dim oldProxy As IWebProxy = WebRequest.DefaultWebProxy
+        Dim web As New StatMgrOnlineWebClient(OnlineServer.USER_NAME, Secure(OnlineServer.PASSWORD))
+        Dim teamFile As String = NewSampleFile()
+        Dim head As String = "HTTP/1.1 200 OK" & vbCrLf & "Date: " & Date.UtcNow.ToString("r") & vbCrLf
+        Try
+            ' Nothing answers on port 1: the upload ends with 999 (cannot connect).
+            WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:1")
+            Assert.Equal(999, web.AddNewTeam(teamFile, New TeamListJSON()))
+            ' A chunked answer has no length (-1) and is read whole.
+            Dim tl As New TeamListJSON()
+            AnswerWith(head & "Transfer-Encoding: chunked" & vbCrLf & vbCrLf & "C" & vbCrLf & "{""Teams"":[]}" & vbCrLf & "0" & vbCrLf & vbCrLf)
+            Assert.Equal(0, web.AddNewTeam(teamFile, tl))
+            Assert.Empty(tl.Teams)
+            ' An answer that ends before its length ends the request with 999 and writes no file.
+            AnswerWith(head & "Content-Length: 100" & vbCrLf & vbCrLf & "{")
+            Dim code As Integer = -1
+            Dim t As New Threading.Thread(Sub()
+                                              code = web.GetTeams(tl)
+                                              web.DownloadFile(1, teamFile & ".online")
+                                          End Sub) With {.IsBackground = True}
+            t.Start()
+            Assert.True(t.Join(20000))
+            Assert.Equal(999, code)
+            Assert.False(File.Exists(teamFile & ".online"))
+        Finally
+            WebRequest.DefaultWebProxy = oldProxy
+        End Try
     End Sub
 
     <Fact>
