@@ -12,7 +12,13 @@ Public Class frmScorebookImport
         Dim x As SixFourThreeSerializer = New SixFourThreeSerializer
 
         If Not String.IsNullOrEmpty(OpenFileDialog1.FileName) Then
-            Dim g As ScorebookImport.SixFourThree.Game = x.Deserialize(OpenFileDialog1.FileName)
+            Dim g As ScorebookImport.SixFourThree.Game
+            Try
+                g = x.Deserialize(OpenFileDialog1.FileName)
+            Catch ex As Exception
+                MsgBox("Error!  File cannot be opened.  It is not a valid 6-4-3 file.", MsgBoxStyle.Critical)
+                Exit Sub
+            End Try
             sd = New Driver
             sd.Game = Transformation.Team.ToScorebookGame(g)
             sd.StartGame()
@@ -20,6 +26,8 @@ Public Class frmScorebookImport
             UpdateRoster()
             UpdateVals()
             ShowPanel(pnlAtBat)
+            pnlAtBat.Enabled = True
+            btnSubstitute.Enabled = True
         End If
     End Sub
 
@@ -95,6 +103,8 @@ Public Class frmScorebookImport
         UpdateRoster()
         UpdateVals()
         ShowPanel(pnlAtBat)
+        pnlAtBat.Enabled = True
+        btnSubstitute.Enabled = True
 
     End Sub
 
@@ -112,7 +122,9 @@ Public Class frmScorebookImport
 
 
         ShowPanel(pnlAtBat)
-
+        ' The at-bat buttons and Substitute act on a game, so they wait for one to be opened.
+        pnlAtBat.Enabled = False
+        btnSubstitute.Enabled = False
 
     End Sub
 
@@ -540,7 +552,7 @@ Public Class frmScorebookImport
     End Sub
 
     Private Sub btnDropped3Strike_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDropped3Strike.Click
-        mHitResult = "1B"
+        mHitResult = "K"
         mBatterActionType = Driver.BatterActionType.Dropped3rdStrike
         mOnBaseDone = True
     End Sub

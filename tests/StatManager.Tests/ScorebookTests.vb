@@ -101,6 +101,10 @@ Public Class ScorebookTests
         For i As Integer = 1 To 3 : f.KryptonButton3.PerformClick() : Next
         Assert.Equal({"3 A HBP S1->S2 ->S1 ", "4 A 6-4-3 S2->S3 S1->O2 ", "5 A HBP S3->S3 ->S1 ", "6 A HBP S3->S3 S1->S2 ->S1 ", "7 SSS K ", "Inn1B", "8   "}, f.lstActions.Items.Cast(Of String)().Skip(2).ToArray())
         Assert.Equal("1", f.lblInning.Text)
+
+        ' A dropped third strike is logged as a strikeout, not a single.
+        Play(f, f.btnNonHit, Sub() f.btnDropped3Strike.PerformClick())
+        Assert.Equal({"8 A K ->S1 ", "9   "}, f.lstActions.Items.Cast(Of String)().Skip(8).ToArray())
         f.Close()
     End Sub
 
@@ -161,15 +165,22 @@ Public Class ScorebookTests
         File.WriteAllText(fileName, $"<game><game_id>7</game_id><dayOfGame>20260501</dayOfGame><location>Park</location><teams>{TeamXml("Visitors")}{TeamXml("Hosts")}</teams></game>")
         Dim f As New frmScorebookImport()
         f.Show()
-        f.OpenFileDialog1.FileName = fileName
-        Using t As New Timer() With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   t.Stop()
-                                   CType(GetType(FileDialog).GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f.OpenFileDialog1), Button).PerformClick()
-                               End Sub
-            t.Start()
-            f.btnOpenFile.PerformClick()
-        End Using
+        Dim open = Sub(name As String)
+                       f.OpenFileDialog1.FileName = name
+                       Using t As New Timer() With {.Interval = 200}
+                           AddHandler t.Tick, Sub()
+                                                  t.Stop()
+                                                  CType(GetType(FileDialog).GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f.OpenFileDialog1), Button).PerformClick()
+                                              End Sub
+                           t.Start()
+                           f.btnOpenFile.PerformClick()
+                       End Using
+                   End Sub
+        ' A file that is not a whole game is refused with a message.
+        Dim badName As String = Path.Combine(COMMON_APP_PATH, "bad.xml")
+        File.WriteAllText(badName, "<game><game_id>7</game_id>")
+        Assert.Equal({"Error!  File cannot be opened.  It is not a valid 6-4-3 file."}, Messages(Sub() open(badName)))
+        open(fileName)
         ' The first team bats first; the player listed later in slot 1 starts on the bench.
         Assert.StartsWith("1 - Visitors 1" & vbCrLf & "2 - Visitors 2", f.lblVisitorRoster.Text)
         Assert.StartsWith("1 - Hosts 1" & vbCrLf, f.lblHomeRoster.Text)
@@ -194,6 +205,10 @@ Public Class ScorebookTests
             f.btnOpenFile.PerformClick()
         End Using
         Assert.Equal(batter, f.lblBatter.Text)
+        ' With no game the at-bat and Substitute buttons do nothing.
+        f.KryptonButton2.PerformClick()
+        f.btnSubstitute.PerformClick()
+        Assert.Equal({"0", 0}, {f.lblBalls.Text, f.KryptonPanel3.Controls.GetChildIndex(f.pnlAtBat)})
         f.Close()
     End Sub
 
@@ -225,7 +240,7 @@ Public Class ScorebookTests
 
         For i As Integer = 1 To 4 : d.Ball() : Next
         Assert.Equal({v(1), v(0), v(5)}, {d.CurrentOnFirst, d.CurrentOnSecond, d.CurrentOnThird})
-        Assert.Equal({1, 1, 1, 2, 8}, {v(6).GameStats.H_R, v(1).GameStats.H_RBI, v(1).GameStats.H_BB, d.CurrentPitcher.GameStats.P_BB, d.CurrentPitcher.GameStats.P_Balls})
+        Assert.Equal({1, 1, 1, 2, 8, 1, 1}, {v(6).GameStats.H_R, v(1).GameStats.H_RBI, v(1).GameStats.H_BB, d.CurrentPitcher.GameStats.P_BB, d.CurrentPitcher.GameStats.P_Balls, d.CurrentPitcher.GameStats.P_R, d.CurrentPitcher.GameStats.P_ER})
         Assert.Equal("BBBB BB ", d.Game.GameInnings(0).InningDetails(1).ToActionString().Substring(2))
     End Sub
 
@@ -262,13 +277,18 @@ Public Class ScorebookTests
         d.CurrentOnSecond = v(6)
         d.RunnerAction(Driver.RunnerActionType.AdvancedToSecond, Driver.RunnerActionType.AdvancedHome, Driver.RunnerActionType.NoAction)
         Assert.Equal({Nothing, v(5), Nothing}, {d.CurrentOnFirst, d.CurrentOnSecond, d.CurrentOnThird})
-        Assert.Equal({1, 1, 1}, {pitcher.GameStats.P_R, pitcher.GameStats.P_ER, v(0).GameStats.H_RBI})
+        Assert.Equal({1, 1, 1, 1}, {pitcher.GameStats.P_R, pitcher.GameStats.P_ER, v(0).GameStats.H_RBI, v(6).GameStats.H_R})
 
         ' Caught stealing is an out; a runner given no action leaves the bases.
         d.CurrentOnFirst = v(7)
         d.RunnerAction(Driver.RunnerActionType.NoAction, Driver.RunnerActionType.CS, Driver.RunnerActionType.NoAction)
         Assert.Equal({1, 1}, {d.Outs, v(5).GameStats.H_CS})
         Assert.Equal({Nothing, Nothing}, {d.CurrentOnFirst, d.CurrentOnSecond})
+        ' A stolen base takes the runner one base on.
+        d.CurrentOnFirst = v(8)
+        d.RunnerAction(Driver.RunnerActionType.SB, Driver.RunnerActionType.NoAction, Driver.RunnerActionType.NoAction)
+        Assert.Equal({Nothing, v(8)}, {d.CurrentOnFirst, d.CurrentOnSecond})
+        Assert.Equal(1, v(8).GameStats.H_SB)
 
         ' A hit: the batter and runner go where they are sent, the hit is credited.
         d.CurrentOnFirst = v(7)
@@ -277,12 +297,14 @@ Public Class ScorebookTests
         Assert.Equal({1, 1, 1}, {v(0).GameStats.H_2B, v(0).GameStats.H_PA, pitcher.GameStats.P_2B})
         Assert.Same(v(1), d.CurrentBatter)
         ' Each runner's move is logged from the base he stood on; the batter's from nowhere.
-        Assert.Equal("2 A 2B S2->SH S1->S2 S2-> S1->S3 ->S2 ", d.Game.GameInnings(0).InningDetails(0).ToActionString())
+        Assert.Equal("2 A 2B S2->SH S1->S2 S2->O3 S1->S2 S1->S3 ->S2 ", d.Game.GameInnings(0).InningDetails(0).ToActionString())
 
-        ' The batter's out is the third: the runners' actions are skipped and the half-inning ends.
+        ' A ground out, then the batter's out is the third: the runners' actions are skipped and the half-inning ends.
+        d.BatterAction("6-3", 0, 0, Driver.BatterActionType.GroundOut, Driver.RunnerActionType.NoAction, Driver.RunnerActionType.NoAction, Driver.RunnerActionType.NoAction, Driver.RunnerActionType.AdvancedToThird)
         d.Outs = 2
         d.BatterAction("8F", 0, 0, Driver.BatterActionType.FlyOut, Driver.RunnerActionType.NoAction, Driver.RunnerActionType.NoAction, Driver.RunnerActionType.NoAction, Driver.RunnerActionType.AdvancedHome)
         Assert.Equal({2, 0, 1}, {d.CurrentInning, d.Outs, pitcher.GameStats.P_R})
+        Assert.Equal({1, 1}, {pitcher.GameStats.P_GB, pitcher.GameStats.P_FB})
         Assert.Null(d.CurrentOnThird)
     End Sub
 
@@ -317,9 +339,9 @@ Public Class ScorebookTests
         Assert.Same(h(9), d.CurrentPitcher)
         Assert.Same(h(9), d.CurrentHomePosition(1))
         Dim details = d.Game.GameInnings(0).InningDetails
-        ' The empty at-bat stays; the one with a pitch gives its pitches to the at-bat after the substitution.
-        Assert.Equal({"2   ", "3 substitution", "5 substitution", "6 B  "}, details.Select(Function(x) x.ToActionString()).ToArray())
-        Assert.Equal(h(9).PlayerGUID, CType(details(2), GameInningSubstitution).InID)
+        ' Each open at-bat is replaced by the one after the substitution, which takes its pitches.
+        Assert.Equal({"3 substitution", "5 substitution", "6 B  "}, details.Select(Function(x) x.ToActionString()).ToArray())
+        Assert.Equal(h(9).PlayerGUID, CType(details(1), GameInningSubstitution).InID)
 
         d.ChangePosition(h(1), 3)
         Assert.Same(h(1), d.CurrentHomePosition(3))
@@ -328,6 +350,13 @@ Public Class ScorebookTests
         ' The first player on the roster can be moved too.
         d.ChangePosition(h(0), 2)
         Assert.Same(h(0), d.CurrentHomePosition(2))
+    End Sub
+
+    <Fact>
+    Public Sub LineupComparerPutsTheHighestBattingOrderFirst()
+        Dim lineup As List(Of LineupPlayer) = {1, 3, 2}.Select(Function(o) New LineupPlayer With {.Order = o}).ToList()
+        lineup.Sort(New LineupPlayerComparerByBattingOrder)
+        Assert.Equal({3, 2, 1}, lineup.Select(Function(p) p.Order))
     End Sub
 
     <Fact>

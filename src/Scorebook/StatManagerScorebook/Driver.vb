@@ -92,6 +92,7 @@ Public Class Driver
             For Each Pl In Game.HomeTeam.Roster
                 If Pl.StartingBattingOrder = vBattingOrder Then
                     CurrentHomeBattingOrder.Item(vBattingOrder) = Pl
+                    Pl.CurrentBattingOrder = Pl.StartingBattingOrder
                 End If
             Next
         Next
@@ -232,6 +233,10 @@ Public Class Driver
                     'Make the run
                     CurrentOnThird.GameStats.H_R += 1
                     CurrentBatter.GameStats.H_RBI += 1
+                    If Not CurrentPitcher Is Nothing Then
+                        CurrentPitcher.GameStats.P_ER += 1
+                        CurrentPitcher.GameStats.P_R += 1
+                    End If
                 End If
                 CurrentOnThird = tempOnSecond
             End If
@@ -389,8 +394,8 @@ Public Class Driver
         Dim tempOnThird As Player = CurrentOnThird
 
 
-        ' All bases are emptied first. Only actions that name a base refill one, so the caller
-        ' must give the destination of every runner who stays on.
+        ' All bases are emptied first. Only actions that name a base, and a steal, refill one, so
+        ' the caller must give the destination of every runner who stays on.
         CurrentOnFirst = Nothing
         CurrentOnSecond = Nothing
         CurrentOnThird = Nothing
@@ -457,7 +462,7 @@ Public Class Driver
                 Me.Out()
                 b1 = False
                 If Not CurrentPitcher Is Nothing Then
-                    CurrentPitcher.GameStats.P_FB += 1
+                    CurrentPitcher.GameStats.P_GB += 1
                 End If
             Case BatterActionType.GIDP
                 Me.Out()
@@ -556,12 +561,13 @@ Public Class Driver
                 bOnBase = True
                 bOut = True
                 ria.Result = "S3"
-            ' The run is charged to CurrentPitcher as both a run and an earned run. The RBI goes
-            ' to CurrentBatter, not to p.
+            ' The run is credited to p and charged to CurrentPitcher as both a run and an earned
+            ' run. The RBI goes to CurrentBatter, not to p.
             Case RunnerActionType.AdvancedHome
                 bOnBase = True
                 bOut = True
                 ria.Result = "SH"
+                p.GameStats.H_R += 1
                 CurrentBatter.GameStats.H_RBI += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_ER += 1
@@ -588,16 +594,36 @@ Public Class Driver
                 bOnBase = False
                 bOut = True
                 ria.Result = "OH"
+            ' A steal takes the runner one base on from startLocation; a steal of home scores him.
             Case RunnerActionType.SB
                 p.GameStats.H_SB += 1
                 bOnBase = True
+                Select Case startLocation
+                    Case "S1"
+                        CurrentOnSecond = p
+                        ria.Result = "S2"
+                    Case "S2"
+                        CurrentOnThird = p
+                        ria.Result = "S3"
+                    Case "S3"
+                        ria.Result = "SH"
+                        p.GameStats.H_R += 1
+                        If Not CurrentPitcher Is Nothing Then
+                            CurrentPitcher.GameStats.P_ER += 1
+                            CurrentPitcher.GameStats.P_R += 1
+                        End If
+                End Select
+            ' Caught at the base he ran for: S1 gives O2, S2 O3 and S3 OH.
             Case RunnerActionType.CS
                 Out()
                 p.GameStats.H_CS += 1
                 bOnBase = False
+                ria.Result = "O" & "23H".Substring(CInt(startLocation.Substring(1)) - 1, 1)
+            ' Picked off at the base he stood on: S1 gives O1.
             Case RunnerActionType.PickedOff
                 Out()
                 bOnBase = False
+                ria.Result = "O" & startLocation.Substring(1)
         End Select
     End Sub
     ''' <summary>
@@ -734,15 +760,16 @@ Public Class Driver
             Me.CurrentOnThird = playerIn
         End If
 
-        ' Pitches already thrown carry over to the new at-bat. For example, at-bat 5 with "BS" is
-        ' removed, the substitution takes 6, and the new at-bat 7 starts with "BS". CountBalls and
-        ' CountStrikes are left unchanged.
+        ' The open at-bat is removed and its pitches and runner actions carry over to the new
+        ' at-bat. For example, at-bat 5 with "BS" is removed, the substitution takes 6, and the new
+        ' at-bat 7 starts with "BS". CountBalls and CountStrikes are left unchanged.
         Dim pitchSequence As String = ""
+        Dim runnerActions As List(Of RunnerAction) = CurrentGameInningAtBat.RunnerActions
         'The batter substituted before the pitch?
         If CurrentGameInningAtBat.PitchSequence.Length > 0 Then
             pitchSequence = CurrentGameInningAtBat.PitchSequence
-            CurrentGameInning.InningDetails.Remove(CurrentGameInningAtBat)
         End If
+        CurrentGameInning.InningDetails.Remove(CurrentGameInningAtBat)
         Dim giss As New GameInningSubstitution
         CurrentGameInning.InningDetails.Add(giss)
         giss.InID = playerIn.PlayerGUID
@@ -751,6 +778,7 @@ Public Class Driver
         giss.Sequence = CurrentGameSequence
         NextGameInningAtBat()
         CurrentGameInningAtBat.PitchSequence = pitchSequence
+        CurrentGameInningAtBat.RunnerActions = runnerActions
     End Sub
 
     ''' <summary>

@@ -14,8 +14,11 @@ Namespace ScorebookImport.SixFourThree
             ' The serializer for Game also reads the nested types through their XML attributes.
             Dim serializer As New XmlSerializer(GetType(Game))
             textReader = New StreamReader(path)
-            game = serializer.Deserialize(textReader)
-            textReader.Close()
+            Try
+                game = serializer.Deserialize(textReader)
+            Finally
+                textReader.Close()
+            End Try
 
             Return game
         End Function
