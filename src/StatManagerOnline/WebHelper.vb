@@ -60,7 +60,7 @@ Public Class WebHelper
             Dim bstr As IntPtr = IntPtr.Zero
             bstr = Marshal.SecureStringToBSTR(mPassword)
             Dim pwdString As Object = Marshal.PtrToStringBSTR(bstr)
-            pwdString.Replace(pwdString, New String("0"c, pwdString.Length))
+            If pwdString <> "" Then pwdString.Replace(pwdString, New String("0"c, pwdString.Length))
             wr.Headers.Add("Authorization", "Basic " & Convert.ToBase64String(System.Text.Encoding.ASCII.GetBytes(mUserName & ":" & pwdString)))
         End If
 
@@ -202,7 +202,7 @@ Public Class WebHelper
             Dim bstr As IntPtr = IntPtr.Zero
             bstr = Marshal.SecureStringToBSTR(mPassword)
             Dim pwdString As Object = Marshal.PtrToStringBSTR(bstr)
-            pwdString.Replace(pwdString, New String("0"c, pwdString.Length))
+            If pwdString <> "" Then pwdString.Replace(pwdString, New String("0"c, pwdString.Length))
             wr.Headers.Add("Authorization", "Basic " & Convert.ToBase64String(System.Text.Encoding.ASCII.GetBytes(mUserName & ":" & pwdString)))
         End If
 
@@ -294,7 +294,7 @@ Public Class WebHelper
             Dim bstr As IntPtr = IntPtr.Zero
             bstr = Marshal.SecureStringToBSTR(mPassword)
             Dim pwdString As Object = Marshal.PtrToStringBSTR(bstr)
-            pwdString.Replace(pwdString, New String("0"c, pwdString.Length))
+            If pwdString <> "" Then pwdString.Replace(pwdString, New String("0"c, pwdString.Length))
             wr.Headers.Add("Authorization", "Basic " & Convert.ToBase64String(System.Text.Encoding.ASCII.GetBytes(mUserName & ":" & pwdString)))
         End If
 

@@ -113,7 +113,8 @@ Public Class OnlineTests
             Dim f As New frmStatManagerOnline()
             f.Show()
             f.txtUserName.Text = OnlineServer.USER_NAME
-            f.txtPassword.Text = "wrong"
+            ' An empty password is as wrong as any other.
+            f.txtPassword.Text = ""
             f.btnLogin.PerformClick()
             WaitFor(Function() f.lblLogin.Text = "Login Failed.  Please update your username and/or password")
             Assert.Null(mStatMgrOnlineController.TeamList)
@@ -237,6 +238,12 @@ Public Class OnlineTests
             Assert.Equal(OnlineServer.USER_NAME, mStatMgrOnlineController.userName)
             ' The password's "/" comes back whole, so the saved login works.
             WaitFor(Function() mStatMgrOnlineController.LoginStatus = StatMgrOnlineController.StatMgrLoginStatus.LoggedIn)
+            ' An empty password is saved too, and comes back as no password.
+            mStatMgrOnlineController.UpdateUserPwd(OnlineServer.USER_NAME, Secure(""))
+            mStatMgrOnlineController.Dispose()
+            mAppSettings = AppSettings.Load(COMMON_APP_PATH & "\AppSettings.xml")
+            mStatMgrOnlineController = New StatMgrOnlineController()
+            WaitFor(Function() mStatMgrOnlineController.LoginStatus = StatMgrOnlineController.StatMgrLoginStatus.NotSetUp)
         End Using
     End Sub
 
