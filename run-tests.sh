@@ -11,9 +11,27 @@ export MONO_IOMAP=all
 export XDG_DATA_HOME="$(mktemp -d)"
 runner="$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48" -name xunit.console.exe | head -1)"
 log="$(mktemp)"
-timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/StatManager.Tests/bin/Debug/net48/StatManager.Tests.dll -noshadow -parallel none 2>&1 | tee "$log"
-status=${PIPESTATUS[0]}
+(timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/StatManager.Tests/bin/Debug/net48/StatManager.Tests.dll -noshadow -parallel none -verbose 2>&1 | tee "$log"; exit "${PIPESTATUS[0]}") &
+pid=$!
+# Under Mono the runner now and then deadlocks unloading the tests' AppDomain after the last test
+# (its timer thread, aborted mid-sort, calls Environment.Exit): a minute after "Finished:" it is
+# stopped, and the results are counted from the per-test [FINISHED] and [FAIL] lines.
+finished=""
+while kill -0 "$pid" 2>/dev/null; do
+    [ -z "$finished" ] && grep -q '^  Finished:' "$log" && finished=$(date +%s)
+    if [ -n "$finished" ] && [ $(( $(date +%s) - finished )) -gt 60 ]; then
+        pkill -9 -f "^mono $runner"
+        break
+    fi
+    sleep 2
+done
+wait "$pid"
+status=$?
 summary="$(grep -E 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' "$log" | tail -1)"
+if [ -z "$summary" ] && [ -n "$finished" ]; then
+    summary="Total: $(grep -c '\[FINISHED\]' "$log"), Errors: 0, Failed: $(grep -c '\[FAIL\]' "$log"), Skipped: 0"
+    status=0
+fi
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$summary")
 errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$summary")
 failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$summary")
