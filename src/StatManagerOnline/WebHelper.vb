@@ -27,6 +27,13 @@ Public Class WebHelper
         mUserAgent = UserAgent
     End Sub
 
+    ''' <summary>Reads a chunked answer, which has no length (-1), to its end.</summary>
+    Private Shared Function ReadToEnd(ByVal responseStream As Stream) As Byte()
+        Dim ms As New MemoryStream()
+        responseStream.CopyTo(ms)
+        Return ms.ToArray()
+    End Function
+
     Public Function HttpGetFile(url As String) As StatManagerWebResponse
         Dim i As New StatManagerWebResponse
         i.Content = Nothing
@@ -91,12 +98,7 @@ Public Class WebHelper
             br = CInt(wres.ContentLength)
             ReDim buffer(Math.Max(chunk, 0) - 1)
             responseStream = wres.GetResponseStream()
-            If wres.ContentLength < 0 Then
-                ' A chunked answer has no length (-1): it is read to its end.
-                Dim ms As New MemoryStream()
-                responseStream.CopyTo(ms)
-                buffer = ms.ToArray()
-            End If
+            If wres.ContentLength < 0 Then buffer = ReadToEnd(responseStream)
             While offset < wres.ContentLength
                 l = responseStream.Read(buffer, offset, CInt(IIf(br > 4096, 4096, br)))
                 If l = 0 Then
@@ -236,12 +238,7 @@ Public Class WebHelper
             br = CInt(wres.ContentLength)
             ReDim buffer(CInt(((Math.Max(wres.ContentLength, 0) - 1))))
             responseStream = wres.GetResponseStream()
-            If wres.ContentLength < 0 Then
-                ' A chunked answer has no length (-1): it is read to its end.
-                Dim ms As New MemoryStream()
-                responseStream.CopyTo(ms)
-                buffer = ms.ToArray()
-            End If
+            If wres.ContentLength < 0 Then buffer = ReadToEnd(responseStream)
             While offset < wres.ContentLength
                 l = responseStream.Read(buffer, offset, CInt(IIf(br > 2048, 2048, br)))
                 If l = 0 Then
@@ -325,12 +322,7 @@ Public Class WebHelper
             br = CInt(wres.ContentLength)
             ReDim buffer(Math.Max(chunk, 0) - 1)
             responseStream = wres.GetResponseStream()
-            If wres.ContentLength < 0 Then
-                ' A chunked answer has no length (-1): it is read to its end.
-                Dim ms As New MemoryStream()
-                responseStream.CopyTo(ms)
-                buffer = ms.ToArray()
-            End If
+            If wres.ContentLength < 0 Then buffer = ReadToEnd(responseStream)
             While offset < wres.ContentLength
                 l = responseStream.Read(buffer, offset, CInt(IIf(br > 4096, 4096, br)))
                 If l = 0 Then
