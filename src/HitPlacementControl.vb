@@ -72,12 +72,12 @@ Public Class HitPlacementControl
             mItems.SetValuesAbsoluteToActual(Size)
             mItemsSize = Size
         End If
-        If DisplayType = HitPlacementDisplayType.ViewandAddOneOnly Then mItems.m.Clear()
+        If DisplayType = HitPlacementDisplayType.ViewandAddOneOnly Then mItems.Items.Clear()
         Dim item As New HitPlacementItem
         item.X = x
         item.Y = y
         item.Type = mAddType
-        mItems.m.Add(item)
+        mItems.Items.Add(item)
         AddItemCancel()
         Invalidate()
         RaiseEvent ItemAdded()
@@ -96,13 +96,13 @@ Public Class HitPlacementControl
             mItems.SetValuesAbsoluteToActual(Size)
             mItemsSize = Size
         End If
-        mItems.m.Remove(mItems.m.FirstOrDefault(Function(i) Math.Abs(i.X - x) <= 5 AndAlso Math.Abs(i.Y - y) <= 5))
+        mItems.Items.Remove(mItems.Items.FirstOrDefault(Function(i) Math.Abs(i.X - x) <= 5 AndAlso Math.Abs(i.Y - y) <= 5))
         Invalidate()
     End Sub
 
     Protected Overrides Sub OnResize(ByVal e As EventArgs)
         MyBase.OnResize(e)
-        If Not mItems.IsAbsolute AndAlso mItems.m.Count > 0 AndAlso mItemsSize.Width > 0 AndAlso mItemsSize.Height > 0 AndAlso mItemsSize <> Size Then
+        If Not mItems.IsAbsolute AndAlso mItems.Items.Count > 0 AndAlso mItemsSize.Width > 0 AndAlso mItemsSize.Height > 0 AndAlso mItemsSize <> Size Then
             mItems.SetValuesActualToAbsolute(mItemsSize)
             mItems.SetValuesAbsoluteToActual(Size)
         End If
@@ -119,7 +119,7 @@ Public Class HitPlacementControl
             fx = Width / Global.StatManager.HitPlacementItems.AbsoluteSize.Width
             fy = Height / Global.StatManager.HitPlacementItems.AbsoluteSize.Height
         End If
-        For Each item As HitPlacementItem In mItems.m
+        For Each item As HitPlacementItem In mItems.Items
             Dim x As Integer = CInt(item.X * fx), y As Integer = CInt(item.Y * fy)
             Dim r As New Rectangle(x - 4, y - 4, 9, 9)
             Select Case item.Type

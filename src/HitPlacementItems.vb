@@ -6,7 +6,7 @@
 ''' </summary>
 Public Class HitPlacementItems
     Public Shared ReadOnly AbsoluteSize As New Size(1000, 1000)
-    Public m As New List(Of HitPlacementItem)
+    Public Items As New List(Of HitPlacementItem)
     Private mIsAbsolute As Boolean
 
     Public Sub New()
@@ -23,7 +23,7 @@ Public Class HitPlacementItems
                 item.X = x
                 item.Y = y
                 item.Type = CType(t, HitPlacementItem.HitPlacementType)
-                m.Add(item)
+                Items.Add(item)
             End If
         Next
     End Sub
@@ -36,7 +36,7 @@ Public Class HitPlacementItems
 
     Public ReadOnly Property HitPlacementDataString() As String
         Get
-            Return String.Join(";", m.Select(Function(i) i.X & "," & i.Y & "," & CInt(i.Type)))
+            Return String.Join(";", Items.Select(Function(i) i.X & "," & i.Y & "," & CInt(i.Type)))
         End Get
     End Property
 
@@ -55,7 +55,7 @@ Public Class HitPlacementItems
     End Sub
 
     Private Sub Scale(ByVal fx As Double, ByVal fy As Double)
-        For Each item As HitPlacementItem In m
+        For Each item As HitPlacementItem In Items
             item.X = CInt(Math.Round(item.X * fx))
             item.Y = CInt(Math.Round(item.Y * fy))
         Next

@@ -299,7 +299,7 @@ Public Class frmScorebookImport
         End If
 
         ' mHitResult and mBatterActionType come from the fielding recorder.
-        sd.BatterAction(mHitResult, Me.HitPlacementControl1.HitPlacementItems.m(0).X, Me.HitPlacementControl1.HitPlacementItems.m(0).Y, mBatterActionType, batter, firstRunner, secondRunner, thirdRunner)
+        sd.BatterAction(mHitResult, Me.HitPlacementControl1.HitPlacementItems.Items(0).X, Me.HitPlacementControl1.HitPlacementItems.Items(0).Y, mBatterActionType, batter, firstRunner, secondRunner, thirdRunner)
         UpdateVals()
 
 
@@ -401,7 +401,7 @@ Public Class frmScorebookImport
 
         ' Only the first placement item is used. ClearItems at the start ensures that index 0 is
         ' the one just placed.
-        sd.BatterAction(mHitResult, Me.HitPlacementControl1.HitPlacementItems.m(0).X, Me.HitPlacementControl1.HitPlacementItems.m(0).Y, mBatterActionType, batter, firstRunner, secondRunner, thirdRunner)
+        sd.BatterAction(mHitResult, Me.HitPlacementControl1.HitPlacementItems.Items(0).X, Me.HitPlacementControl1.HitPlacementItems.Items(0).Y, mBatterActionType, batter, firstRunner, secondRunner, thirdRunner)
         UpdateVals()
 
 

@@ -82,7 +82,7 @@ Public Class GameStatsTests
         Choose(f.cmbGame, 2)
         Choose(f.cmbPlayer, 10)
         Assert.Equal({"2", "5"}, {f.txtHR.Text, f.txtRBI.Text})
-        Dim hit As HitPlacementItem = f.HitPlacementControl1.HitPlacementItems.m.Single()
+        Dim hit As HitPlacementItem = f.HitPlacementControl1.HitPlacementItems.Items.Single()
         Assert.Equal({155, 62}, {hit.X, hit.Y})
         f.HitPlacementControl1.RemoveItemAt(158, 60)
         f.Close()
@@ -148,13 +148,13 @@ Public Class GameStatsRulesTests
     Public Sub HitPlacementStringAndScaling()
         Dim items As New HitPlacementItems("100,200,2;bad;1,2;300,x,1;500,500,1")
         Assert.Equal("100,200,2;500,500,1", items.HitPlacementDataString)
-        Assert.Equal(HitPlacementItem.HitPlacementType.FlyBall, items.m(0).Type)
+        Assert.Equal(HitPlacementItem.HitPlacementType.FlyBall, items.Items(0).Type)
         items.SetValuesAbsoluteToActual(New Size(310, 250))
         items.SetValuesAbsoluteToActual(New Size(310, 250))
-        Assert.Equal({31, 50, 155, 125}, {items.m(0).X, items.m(0).Y, items.m(1).X, items.m(1).Y})
+        Assert.Equal({31, 50, 155, 125}, {items.Items(0).X, items.Items(0).Y, items.Items(1).X, items.Items(1).Y})
         items.SetValuesActualToAbsolute(New Size(310, 250))
         Assert.Equal("100,200,2;500,500,1", items.HitPlacementDataString)
-        Assert.Empty(New HitPlacementItems("").m)
+        Assert.Empty(New HitPlacementItems("").Items)
     End Sub
 
     <Fact>
