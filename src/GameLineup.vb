@@ -95,7 +95,7 @@ Public Class GameLineup
     ''' <summary>
     ''' Copies every lineup value from gl into this entry, but the copy is never marked as existing.
     ''' </summary>
-    Public Sub CopyForm(ByVal gl As GameLineup)
+    Public Sub CopyFrom(ByVal gl As GameLineup)
         With gl
             Me.BatOrder = .BatOrder
             ' Forced to False rather than taken from gl, so a copy of an existing entry is still

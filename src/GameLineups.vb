@@ -551,7 +551,7 @@ Public Class GameLineups
 
             If oldItem.BatOrder > 0 OrElse oldItem.Position <> "" Then
                 newItem = New GameLineup
-                newItem.CopyForm(oldItem)
+                newItem.CopyFrom(oldItem)
                 newItem.Inning = newInn
 
                 mItems.Add(newItem)
