@@ -150,7 +150,6 @@ Public Class GameLineups
             lItems.Add(line)
 
         Next
-        Dim comparer As New GameLineupDetailByInningComparer
 
         If Not lItems Is Nothing Then
             ' Sorts by the first-inning batting order.
