@@ -150,7 +150,6 @@ Public Class GameLineups
             lItems.Add(line)
 
         Next
-        Dim comparer As New GameLineupDetailByInningComparer
 
         If Not lItems Is Nothing Then
             ' Sorts by the first-inning batting order.
@@ -551,7 +550,7 @@ Public Class GameLineups
 
             If oldItem.BatOrder > 0 OrElse oldItem.Position <> "" Then
                 newItem = New GameLineup
-                newItem.CopyForm(oldItem)
+                newItem.CopyFrom(oldItem)
                 newItem.Inning = newInn
 
                 mItems.Add(newItem)
