@@ -16,8 +16,8 @@ Public Class FieldingRecorder
         ' 35-high label it is 412 by 412.
         pnlfield.Height = Me.Height - lblFieldValues.Height
         pnlfield.Width = pnlfield.Height
-        Dim fieldWidth As Integer = CInt(pnlfield.Width())
-        Dim fieldHeight As Integer = CInt(pnlfield.Height())
+        Dim fieldWidth As Integer = pnlfield.Width()
+        Dim fieldHeight As Integer = pnlfield.Height()
 
         ' Positions are fractions of the panel so the buttons follow the stretched diamond image.
         ' For btn1 at 412: 0.46 * 412 = 189.52, which becomes 190.

@@ -380,7 +380,7 @@ Public Class Driver
         ' Half-innings 3 and 4 both give inning 2.
         CurrentGameInning.Inning = (CurrentInning + 1) \ 2
         ' IIf returns a boxed Boolean. CInt(True) is -1 and CInt(False) is 0.
-        CurrentGameInning.Top = CInt(IIf(CInt(CurrentInning Mod 2) = 1, True, False))
+        CurrentGameInning.Top = CInt(IIf(CurrentInning Mod 2 = 1, True, False))
         NextGameInningAtBat()
     End Sub
 
