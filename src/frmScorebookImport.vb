@@ -9,12 +9,12 @@ Public Class frmScorebookImport
     Private Sub btnOpenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenFile.Click
         If Me.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
-        Dim x As SixFourThreeSerializer = New SixFourThreeSerializer
+        Dim serializer As SixFourThreeSerializer = New SixFourThreeSerializer
 
         If Not String.IsNullOrEmpty(OpenFileDialog1.FileName) Then
             Dim g As ScorebookImport.SixFourThree.Game
             Try
-                g = x.Deserialize(OpenFileDialog1.FileName)
+                g = serializer.Deserialize(OpenFileDialog1.FileName)
             Catch ex As Exception
                 MsgBox("Error!  File cannot be opened.  It is not a valid 6-4-3 file.", MsgBoxStyle.Critical)
                 Exit Sub
@@ -203,13 +203,13 @@ Public Class frmScorebookImport
         ' The log is rebuilt from scratch on every refresh, so it always matches sd.Game.
         Me.lstActions.Items.Clear()
 
-        For Each xx As GameInning In sd.Game.GameInnings
+        For Each inning As GameInning In sd.Game.GameInnings
             ' The inning header reads, for example, "Inn3T" for the top of the third or "Inn3B"
             ' for the bottom.
-            Me.lstActions.Items.Add("Inn" & CStr(xx.Inning) & IIf(xx.Top, "T", "B"))
-            If Not xx.InningDetails Is Nothing Then
-                For Each y As GameInningDetail In xx.InningDetails
-                    Me.lstActions.Items.Add(y.ToActionString)
+            Me.lstActions.Items.Add("Inn" & CStr(inning.Inning) & IIf(inning.Top, "T", "B"))
+            If Not inning.InningDetails Is Nothing Then
+                For Each detail As GameInningDetail In inning.InningDetails
+                    Me.lstActions.Items.Add(detail.ToActionString)
                 Next
 
             End If
@@ -563,10 +563,10 @@ Public Class frmScorebookImport
 
     Private Sub btnHomeTeamLineup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHomeTeamLineup.Click
         ' Keeps the lineup last shown in mLineupData.
-        Dim xx As LineupData = sd.GetLineupData
-        mLineupData = xx
+        Dim lineup As LineupData = sd.GetLineupData
+        mLineupData = lineup
 
-        Me.GameLineupData1.SetData(xx.HomeStartingLineup)
+        Me.GameLineupData1.SetData(lineup.HomeStartingLineup)
     End Sub
 
     Private Sub btnSubstitute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubstitute.Click
@@ -579,10 +579,10 @@ Public Class frmScorebookImport
     End Sub
 
     Private Sub btnVisitorLineup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVisitorLineup.Click
-        Dim xx As LineupData = sd.GetLineupData
-        mLineupData = xx
+        Dim lineup As LineupData = sd.GetLineupData
+        mLineupData = lineup
 
-        Me.GameLineupData1.SetData(xx.VisitorStartingLineup)
+        Me.GameLineupData1.SetData(lineup.VisitorStartingLineup)
     End Sub
 
 
