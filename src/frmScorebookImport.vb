@@ -593,9 +593,7 @@ Public Class frmScorebookImport
         Me.pnlLineup.Dock = DockStyle.Fill
         ShowPanel(pnlLineup)
 
-        Dim xx As LineupData = sd.GetLineupData
-
-        Me.GameLineupData1.SetData(xx.HomeStartingLineup)
+        Me.GameLineupData1.SetData(sd.GetLineupData().HomeStartingLineup)
     End Sub
 
     Private Sub GameLineupData1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GameLineupData1.Load
