@@ -343,7 +343,7 @@ Public Class Driver
     Public Sub NextInning()
         'Setup the next inning
         Dim po As List(Of Player)
-        Dim bh As Player = CType(mNextInningFirstBatter, Player)
+        Dim firstBatter As Player = CType(mNextInningFirstBatter, Player)
         ' This runs before CurrentInning changes, so it reads the order of the team that just
         ' batted. It stores the player after its last batter as that team's next leadoff.
         mNextInningFirstBatter = FindNextBatter()
@@ -356,7 +356,7 @@ Public Class Driver
         CurrentOnFirst = Nothing
         CurrentOnSecond = Nothing
         CurrentOnThird = Nothing
-        CurrentBatter = bh
+        CurrentBatter = firstBatter
         If (CurrentInning Mod 2 = 1) Then
             po = CurrentHomePosition
         Else
@@ -770,12 +770,12 @@ Public Class Driver
             pitchSequence = CurrentGameInningAtBat.PitchSequence
         End If
         CurrentGameInning.InningDetails.Remove(CurrentGameInningAtBat)
-        Dim giss As New GameInningSubstitution
-        CurrentGameInning.InningDetails.Add(giss)
-        giss.InID = playerIn.PlayerGUID
-        giss.OutID = playerOut.PlayerGUID
+        Dim substitution As New GameInningSubstitution
+        CurrentGameInning.InningDetails.Add(substitution)
+        substitution.InID = playerIn.PlayerGUID
+        substitution.OutID = playerOut.PlayerGUID
         CurrentGameSequence += 1
-        giss.Sequence = CurrentGameSequence
+        substitution.Sequence = CurrentGameSequence
         NextGameInningAtBat()
         CurrentGameInningAtBat.PitchSequence = pitchSequence
         CurrentGameInningAtBat.RunnerActions = runnerActions
