@@ -57,8 +57,7 @@ Namespace ScorebookImport.SixFourThree
 
                 ' DayOfGame is read as four year digits, two month digits and two day digits. A
                 ' shorter or non-numeric value throws here.
-                Dim ret As New DateTime(DayOfGame.Substring(0, 4), DayOfGame.Substring(4, 2), DayOfGame.Substring(6, 2))
-                Return ret
+                Return New DateTime(DayOfGame.Substring(0, 4), DayOfGame.Substring(4, 2), DayOfGame.Substring(6, 2))
             End Get
         End Property
 
