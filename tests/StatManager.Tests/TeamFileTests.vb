@@ -1,7 +1,7 @@
 Imports VistaDB.Provider
 
 ''' <summary>
-''' J2, J3, J8 and J14: opening, creating and setting up a team file, custom field names, and
+''' Opening, creating and setting up a team file, custom field names, and
 ''' Module1's team-file calls.
 ''' </summary>
 Public Class TeamFileTests
