@@ -300,7 +300,7 @@ Public Module Module1
             db.AddToXmlTransferList("Stats")
             db.AddToXmlTransferList("TeamInfo")
 
-            db.ImportXml(xmlFile, CType(0, VistaDBXmlReadMode), False)
+            db.ImportXml(xmlFile, VistaDBXmlReadMode.DataOnly, False)
             db.Close()
         End Using
     End Sub
@@ -330,7 +330,7 @@ Public Module Module1
             db.AddToXmlTransferList("Stats")
             db.AddToXmlTransferList("TeamInfo")
 
-            db.ExportXml(fileName, CType(0, VistaDBXmlWriteMode))
+            db.ExportXml(fileName, VistaDBXmlWriteMode.All)
 
             db.Close()
         End Using
