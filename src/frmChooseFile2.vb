@@ -101,10 +101,10 @@ Public Class frmChooseFile2
         ' With no last file, the sample database is copied into Documents if it is not already
         ' there. LastFile1 points to it even if the copy did not happen.
         If arr(0) = "" Then
-            Dim s As String = System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\" & "sample.vdb3"
+            Dim s As String = System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\" & SAMPLE_DB_FILE
             If Not System.IO.File.Exists(s) Then
-                If System.IO.File.Exists(COMMON_APP_PATH & "\" & "sample.vdb3") Then
-                    System.IO.File.Copy(COMMON_APP_PATH & "\" & "sample.vdb3", s)
+                If System.IO.File.Exists(COMMON_APP_PATH & "\" & SAMPLE_DB_FILE) Then
+                    System.IO.File.Copy(COMMON_APP_PATH & "\" & SAMPLE_DB_FILE, s)
 
                 End If
 
@@ -149,7 +149,7 @@ Public Class frmChooseFile2
 
         ' arr(0) still holds the value read before the sample was assigned, so an empty first slot
         ' ends up here.
-        If c = "" Then c = "sample.vdb3"
+        If c = "" Then c = SAMPLE_DB_FILE
 
 
         btnOpenLastUsed.Text = "Last Used File (" & c & ")"
