@@ -32,11 +32,11 @@ Public Module Module1
     ''' </summary>
     Public Sub FixAllGameStats()
 
-        Dim wasConnectionOpen As Object = False
+        Dim wasClosed As Object = False
         Try
             If DBConnection.State = ConnectionState.Closed Then
                 DBConnection.Open()
-                wasConnectionOpen = True
+                wasClosed = True
             End If
             Dim cmd As New VistaDBCommand("select ga_id from games", DBConnection)
             Using gameReader As VistaDBDataReader = cmd.ExecuteReader()
@@ -47,7 +47,7 @@ Public Module Module1
         Catch ex As Exception
 
         End Try
-        If wasConnectionOpen = True Then
+        If wasClosed = True Then
             DBConnection.Close()
         End If
     End Sub
@@ -341,10 +341,10 @@ Public Module Module1
     ''' string leaves the file unchanged. Trim lets padded values still match.
     ''' </summary>
     Public Sub UpdateDBVersion(ByVal dbc As VistaDBConnection)
-        Dim wasOpen As Boolean = False
+        Dim wasClosed As Boolean = False
         ' The connection is closed at the end only when this method opened it.
         If dbc.State <> ConnectionState.Open Then
-            wasOpen = True
+            wasClosed = True
             dbc.Open()
         End If
         Dim vstr = "Select ti_value from TEAMINFO where ti_name='DBVersion'"
@@ -373,7 +373,7 @@ Public Module Module1
             Dim cmd As New VistaDBCommand(My.Resources.update_db_4_0, dbc)
             cmd.ExecuteScalar()
         End If
-        If wasOpen Then
+        If wasClosed Then
             dbc.Close()
         End If
     End Sub
