@@ -211,8 +211,7 @@ Public Module Module1
             ' A team without a GUID gets one once and it is written back, so later opens keep the
             ' same value.
             If String.IsNullOrEmpty(tinfo.TeamGUID) Then
-                Dim NewGuid = Guid.NewGuid()
-                tinfo.TeamGUID = NewGuid.ToString()
+                tinfo.TeamGUID = Guid.NewGuid().ToString()
                 tinfo.Update()
             End If
 
@@ -347,8 +346,7 @@ Public Module Module1
             wasClosed = True
             dbc.Open()
         End If
-        Dim vstr = "Select ti_value from TEAMINFO where ti_name='DBVersion'"
-        Dim vstrCmd As New VistaDBCommand(vstr, dbc)
+        Dim vstrCmd As New VistaDBCommand("Select ti_value from TEAMINFO where ti_name='DBVersion'", dbc)
         Dim team_var As String = CStr(vstrCmd.ExecuteScalar())
         If team_var.Trim = "1.1" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_1_1, dbc)
