@@ -347,27 +347,27 @@ Public Module Module1
             dbc.Open()
         End If
         Dim vstrCmd As New VistaDBCommand("Select ti_value from TEAMINFO where ti_name='DBVersion'", dbc)
-        Dim team_var As String = CStr(vstrCmd.ExecuteScalar())
-        If team_var.Trim = "1.1" Then
+        Dim dbVersion As String = CStr(vstrCmd.ExecuteScalar())
+        If dbVersion.Trim = "1.1" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_1_1, dbc)
             cmd.ExecuteScalar()
-        ElseIf team_var.Trim = "1.2" Then
+        ElseIf dbVersion.Trim = "1.2" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_1_2, dbc)
             cmd.ExecuteScalar()
-        ElseIf team_var.Trim = "1.3" Then
+        ElseIf dbVersion.Trim = "1.3" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_1_3, dbc)
             cmd.ExecuteScalar()
 
-        ElseIf team_var.Trim = "2.0" Then
+        ElseIf dbVersion.Trim = "2.0" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_2_0, dbc)
             cmd.ExecuteScalar()
-        ElseIf team_var.Trim = "2.1" Then
+        ElseIf dbVersion.Trim = "2.1" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_2_1, dbc)
             cmd.ExecuteScalar()
-        ElseIf team_var.Trim = "3.0" Then
+        ElseIf dbVersion.Trim = "3.0" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_3_0, dbc)
             cmd.ExecuteScalar()
-        ElseIf team_var.Trim = "4.0" Then
+        ElseIf dbVersion.Trim = "4.0" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_4_0, dbc)
             cmd.ExecuteScalar()
         End If
