@@ -139,7 +139,7 @@ Public Class frmCustomFields
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
         Close()
     End Sub
-    Private Sub KryptonTextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBatting5.TextChanged
+    Private Sub txtBatting5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBatting5.TextChanged
 
     End Sub
     ''' <summary>
