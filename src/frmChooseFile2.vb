@@ -251,8 +251,7 @@ Public Class frmChooseFile2
             If My.Computer.FileSystem.FileExists(FileToOpen) Then
                 Try
                     'We want to see if the team file opens.
-                    Dim success As Boolean = OpenTeamFile(FileToOpen)
-                    If success = False Then Return -1
+                    If OpenTeamFile(FileToOpen) = False Then Return -1
 
                 Catch ex As Exception
                     LogException(ex, "Exception in OpenTeamFile")
@@ -291,9 +290,8 @@ Public Class frmChooseFile2
         pnlOpenFile.Dock = DockStyle.Fill
     End Sub
     Private Sub btnCreateNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCreateNew.Click
-        Dim result As Integer = OpenFile(OpenTypes.NewFile, "")
         ' The wizard runs only after the new database was created and opened.
-        If result = 0 Then
+        If OpenFile(OpenTypes.NewFile, "") = 0 Then
             frmMain.ShowCreateNewFileWizard()
 
         End If
