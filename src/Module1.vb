@@ -32,11 +32,11 @@ Public Module Module1
     ''' </summary>
     Public Sub FixAllGameStats()
 
-        Dim wasConnectionOpen As Object = False
+        Dim wasClosed As Object = False
         Try
             If DBConnection.State = ConnectionState.Closed Then
                 DBConnection.Open()
-                wasConnectionOpen = True
+                wasClosed = True
             End If
             Dim cmd As New VistaDBCommand("select ga_id from games", DBConnection)
             Using gameReader As VistaDBDataReader = cmd.ExecuteReader()
@@ -47,7 +47,7 @@ Public Module Module1
         Catch ex As Exception
 
         End Try
-        If wasConnectionOpen = True Then
+        If wasClosed = True Then
             DBConnection.Close()
         End If
     End Sub
@@ -211,8 +211,7 @@ Public Module Module1
             ' A team without a GUID gets one once and it is written back, so later opens keep the
             ' same value.
             If String.IsNullOrEmpty(tinfo.TeamGUID) Then
-                Dim NewGuid = Guid.NewGuid()
-                tinfo.TeamGUID = NewGuid.ToString()
+                tinfo.TeamGUID = Guid.NewGuid().ToString()
                 tinfo.Update()
             End If
 
@@ -300,7 +299,7 @@ Public Module Module1
             db.AddToXmlTransferList("Stats")
             db.AddToXmlTransferList("TeamInfo")
 
-            db.ImportXml(xmlFile, CType(0, VistaDBXmlReadMode), False)
+            db.ImportXml(xmlFile, VistaDBXmlReadMode.DataOnly, False)
             db.Close()
         End Using
     End Sub
@@ -330,7 +329,7 @@ Public Module Module1
             db.AddToXmlTransferList("Stats")
             db.AddToXmlTransferList("TeamInfo")
 
-            db.ExportXml(fileName, CType(0, VistaDBXmlWriteMode))
+            db.ExportXml(fileName, VistaDBXmlWriteMode.All)
 
             db.Close()
         End Using
@@ -341,39 +340,38 @@ Public Module Module1
     ''' string leaves the file unchanged. Trim lets padded values still match.
     ''' </summary>
     Public Sub UpdateDBVersion(ByVal dbc As VistaDBConnection)
-        Dim wasOpen As Boolean = False
+        Dim wasClosed As Boolean = False
         ' The connection is closed at the end only when this method opened it.
         If dbc.State <> ConnectionState.Open Then
-            wasOpen = True
+            wasClosed = True
             dbc.Open()
         End If
-        Dim vstr = "Select ti_value from TEAMINFO where ti_name='DBVersion'"
-        Dim vstrCmd As New VistaDBCommand(vstr, dbc)
-        Dim team_var As String = CStr(vstrCmd.ExecuteScalar())
-        If team_var.Trim = "1.1" Then
+        Dim vstrCmd As New VistaDBCommand("Select ti_value from TEAMINFO where ti_name='DBVersion'", dbc)
+        Dim dbVersion As String = CStr(vstrCmd.ExecuteScalar())
+        If dbVersion.Trim = "1.1" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_1_1, dbc)
             cmd.ExecuteScalar()
-        ElseIf team_var.Trim = "1.2" Then
+        ElseIf dbVersion.Trim = "1.2" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_1_2, dbc)
             cmd.ExecuteScalar()
-        ElseIf team_var.Trim = "1.3" Then
+        ElseIf dbVersion.Trim = "1.3" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_1_3, dbc)
             cmd.ExecuteScalar()
 
-        ElseIf team_var.Trim = "2.0" Then
+        ElseIf dbVersion.Trim = "2.0" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_2_0, dbc)
             cmd.ExecuteScalar()
-        ElseIf team_var.Trim = "2.1" Then
+        ElseIf dbVersion.Trim = "2.1" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_2_1, dbc)
             cmd.ExecuteScalar()
-        ElseIf team_var.Trim = "3.0" Then
+        ElseIf dbVersion.Trim = "3.0" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_3_0, dbc)
             cmd.ExecuteScalar()
-        ElseIf team_var.Trim = "4.0" Then
+        ElseIf dbVersion.Trim = "4.0" Then
             Dim cmd As New VistaDBCommand(My.Resources.update_db_4_0, dbc)
             cmd.ExecuteScalar()
         End If
-        If wasOpen Then
+        If wasClosed Then
             dbc.Close()
         End If
     End Sub
