@@ -1,6 +1,6 @@
 ' WebServer: a local stand-in for two outside hosts the program calls, the online team-file
 ' backup service (StatManagerOnline: http://www.teambackup.example/BackupAPI/...) and the update
-' site (http://www.teamscorebook.example/updates/update.xml and the setup file it names). It is
+' site (http://www.scorebook.example/updates/update.xml and the setup file it names). It is
 ' not the real service. The program reaches it through http_proxy=http://127.0.0.1:PORT, so each
 ' request arrives with the outside host's absolute URI; routes are chosen by path alone.
 '

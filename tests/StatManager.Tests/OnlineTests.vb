@@ -36,7 +36,7 @@ Public Class OnlineServer
 End Class
 
 ''' <summary>
-''' Stat Manager Online (J12) and Check for Updates (J13) through the program's own classes
+''' Stat Manager Online and Check for Updates through the program's own classes
 ''' against the stand-in server.
 ''' </summary>
 Public Class OnlineTests
