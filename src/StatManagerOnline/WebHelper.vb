@@ -142,9 +142,9 @@ Public Class WebHelper
         '-----------------------------------------------
         Dim data As System.IO.Stream = New MemoryStream()
 
-        Dim boundaryBytes As Byte() = System.Text.Encoding.ASCII.GetBytes(Convert.ToString(ControlChars.CrLf & "--") & boundary & ControlChars.CrLf)
-        Dim closingBytes As Byte() = System.Text.Encoding.ASCII.GetBytes(Convert.ToString(ControlChars.CrLf & "--") & boundary & "--" & ControlChars.CrLf)
-        Dim formDataTemplate As String = Convert.ToString(ControlChars.CrLf + "--") & boundary & Convert.ToString(ControlChars.CrLf & "Content-Disposition: form-data; name=""{0}"";") & Convert.ToString(ControlChars.CrLf & ControlChars.CrLf) & "{1}"
+        Dim boundaryBytes As Byte() = System.Text.Encoding.ASCII.GetBytes(ControlChars.CrLf & "--" & boundary & ControlChars.CrLf)
+        Dim closingBytes As Byte() = System.Text.Encoding.ASCII.GetBytes(ControlChars.CrLf & "--" & boundary & "--" & ControlChars.CrLf)
+        Dim formDataTemplate As String = ControlChars.CrLf + "--" & boundary & ControlChars.CrLf & "Content-Disposition: form-data; name=""{0}"";" & ControlChars.CrLf & ControlChars.CrLf & "{1}"
         If Not (nvc Is Nothing) Then
             For Each key As String In nvc.Keys
                 Dim formitem As String = String.Format(formDataTemplate, key, nvc(key))
