@@ -1,10 +1,10 @@
 Imports System.Threading
 
 Public Class frmCheckUpdate
-    Dim checker As UpdateChecker.UpdateInformation
+    Dim updateInfo As UpdateChecker.UpdateInformation
     Private WithEvents myUpdateChecker As UpdateChecker
     Private t As System.Threading.Thread
-    Private Sub KryptonLabel2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles lblCurrentVersion.Paint
+    Private Sub lblCurrentVersion_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles lblCurrentVersion.Paint
 
     End Sub
 
@@ -23,10 +23,10 @@ Public Class frmCheckUpdate
     Private Sub frmCheckUpdate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         myUpdateChecker = mUpdateChecker
         Try
-            checker = myUpdateChecker.CheckForUpdate("http://www.scorebook.example/updates/update.xml")
+            updateInfo = myUpdateChecker.CheckForUpdate("http://www.scorebook.example/updates/update.xml")
             lblCurrentVersion.Text = String.Format("{0}", My.Application.Info.Version.ToString)
-            lblAvailableVersion.Text = checker.Version
-            If checker.Version.Trim <> My.Application.Info.Version.ToString.Trim Then
+            lblAvailableVersion.Text = updateInfo.Version
+            If updateInfo.Version.Trim <> My.Application.Info.Version.ToString.Trim Then
                 btnDownload.Visible = True
             Else
                 lblCurrent.Visible = True
