@@ -106,7 +106,7 @@ Public Class frmStatManagerOnline
         End If
     End Sub
 
-    Private Sub KryptonLinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblLink.LinkClicked
+    Private Sub lblLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblLink.LinkClicked
         System.Diagnostics.Process.Start("http://www.teamscoresync.example")
     End Sub
 
@@ -114,12 +114,12 @@ Public Class frmStatManagerOnline
         If Not String.Equals(txtPassword.Text, "DfltStr") Then
             ' The typed password goes into a SecureString, and the text box is then overwritten so
             ' the plain text is not kept there.
-            Dim m_s As New System.Security.SecureString
+            Dim securePassword As New System.Security.SecureString
             For i As Integer = 0 To txtPassword.Text.Length - 1
-                m_s.AppendChar(txtPassword.Text.Chars(i))
+                securePassword.AppendChar(txtPassword.Text.Chars(i))
             Next
             txtPassword.Text = "DfltStr"
-            mStatMgrOnlineController.UpdateUserPwd(txtUserName.Text, m_s)
+            mStatMgrOnlineController.UpdateUserPwd(txtUserName.Text, securePassword)
             ' This label is set after RetryLogin, so a status event raised during the retry can
             ' overwrite it.
             mStatMgrOnlineController.RetryLogin()
