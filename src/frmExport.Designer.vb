@@ -24,7 +24,7 @@ Partial Class frmExport
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmExport))
         Me.KryptonPanel1 = New ComponentFactory.Krypton.Toolkit.KryptonPanel()
-        Me.btnRefresh = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.btnSave = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.KryptonPanel2 = New ComponentFactory.Krypton.Toolkit.KryptonPanel()
         Me.pnlFields = New ComponentFactory.Krypton.Toolkit.KryptonGroupBox()
         Me.pnlExportFields = New System.Windows.Forms.FlowLayoutPanel()
@@ -47,21 +47,21 @@ Partial Class frmExport
         '
         'KryptonPanel1
         '
-        Me.KryptonPanel1.Controls.Add(Me.btnRefresh)
+        Me.KryptonPanel1.Controls.Add(Me.btnSave)
         Me.KryptonPanel1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.KryptonPanel1.Location = New System.Drawing.Point(0, 319)
         Me.KryptonPanel1.Name = "KryptonPanel1"
         Me.KryptonPanel1.Size = New System.Drawing.Size(519, 42)
         Me.KryptonPanel1.TabIndex = 0
         '
-        'btnRefresh
+        'btnSave
         '
-        Me.btnRefresh.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnRefresh.Location = New System.Drawing.Point(417, 6)
-        Me.btnRefresh.Name = "btnRefresh"
-        Me.btnRefresh.Size = New System.Drawing.Size(90, 24)
-        Me.btnRefresh.TabIndex = 1
-        Me.btnRefresh.Values.Text = "Save"
+        Me.btnSave.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnSave.Location = New System.Drawing.Point(417, 6)
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(90, 24)
+        Me.btnSave.TabIndex = 1
+        Me.btnSave.Values.Text = "Save"
         '
         'KryptonPanel2
         '
@@ -157,7 +157,7 @@ Partial Class frmExport
     Friend WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
     Friend WithEvents KryptonPanel2 As ComponentFactory.Krypton.Toolkit.KryptonPanel
     Friend WithEvents pnlFields As ComponentFactory.Krypton.Toolkit.KryptonGroupBox
-    Friend WithEvents btnRefresh As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnSave As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents pnlExportFields As FlowLayoutPanel
     Friend WithEvents KryptonPanel3 As ComponentFactory.Krypton.Toolkit.KryptonPanel
     Friend WithEvents cmbData As ComponentFactory.Krypton.Toolkit.KryptonComboBox

@@ -62,7 +62,7 @@ Public Class frmExport
         End Get
     End Property
 
-    Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Me.SaveFileDialog1.FileName = ""
         Me.SaveFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
         Me.SaveFileDialog1.ShowDialog()

@@ -19,7 +19,7 @@ Public Class ExportTests
                                         CType(field("openSaveButton"), Button).PerformClick()
                                     End Sub
             answer.Start()
-            f.btnRefresh.PerformClick()
+            f.btnSave.PerformClick()
         End Using
     End Sub
 
