@@ -122,7 +122,7 @@ Public Class frmExport
         Me.mExportData.ExportToCSV(Me.SaveFileDialog1.FileName, mBusObj)
     End Sub
 
-    Private Sub KryptonComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbData.SelectedIndexChanged
+    Private Sub cmbData_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbData.SelectedIndexChanged
         ChangeExportData()
     End Sub
 
