@@ -167,7 +167,7 @@ Public Class frmExport
             mCheckBox.Values.Text = mItem.DisplayName
             ' Set before the handler is attached, so this initial tick does not call SetItemValue.
             mCheckBox.Checked = True
-            AddHandler CType(mCheckBox, KryptonCheckBox).CheckedChanged, AddressOf ExportCheckBox_Changed
+            AddHandler mCheckBox.CheckedChanged, AddressOf ExportCheckBox_Changed
             Me.pnlExportFields.Controls.Add(mCheckBox)
         Next
 
