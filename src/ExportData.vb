@@ -15,10 +15,7 @@ Public Class ExportData
         mObjectType = objType
         Dim mi() As System.Reflection.MemberInfo
         mi = objType.GetProperties
-        Dim exAttr As Object
         For Each m As System.Reflection.MemberInfo In mi
-            Dim e As New Exportable("", "", "")
-            exAttr = New Object
             ' Each Exportable attribute on a property, inherited ones included, adds one column;
             ' other attributes are passed over.
             For Each attr As Object In m.GetCustomAttributes(GetType(Exportable), True)
