@@ -52,9 +52,9 @@ Partial Public Class frmTeamStats
     ''' the child form manager instead of being shown here.
     ''' </summary>
     Private Sub ContextMenuItemClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim lFormName As String = CStr(DirectCast(sender, KryptonContextMenuItem).Tag)
+        Dim lReportFileName As String = CStr(DirectCast(sender, KryptonContextMenuItem).Tag)
 
-        Dim lReport As Report = mReports.GetReportByFileName(lFormName)
+        Dim lReport As Report = mReports.GetReportByFileName(lReportFileName)
         Dim lFrm As New frmReportViewer(lReport)
         mChildFormManager.AddChildForm(lFrm)
     End Sub
