@@ -90,13 +90,13 @@ Public Class ExportData
                 If expItem.Export Then myfilestream.Write("""" & expItem.DisplayName & """" & ",")
             Next
             myfilestream.Write(vbCrLf)
-            For Each stview As AppObject In obj.Items
+            For Each appObj As AppObject In obj.Items
                 Dim pi() As System.Reflection.PropertyInfo
                 pi = mObjectType.GetProperties()
                 For Each p As System.Reflection.PropertyInfo In pi
                     For Each expItem As ExportDataItem In mExportItemList
                         If p.Name = expItem.PropertyName Then
-                            If expItem.Export Then myfilestream.Write("""" & p.GetValue(stview, Nothing).ToString().Replace("""", """""") & """" & ",")
+                            If expItem.Export Then myfilestream.Write("""" & p.GetValue(appObj, Nothing).ToString().Replace("""", """""") & """" & ",")
                             Exit For
                         End If
                     Next
