@@ -100,23 +100,17 @@ Public Class frmExport
         ' exported objects match the field list built for the same choice.
         Select Case Me.cmbData.Text
             Case "Games"
-                Dim mGames As New Games(CommonModule.DBConnection)
-                mBusObj = mGames
+                mBusObj = New Games(CommonModule.DBConnection)
             Case "Players"
-                Dim mPlayers As New Players(CommonModule.DBConnection)
-                mBusObj = mPlayers
+                mBusObj = New Players(CommonModule.DBConnection)
             Case "Practices"
-                Dim mPracitces As New Practices(CommonModule.DBConnection)
-                mBusObj = mPracitces
+                mBusObj = New Practices(CommonModule.DBConnection)
             Case "Coaches"
-                Dim mCoaches As New Coaches(CommonModule.DBConnection)
-                mBusObj = mCoaches
+                mBusObj = New Coaches(CommonModule.DBConnection)
             Case "Opponents"
-                Dim mOpponents As New Opponents(CommonModule.DBConnection)
-                mBusObj = mOpponents
+                mBusObj = New Opponents(CommonModule.DBConnection)
             Case "Fields"
-                Dim mFields As New Fields(CommonModule.DBConnection)
-                mBusObj = mFields
+                mBusObj = New Fields(CommonModule.DBConnection)
         End Select
         mBusObj.GetObjects()
         Me.mExportData.ExportToCSV(Me.SaveFileDialog1.FileName, mBusObj)
