@@ -55,8 +55,7 @@ Partial Public Class frmTeamStats
         Dim lReportFileName As String = CStr(DirectCast(sender, KryptonContextMenuItem).Tag)
 
         Dim lReport As Report = mReports.GetReportByFileName(lReportFileName)
-        Dim lFrm As New frmReportViewer(lReport)
-        mChildFormManager.AddChildForm(lFrm)
+        mChildFormManager.AddChildForm(New frmReportViewer(lReport))
     End Sub
 
     ''' <summary>
