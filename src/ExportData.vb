@@ -15,10 +15,7 @@ Public Class ExportData
         mObjectType = objType
         Dim mi() As System.Reflection.MemberInfo
         mi = objType.GetProperties
-        Dim exAttr As Object
         For Each m As System.Reflection.MemberInfo In mi
-            Dim e As New Exportable("", "", "")
-            exAttr = New Object
             ' Each Exportable attribute on a property, inherited ones included, adds one column;
             ' other attributes are passed over.
             For Each attr As Object In m.GetCustomAttributes(GetType(Exportable), True)
@@ -93,13 +90,13 @@ Public Class ExportData
                 If expItem.Export Then myfilestream.Write("""" & expItem.DisplayName & """" & ",")
             Next
             myfilestream.Write(vbCrLf)
-            For Each stview As AppObject In obj.Items
+            For Each appObj As AppObject In obj.Items
                 Dim pi() As System.Reflection.PropertyInfo
                 pi = mObjectType.GetProperties()
                 For Each p As System.Reflection.PropertyInfo In pi
                     For Each expItem As ExportDataItem In mExportItemList
                         If p.Name = expItem.PropertyName Then
-                            If expItem.Export Then myfilestream.Write("""" & p.GetValue(stview, Nothing).ToString().Replace("""", """""") & """" & ",")
+                            If expItem.Export Then myfilestream.Write("""" & p.GetValue(appObj, Nothing).ToString().Replace("""", """""") & """" & ",")
                             Exit For
                         End If
                     Next

@@ -62,7 +62,7 @@ Public Class frmExport
         End Get
     End Property
 
-    Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Me.SaveFileDialog1.FileName = ""
         Me.SaveFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
         Me.SaveFileDialog1.ShowDialog()
@@ -100,29 +100,23 @@ Public Class frmExport
         ' exported objects match the field list built for the same choice.
         Select Case Me.cmbData.Text
             Case "Games"
-                Dim mGames As New Games(CommonModule.DBConnection)
-                mBusObj = mGames
+                mBusObj = New Games(CommonModule.DBConnection)
             Case "Players"
-                Dim mPlayers As New Players(CommonModule.DBConnection)
-                mBusObj = mPlayers
+                mBusObj = New Players(CommonModule.DBConnection)
             Case "Practices"
-                Dim mPracitces As New Practices(CommonModule.DBConnection)
-                mBusObj = mPracitces
+                mBusObj = New Practices(CommonModule.DBConnection)
             Case "Coaches"
-                Dim mCoaches As New Coaches(CommonModule.DBConnection)
-                mBusObj = mCoaches
+                mBusObj = New Coaches(CommonModule.DBConnection)
             Case "Opponents"
-                Dim mOpponents As New Opponents(CommonModule.DBConnection)
-                mBusObj = mOpponents
+                mBusObj = New Opponents(CommonModule.DBConnection)
             Case "Fields"
-                Dim mFields As New Fields(CommonModule.DBConnection)
-                mBusObj = mFields
+                mBusObj = New Fields(CommonModule.DBConnection)
         End Select
         mBusObj.GetObjects()
         Me.mExportData.ExportToCSV(Me.SaveFileDialog1.FileName, mBusObj)
     End Sub
 
-    Private Sub KryptonComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbData.SelectedIndexChanged
+    Private Sub cmbData_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbData.SelectedIndexChanged
         ChangeExportData()
     End Sub
 
@@ -167,7 +161,7 @@ Public Class frmExport
             mCheckBox.Values.Text = mItem.DisplayName
             ' Set before the handler is attached, so this initial tick does not call SetItemValue.
             mCheckBox.Checked = True
-            AddHandler CType(mCheckBox, KryptonCheckBox).CheckedChanged, AddressOf ExportCheckBox_Changed
+            AddHandler mCheckBox.CheckedChanged, AddressOf ExportCheckBox_Changed
             Me.pnlExportFields.Controls.Add(mCheckBox)
         Next
 

@@ -52,11 +52,10 @@ Partial Public Class frmTeamStats
     ''' the child form manager instead of being shown here.
     ''' </summary>
     Private Sub ContextMenuItemClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim lFormName As String = CStr(DirectCast(sender, KryptonContextMenuItem).Tag)
+        Dim lReportFileName As String = CStr(DirectCast(sender, KryptonContextMenuItem).Tag)
 
-        Dim lReport As Report = mReports.GetReportByFileName(lFormName)
-        Dim lFrm As New frmReportViewer(lReport)
-        mChildFormManager.AddChildForm(lFrm)
+        Dim lReport As Report = mReports.GetReportByFileName(lReportFileName)
+        mChildFormManager.AddChildForm(New frmReportViewer(lReport))
     End Sub
 
     ''' <summary>
