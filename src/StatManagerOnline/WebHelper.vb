@@ -35,11 +35,11 @@ Public Class WebHelper
     End Function
 
     Public Function HttpGetFile(url As String) As StatManagerWebResponse
-        Dim i As New StatManagerWebResponse
-        i.Content = Nothing
-        i.ContentLength = 0
-        i.ReturnCode = 0
-        i.ServerResponseTime = Nothing
+        Dim result As New StatManagerWebResponse
+        result.Content = Nothing
+        result.ContentLength = 0
+        result.ReturnCode = 0
+        result.ServerResponseTime = Nothing
 
         ' define an HttpWebRequest object
         '--------------------------------
@@ -88,7 +88,7 @@ Public Class WebHelper
 
             ' get the server response time
             '-----------------------------
-            i.ServerResponseTime = Date.Parse(wres.Headers("Date"), Globalization.CultureInfo.InvariantCulture)
+            result.ServerResponseTime = Date.Parse(wres.Headers("Date"), Globalization.CultureInfo.InvariantCulture)
 
             Dim l As Integer
             Dim br As Integer
@@ -103,7 +103,7 @@ Public Class WebHelper
                 l = responseStream.Read(buffer, offset, CInt(IIf(br > 4096, 4096, br)))
                 If l = 0 Then
                     ' The connection ended before the whole content came.
-                    i.ReturnCode = 999
+                    result.ReturnCode = 999
                     Exit While
                 End If
                 offset += l
@@ -111,29 +111,29 @@ Public Class WebHelper
             End While
             responseStream.Close()
 
-            i.Content = buffer
-            i.ContentLength = buffer.Length
+            result.Content = buffer
+            result.ContentLength = buffer.Length
 
         Catch ex As WebException
             If ex.Status = WebExceptionStatus.ConnectFailure OrElse ex.Response Is Nothing Then
-                i.ReturnCode = 999
-                Return i
+                result.ReturnCode = 999
+                Return result
             End If
-            i.ReturnCode = CType(ex.Response, HttpWebResponse).StatusCode
+            result.ReturnCode = CType(ex.Response, HttpWebResponse).StatusCode
             ex.Response.Close()
 
-            Return i
+            Return result
         End Try
-        Return i
+        Return result
     End Function
 
 
     Public Function HttpPost(url As String, files() As String, nvc As System.Collections.Specialized.NameValueCollection) As StatManagerWebResponse
-        Dim i As New StatManagerWebResponse
-        i.Content = Nothing
-        i.ContentLength = 0
-        i.ReturnCode = 0
-        i.ServerResponseTime = Nothing
+        Dim result As New StatManagerWebResponse
+        result.Content = Nothing
+        result.ContentLength = 0
+        result.ReturnCode = 0
+        result.ServerResponseTime = Nothing
 
         Dim boundary As String = "----------------------------" + DateTime.Now.Ticks.ToString("x")
 
@@ -231,7 +231,7 @@ Public Class WebHelper
 
             ' get the server response time
             '-----------------------------
-            i.ServerResponseTime = Date.Parse(wres.Headers("Date"), Globalization.CultureInfo.InvariantCulture)
+            result.ServerResponseTime = Date.Parse(wres.Headers("Date"), Globalization.CultureInfo.InvariantCulture)
 
             Dim offset As Integer = 0
             Dim l As Integer, br As Integer
@@ -243,7 +243,7 @@ Public Class WebHelper
                 l = responseStream.Read(buffer, offset, CInt(IIf(br > 2048, 2048, br)))
                 If l = 0 Then
                     ' The connection ended before the whole content came.
-                    i.ReturnCode = 999
+                    result.ReturnCode = 999
                     Exit While
                 End If
                 offset += l
@@ -251,29 +251,29 @@ Public Class WebHelper
             End While
             responseStream.Close()
 
-            i.Content = buffer
-            i.ContentLength = buffer.Length
+            result.Content = buffer
+            result.ContentLength = buffer.Length
 
         Catch ex As System.Net.WebException
             If ex.Status = WebExceptionStatus.ConnectFailure OrElse ex.Response Is Nothing Then
-                i.ReturnCode = 999
-                Return i
+                result.ReturnCode = 999
+                Return result
             End If
 
-            i.ReturnCode = CType(ex.Response, HttpWebResponse).StatusCode
+            result.ReturnCode = CType(ex.Response, HttpWebResponse).StatusCode
             ex.Response.Close()
 
-            Return i
+            Return result
         End Try
-        Return i
+        Return result
     End Function
 
     Public Function HttpGet(url As String, accepts As String) As StatManagerWebResponse
-        Dim i As New StatManagerWebResponse
-        i.Content = Nothing
-        i.ContentLength = 0
-        i.ReturnCode = 0
-        i.ServerResponseTime = Nothing
+        Dim result As New StatManagerWebResponse
+        result.Content = Nothing
+        result.ContentLength = 0
+        result.ReturnCode = 0
+        result.ServerResponseTime = Nothing
 
         ' define an HttpWebRequest object
         '--------------------------------
@@ -312,7 +312,7 @@ Public Class WebHelper
 
             ' get the server response time
             '-----------------------------
-            i.ServerResponseTime = Date.Parse(wres.Headers("Date"), Globalization.CultureInfo.InvariantCulture)
+            result.ServerResponseTime = Date.Parse(wres.Headers("Date"), Globalization.CultureInfo.InvariantCulture)
 
             Dim l As Integer
             Dim br As Integer
@@ -327,7 +327,7 @@ Public Class WebHelper
                 l = responseStream.Read(buffer, offset, CInt(IIf(br > 4096, 4096, br)))
                 If l = 0 Then
                     ' The connection ended before the whole content came.
-                    i.ReturnCode = 999
+                    result.ReturnCode = 999
                     Exit While
                 End If
                 offset += l
@@ -335,20 +335,20 @@ Public Class WebHelper
             End While
             responseStream.Close()
 
-            i.Content = buffer
-            i.ContentLength = buffer.Length
+            result.Content = buffer
+            result.ContentLength = buffer.Length
 
         Catch ex As WebException
             If ex.Status = WebExceptionStatus.ConnectFailure OrElse ex.Response Is Nothing Then
-                i.ReturnCode = 999
-                Return i
+                result.ReturnCode = 999
+                Return result
             End If
-            i.ReturnCode = CType(ex.Response, HttpWebResponse).StatusCode
+            result.ReturnCode = CType(ex.Response, HttpWebResponse).StatusCode
             ex.Response.Close()
 
-            Return i
+            Return result
         End Try
-        Return i
+        Return result
     End Function
 
 End Class
