@@ -24,7 +24,7 @@ Public Class frmChooseFile2
         cmbStatManagerOnlineFiles.Enabled = True
 
     End Sub
-    Private Sub TestSetSMOComboBoxData(ByVal [value] As String, ByVal [display] As String, ByVal [data] As Object)
+    Private Sub InvokeSetSMOComboBoxData(ByVal [value] As String, ByVal [display] As String, ByVal [data] As Object)
         ' Login status changes may be raised off the UI thread, so binding is marshalled through
         ' Invoke. A form that is closing is not invoked on.
         If cmbStatManagerOnlineFiles.InvokeRequired AndAlso Not Me.Disposing AndAlso Not Me.IsDisposed Then
@@ -61,9 +61,9 @@ Public Class frmChooseFile2
             cmbStatManagerOnlineFiles.Text = "Loading..."
 
         ElseIf smoc.LoginStatus = StatManager.StatManagerOnline.StatMgrOnlineController.StatMgrLoginStatus.LoggedIn Then
-            TestSetSMOComboBoxData("TeamGUID", "TeamName", smoc.TeamList.Teams)
+            InvokeSetSMOComboBoxData("TeamGUID", "TeamName", smoc.TeamList.Teams)
         Else
-            TestSetSMOComboBoxData("GUID", "TeamName", mAppSettings.StatMgrOnlineFileList)
+            InvokeSetSMOComboBoxData("GUID", "TeamName", mAppSettings.StatMgrOnlineFileList)
 
         End If
     End Sub
