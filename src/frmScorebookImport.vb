@@ -19,9 +19,9 @@ Public Class frmScorebookImport
                 MsgBox("Error!  File cannot be opened.  It is not a valid 6-4-3 file.", MsgBoxStyle.Critical)
                 Exit Sub
             End Try
-            sd = New Driver
-            sd.Game = Transformation.Team.ToScorebookGame(g)
-            sd.StartGame()
+            mDriver = New Driver
+            mDriver.Game = Transformation.Team.ToScorebookGame(g)
+            mDriver.StartGame()
 
             UpdateRoster()
             UpdateVals()
@@ -88,17 +88,17 @@ Public Class frmScorebookImport
 
 #End Region
 
-    Private sd As Driver
+    Private mDriver As Driver
     ''' <summary>
     ''' Each import creates a new Driver, so any state from a previously loaded game is dropped.
     ''' </summary>
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
-        sd = New Driver
+        mDriver = New Driver
 
         ' SelectedValue is the game ID because the combo box's ValueMember is "ID".
         Dim g As BusinessObjects.Game = New BusinessObjects.Game(Me.cmbGames.SelectedValue, DBConnection)
-        sd.ImportFromDB(g)
-        sd.StartGame()
+        mDriver.ImportFromDB(g)
+        mDriver.StartGame()
 
         UpdateRoster()
         UpdateVals()
@@ -137,7 +137,7 @@ Public Class frmScorebookImport
         Me.lblHomeRoster.Text = ""
 
         Dim x As Integer = 1
-        For Each p As Player In sd.CurrentHomeBattingOrder.Values
+        For Each p As Player In mDriver.CurrentHomeBattingOrder.Values
             If Not p Is Nothing Then
                 Me.lblHomeRoster.Text &= CStr(x) & " - " & p.PlayerName & vbCrLf
                 x += 1
@@ -147,7 +147,7 @@ Public Class frmScorebookImport
         Me.lblVisitorRoster.Text = ""
 
         x = 1
-        For Each p As Player In sd.CurrentVisitorBattingOrder.Values
+        For Each p As Player In mDriver.CurrentVisitorBattingOrder.Values
             If Not p Is Nothing Then
                 Me.lblVisitorRoster.Text &= CStr(x) & " - " & p.PlayerName & vbCrLf
                 x += 1
@@ -158,52 +158,52 @@ Public Class frmScorebookImport
     End Sub
 
     ''' <summary>
-    ''' Refreshes the count, the bases and the action log from the driver. sd must already be set by
+    ''' Refreshes the count, the bases and the action log from the driver. mDriver must already be set by
     ''' an import, and CurrentBatter must not be Nothing.
     ''' </summary>
     Private Sub UpdateVals()
 
 
-        Me.lblOuts.Text = sd.Outs
-        Me.lblStrikes.Text = sd.CountStrikes
+        Me.lblOuts.Text = mDriver.Outs
+        Me.lblStrikes.Text = mDriver.CountStrikes
 
-        Me.lblBalls.Text = sd.CountBalls
-        Me.lblInning.Text = (sd.CurrentInning + 1) \ 2
+        Me.lblBalls.Text = mDriver.CountBalls
+        Me.lblInning.Text = (mDriver.CurrentInning + 1) \ 2
 
-        Me.lblBatter.Text = sd.CurrentBatter.PlayerName
-        If sd.CurrentPitcher Is Nothing Then
+        Me.lblBatter.Text = mDriver.CurrentBatter.PlayerName
+        If mDriver.CurrentPitcher Is Nothing Then
             Me.lblPitcher.Text = ""
         Else
-            Me.lblPitcher.Text = sd.CurrentPitcher.PlayerName
+            Me.lblPitcher.Text = mDriver.CurrentPitcher.PlayerName
 
         End If
 
         ' Shows 0 when there is no current pitcher. It is overwritten below when a pitcher exists.
         Me.lblPitchCount.Text = "0"
 
-        If Not sd.CurrentOnFirst Is Nothing Then
-            Me.lblOnFirst.Text = sd.CurrentOnFirst.PlayerName
+        If Not mDriver.CurrentOnFirst Is Nothing Then
+            Me.lblOnFirst.Text = mDriver.CurrentOnFirst.PlayerName
         Else
             Me.lblOnFirst.Text = ""
         End If
 
 
-        If Not sd.CurrentOnSecond Is Nothing Then
-            Me.lblOnSecond.Text = sd.CurrentOnSecond.PlayerName
+        If Not mDriver.CurrentOnSecond Is Nothing Then
+            Me.lblOnSecond.Text = mDriver.CurrentOnSecond.PlayerName
         Else
             Me.lblOnSecond.Text = ""
         End If
 
-        If Not sd.CurrentOnThird Is Nothing Then
-            Me.lblOnThird.Text = sd.CurrentOnThird.PlayerName
+        If Not mDriver.CurrentOnThird Is Nothing Then
+            Me.lblOnThird.Text = mDriver.CurrentOnThird.PlayerName
         Else
             Me.lblOnThird.Text = ""
         End If
 
-        ' The log is rebuilt from scratch on every refresh, so it always matches sd.Game.
+        ' The log is rebuilt from scratch on every refresh, so it always matches mDriver.Game.
         Me.lstActions.Items.Clear()
 
-        For Each inning As GameInning In sd.Game.GameInnings
+        For Each inning As GameInning In mDriver.Game.GameInnings
             ' The inning header reads, for example, "Inn3T" for the top of the third or "Inn3B"
             ' for the bottom.
             Me.lstActions.Items.Add("Inn" & CStr(inning.Inning) & IIf(inning.Top, "T", "B"))
@@ -215,28 +215,28 @@ Public Class frmScorebookImport
             End If
         Next
 
-        If Not sd.CurrentPitcher Is Nothing Then
-            Me.lblBallsThrown.Text = sd.CurrentPitcher.GameStats.P_Balls
-            Me.lblStrikesThrown.Text = sd.CurrentPitcher.GameStats.P_Strikes
+        If Not mDriver.CurrentPitcher Is Nothing Then
+            Me.lblBallsThrown.Text = mDriver.CurrentPitcher.GameStats.P_Balls
+            Me.lblStrikesThrown.Text = mDriver.CurrentPitcher.GameStats.P_Strikes
             ' The pitch count is balls plus strikes. For example, 40 balls and 55 strikes show as
             ' 95.
-            Me.lblPitchCount.Text = CStr(sd.CurrentPitcher.GameStats.P_Strikes + sd.CurrentPitcher.GameStats.P_Balls)
+            Me.lblPitchCount.Text = CStr(mDriver.CurrentPitcher.GameStats.P_Strikes + mDriver.CurrentPitcher.GameStats.P_Balls)
         End If
 
     End Sub
 
     Private Sub KryptonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
-        sd.Ball()
+        mDriver.Ball()
         UpdateVals()
     End Sub
 
     Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click
-        sd.Strike()
+        mDriver.Strike()
         UpdateVals()
     End Sub
 
     Private Sub KryptonButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton4.Click
-        sd.Foul()
+        mDriver.Foul()
         UpdateVals()
     End Sub
 
@@ -274,32 +274,32 @@ Public Class frmScorebookImport
         firstRunner = Driver.RunnerActionType.NoAction
         batter = Driver.RunnerActionType.NoAction
 
-        If Not sd.CurrentOnThird Is Nothing Then
+        If Not mDriver.CurrentOnThird Is Nothing Then
             ShowPanel(pnlRunnerAction)
-            Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentOnThird.PlayerName & "?"
-            Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Third, sd.CurrentOnThird.PlayerName)
+            Me.KryptonLabel20.Text = "What happened to player " & mDriver.CurrentOnThird.PlayerName & "?"
+            Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Third, mDriver.CurrentOnThird.PlayerName)
             WaitForBool(mBaseActionDone)
             thirdRunner = mBaseAction
         End If
 
-        If Not sd.CurrentOnSecond Is Nothing Then
+        If Not mDriver.CurrentOnSecond Is Nothing Then
             ShowPanel(pnlRunnerAction)
-            Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentOnSecond.PlayerName & "?"
-            Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Second, sd.CurrentOnSecond.PlayerName)
+            Me.KryptonLabel20.Text = "What happened to player " & mDriver.CurrentOnSecond.PlayerName & "?"
+            Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Second, mDriver.CurrentOnSecond.PlayerName)
             WaitForBool(mBaseActionDone)
             secondRunner = mBaseAction
         End If
 
-        If Not sd.CurrentOnFirst Is Nothing Then
+        If Not mDriver.CurrentOnFirst Is Nothing Then
             ShowPanel(pnlRunnerAction)
-            Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentOnFirst.PlayerName & "?"
-            Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_First, sd.CurrentOnFirst.PlayerName)
+            Me.KryptonLabel20.Text = "What happened to player " & mDriver.CurrentOnFirst.PlayerName & "?"
+            Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_First, mDriver.CurrentOnFirst.PlayerName)
             WaitForBool(mBaseActionDone)
             firstRunner = mBaseAction
         End If
 
         ' mHitResult and mBatterActionType come from the fielding recorder.
-        sd.BatterAction(mHitResult, Me.HitPlacementControl1.HitPlacementItems.Items(0).X, Me.HitPlacementControl1.HitPlacementItems.Items(0).Y, mBatterActionType, batter, firstRunner, secondRunner, thirdRunner)
+        mDriver.BatterAction(mHitResult, Me.HitPlacementControl1.HitPlacementItems.Items(0).X, Me.HitPlacementControl1.HitPlacementItems.Items(0).Y, mBatterActionType, batter, firstRunner, secondRunner, thirdRunner)
         UpdateVals()
 
 
@@ -320,15 +320,15 @@ Public Class frmScorebookImport
         Dim batter As Driver.RunnerActionType = Driver.RunnerActionType.NoAction
 
         ' As on a walk, a runner moves only when forced; every other runner keeps his base.
-        If Not sd.CurrentOnFirst Is Nothing Then
+        If Not mDriver.CurrentOnFirst Is Nothing Then
             firstRunner = Driver.RunnerActionType.AdvancedToSecond
 
-            If Not sd.CurrentOnSecond Is Nothing Then
+            If Not mDriver.CurrentOnSecond Is Nothing Then
                 secondRunner = Driver.RunnerActionType.AdvancedToThird
             End If
 
 
-            If Not sd.CurrentOnSecond Is Nothing AndAlso Not sd.CurrentOnThird Is Nothing Then
+            If Not mDriver.CurrentOnSecond Is Nothing AndAlso Not mDriver.CurrentOnThird Is Nothing Then
                 thirdRunner = Driver.RunnerActionType.AdvancedHome
             End If
         End If
@@ -336,7 +336,7 @@ Public Class frmScorebookImport
 
         batter = Driver.RunnerActionType.AdvancedToFirst
 
-        sd.BatterAction(mHitResult, 0, 0, mBatterActionType, batter, firstRunner, secondRunner, thirdRunner)
+        mDriver.BatterAction(mHitResult, 0, 0, mBatterActionType, batter, firstRunner, secondRunner, thirdRunner)
         UpdateVals()
 
 
@@ -368,40 +368,40 @@ Public Class frmScorebookImport
         ' Runners are prompted one at a time, third, then second, then first. mBaseAction is
         ' shared by all prompts, so each result must be copied right after its wait, before the
         ' next StartAction overwrites it.
-        If Not sd.CurrentOnThird Is Nothing Then
+        If Not mDriver.CurrentOnThird Is Nothing Then
             ShowPanel(pnlRunnerAction)
-            Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentOnThird.PlayerName & "?"
-            Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Third, sd.CurrentOnThird.PlayerName)
+            Me.KryptonLabel20.Text = "What happened to player " & mDriver.CurrentOnThird.PlayerName & "?"
+            Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Third, mDriver.CurrentOnThird.PlayerName)
             WaitForBool(mBaseActionDone)
             thirdRunner = mBaseAction
         End If
 
-        If Not sd.CurrentOnSecond Is Nothing Then
+        If Not mDriver.CurrentOnSecond Is Nothing Then
             ShowPanel(pnlRunnerAction)
-            Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentOnSecond.PlayerName & "?"
-            Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Second, sd.CurrentOnSecond.PlayerName)
+            Me.KryptonLabel20.Text = "What happened to player " & mDriver.CurrentOnSecond.PlayerName & "?"
+            Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Second, mDriver.CurrentOnSecond.PlayerName)
             WaitForBool(mBaseActionDone)
             secondRunner = mBaseAction
         End If
 
-        If Not sd.CurrentOnFirst Is Nothing Then
+        If Not mDriver.CurrentOnFirst Is Nothing Then
             ShowPanel(pnlRunnerAction)
-            Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentOnFirst.PlayerName & "?"
-            Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_First, sd.CurrentOnFirst.PlayerName)
+            Me.KryptonLabel20.Text = "What happened to player " & mDriver.CurrentOnFirst.PlayerName & "?"
+            Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_First, mDriver.CurrentOnFirst.PlayerName)
             WaitForBool(mBaseActionDone)
             firstRunner = mBaseAction
         End If
 
         ' The batter is always prompted, starting from home, even with the bases empty.
         ShowPanel(pnlRunnerAction)
-        Me.KryptonLabel20.Text = "What happened to player " & sd.CurrentBatter.PlayerName & "?"
-        Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Home, sd.CurrentBatter.PlayerName)
+        Me.KryptonLabel20.Text = "What happened to player " & mDriver.CurrentBatter.PlayerName & "?"
+        Me.BaseActionTracker1.StartAction(BaseActionTracker.ActionLocation.Action_Home, mDriver.CurrentBatter.PlayerName)
         WaitForBool(mBaseActionDone)
         batter = mBaseAction
 
         ' Only the first placement item is used. ClearItems at the start ensures that index 0 is
         ' the one just placed.
-        sd.BatterAction(mHitResult, Me.HitPlacementControl1.HitPlacementItems.Items(0).X, Me.HitPlacementControl1.HitPlacementItems.Items(0).Y, mBatterActionType, batter, firstRunner, secondRunner, thirdRunner)
+        mDriver.BatterAction(mHitResult, Me.HitPlacementControl1.HitPlacementItems.Items(0).X, Me.HitPlacementControl1.HitPlacementItems.Items(0).Y, mBatterActionType, batter, firstRunner, secondRunner, thirdRunner)
         UpdateVals()
 
 
@@ -563,7 +563,7 @@ Public Class frmScorebookImport
 
     Private Sub btnHomeTeamLineup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHomeTeamLineup.Click
         ' Keeps the lineup last shown in mLineupData.
-        Dim lineup As LineupData = sd.GetLineupData
+        Dim lineup As LineupData = mDriver.GetLineupData
         mLineupData = lineup
 
         Me.GameLineupData1.SetData(lineup.HomeStartingLineup)
@@ -579,7 +579,7 @@ Public Class frmScorebookImport
     End Sub
 
     Private Sub btnVisitorLineup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVisitorLineup.Click
-        Dim lineup As LineupData = sd.GetLineupData
+        Dim lineup As LineupData = mDriver.GetLineupData
         mLineupData = lineup
 
         Me.GameLineupData1.SetData(lineup.VisitorStartingLineup)
@@ -593,7 +593,7 @@ Public Class frmScorebookImport
         Me.pnlLineup.Dock = DockStyle.Fill
         ShowPanel(pnlLineup)
 
-        Me.GameLineupData1.SetData(sd.GetLineupData().HomeStartingLineup)
+        Me.GameLineupData1.SetData(mDriver.GetLineupData().HomeStartingLineup)
     End Sub
 
     Private Sub GameLineupData1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GameLineupData1.Load
@@ -627,12 +627,12 @@ Public Class frmScorebookImport
 
         ' Membership is tested by reference. Only home-roster players get substitutes listed; any
         ' other player gets an empty menu.
-        For Each hp As Player In sd.Game.HomeTeam.Roster
+        For Each hp As Player In mDriver.Game.HomeTeam.Roster
             If hp Is p Then bOurPlayer = True
         Next
 
         If bOurPlayer Then
-            For Each hp As Player In sd.Game.HomeTeam.Roster
+            For Each hp As Player In mDriver.Game.HomeTeam.Roster
                 If Not hp Is p Then
 
                     Dim x As New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
@@ -656,7 +656,7 @@ Public Class frmScorebookImport
 
         ' The player in the Tag replaces mCurrentLineupPlayer. The screen is then reloaded so the
         ' lineup shows the change.
-        sd.SubPlayer(CType(cmi.Tag, Player), mCurrentLineupPlayer)
+        mDriver.SubPlayer(CType(cmi.Tag, Player), mCurrentLineupPlayer)
 
         ShowLineupScreen()
         ChoosePlayer(mCurrentLineupPlayer)
@@ -669,7 +669,7 @@ Public Class frmScorebookImport
     Private Sub cmiPosition_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmiPositions_1B.Click, cmiPositions_2B.Click, cmiPositions_3B.Click, cmiPositions_C.Click, cmiPositions_CF.Click, cmiPositions_DH.Click, cmiPositions_LF.Click, cmiPositions_P.Click, cmiPositions_RF.Click, cmiPositions_SS.Click
         ' The position passed is derived from the menu item's Text, so renaming an item changes
         ' what is passed to ChangePosition.
-        sd.ChangePosition(mCurrentLineupPlayer, Driver.HelperPositionStringToNumber(CType(sender, ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem).Text))
+        mDriver.ChangePosition(mCurrentLineupPlayer, Driver.HelperPositionStringToNumber(CType(sender, ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem).Text))
 
         ShowLineupScreen()
         ChoosePlayer(mCurrentLineupPlayer)
