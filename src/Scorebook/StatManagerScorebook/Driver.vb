@@ -862,23 +862,23 @@ Public Class Driver
                                    ByRef battingorder As Dictionary(Of Integer, Player))
         Dim bAdd As Boolean
         For Each p As Player In team.Roster
-            Dim piv As LineupPlayer
-            piv = New LineupPlayer
+            Dim entry As LineupPlayer
+            entry = New LineupPlayer
 
-            piv.Order = 0
+            entry.Order = 0
             ' p.Number must convert to Integer, or CInt throws.
-            piv.JerseyNumber = CInt(p.Number)
-            piv.PlayerGuid = p.PlayerGUID
-            piv.PlayerName = p.PlayerName
-            piv.Player = p
-            piv.Position = ""
+            entry.JerseyNumber = CInt(p.Number)
+            entry.PlayerGuid = p.PlayerGUID
+            entry.PlayerName = p.PlayerName
+            entry.Player = p
+            entry.Position = ""
 
             'Set the position
             For iInt As Integer = 1 To 10
                 ' Slot 0 is not checked, so players at position 0 get an empty Position.
                 Dim po As Player = position(iInt)
-                If Not po Is Nothing AndAlso po.PlayerGUID = piv.PlayerGuid Then
-                    piv.Position = Driver.HelperPositionNumberToString(iInt)
+                If Not po Is Nothing AndAlso po.PlayerGUID = entry.PlayerGuid Then
+                    entry.Position = Driver.HelperPositionNumberToString(iInt)
                     Exit For
                 End If
             Next
@@ -887,9 +887,9 @@ Public Class Driver
             bAdd = False
             For iInt As Integer = 1 To battingorder.Count
                 Dim po As Player = battingorder(iInt)
-                If Not po Is Nothing AndAlso po.PlayerGUID = piv.PlayerGuid Then
-                    piv.Order = iInt
-                    startingLineup.Add(piv)
+                If Not po Is Nothing AndAlso po.PlayerGUID = entry.PlayerGuid Then
+                    entry.Order = iInt
+                    startingLineup.Add(entry)
                     bAdd = True
                     Exit For
                 End If
@@ -898,7 +898,7 @@ Public Class Driver
             startingLineup.Sort(New LineupPlayerComparerByBattingOrder)
 
             If bAdd = False Then
-                bench.Add(piv)
+                bench.Add(entry)
             End If
         Next
     End Sub
@@ -907,18 +907,18 @@ Public Class Driver
     ''' Requires StartGame to have run, since it reads the current positions and batting orders.
     ''' </summary>
     Public Function GetLineupData() As LineupData
-        Dim piv As LineupData
-        piv = New LineupData
+        Dim lineups As LineupData
+        lineups = New LineupData
 
-        piv.HomeBench = New List(Of LineupPlayer)
-        piv.HomeStartingLineup = New List(Of LineupPlayer)
-        piv.VisitorBench = New List(Of LineupPlayer)
-        piv.VisitorStartingLineup = New List(Of LineupPlayer)
+        lineups.HomeBench = New List(Of LineupPlayer)
+        lineups.HomeStartingLineup = New List(Of LineupPlayer)
+        lineups.VisitorBench = New List(Of LineupPlayer)
+        lineups.VisitorStartingLineup = New List(Of LineupPlayer)
 
-        GetLineupDataHelper(piv.HomeStartingLineup, piv.HomeBench, Game.HomeTeam, CurrentHomePosition, CurrentHomeBattingOrder)
-        GetLineupDataHelper(piv.VisitorStartingLineup, piv.VisitorBench, Game.VisitingTeam, CurrentVisitorPosition, CurrentVisitorBattingOrder)
+        GetLineupDataHelper(lineups.HomeStartingLineup, lineups.HomeBench, Game.HomeTeam, CurrentHomePosition, CurrentHomeBattingOrder)
+        GetLineupDataHelper(lineups.VisitorStartingLineup, lineups.VisitorBench, Game.VisitingTeam, CurrentVisitorPosition, CurrentVisitorBattingOrder)
 
-        Return piv
+        Return lineups
     End Function
 
 End Class
