@@ -538,35 +538,35 @@ Public Class Driver
     Private Sub ProcessRunnerAction(ByVal ra As RunnerActionType, ByVal p As Player, ByVal gameInningAtBat As GameInningAtBat, Optional ByVal startLocation As String = "")
         Dim bOnBase As Boolean = True
         Dim bOut As Boolean = False
-        Dim ria As New RunnerAction
+        Dim runnerRecord As New RunnerAction
         If p Is Nothing Or ra = RunnerActionType.NoAction Then
             Exit Sub
         End If
-        ria.PlayerID = p.PlayerGUID
-        ria.StartLocation = startLocation
-        gameInningAtBat.RunnerActions.Add(ria)
+        runnerRecord.PlayerID = p.PlayerGUID
+        runnerRecord.StartLocation = startLocation
+        gameInningAtBat.RunnerActions.Add(runnerRecord)
         Select Case ra
             Case RunnerActionType.AdvancedToFirst
                 CurrentOnFirst = p
                 bOnBase = True
                 bOut = True
-                ria.Result = "S1"
+                runnerRecord.Result = "S1"
             Case RunnerActionType.AdvancedToSecond
                 CurrentOnSecond = p
                 bOnBase = True
                 bOut = True
-                ria.Result = "S2"
+                runnerRecord.Result = "S2"
             Case RunnerActionType.AdvancedToThird
                 CurrentOnThird = p
                 bOnBase = True
                 bOut = True
-                ria.Result = "S3"
+                runnerRecord.Result = "S3"
             ' The run is credited to p and charged to CurrentPitcher as both a run and an earned
             ' run. The RBI goes to CurrentBatter, not to p.
             Case RunnerActionType.AdvancedHome
                 bOnBase = True
                 bOut = True
-                ria.Result = "SH"
+                runnerRecord.Result = "SH"
                 p.GameStats.H_R += 1
                 CurrentBatter.GameStats.H_RBI += 1
                 If Not CurrentPitcher Is Nothing Then
@@ -578,22 +578,22 @@ Public Class Driver
                 Out()
                 bOnBase = False
                 bOut = True
-                ria.Result = "O1"
+                runnerRecord.Result = "O1"
             Case RunnerActionType.OutAtSecond
                 Out()
                 bOnBase = False
                 bOut = True
-                ria.Result = "O2"
+                runnerRecord.Result = "O2"
             Case RunnerActionType.OutAtThird
                 Out()
                 bOnBase = False
                 bOut = True
-                ria.Result = "O3"
+                runnerRecord.Result = "O3"
             Case RunnerActionType.OutAtHome
                 Out()
                 bOnBase = False
                 bOut = True
-                ria.Result = "OH"
+                runnerRecord.Result = "OH"
             ' A steal takes the runner one base on from startLocation; a steal of home scores him.
             Case RunnerActionType.SB
                 p.GameStats.H_SB += 1
@@ -601,12 +601,12 @@ Public Class Driver
                 Select Case startLocation
                     Case "S1"
                         CurrentOnSecond = p
-                        ria.Result = "S2"
+                        runnerRecord.Result = "S2"
                     Case "S2"
                         CurrentOnThird = p
-                        ria.Result = "S3"
+                        runnerRecord.Result = "S3"
                     Case "S3"
-                        ria.Result = "SH"
+                        runnerRecord.Result = "SH"
                         p.GameStats.H_R += 1
                         If Not CurrentPitcher Is Nothing Then
                             CurrentPitcher.GameStats.P_ER += 1
@@ -618,12 +618,12 @@ Public Class Driver
                 Out()
                 p.GameStats.H_CS += 1
                 bOnBase = False
-                ria.Result = "O" & "23H".Substring(CInt(startLocation.Substring(1)) - 1, 1)
+                runnerRecord.Result = "O" & "23H".Substring(CInt(startLocation.Substring(1)) - 1, 1)
             ' Picked off at the base he stood on: S1 gives O1.
             Case RunnerActionType.PickedOff
                 Out()
                 bOnBase = False
-                ria.Result = "O" & startLocation.Substring(1)
+                runnerRecord.Result = "O" & startLocation.Substring(1)
         End Select
     End Sub
     ''' <summary>
