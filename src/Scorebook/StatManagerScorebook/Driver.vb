@@ -441,7 +441,7 @@ Public Class Driver
     End Sub
     ' Returns True if current batter on base
     Private Function ProcessBatterAction(ByVal ba As BatterActionType, ByVal baString As String, ByVal hitX As Integer, ByVal hitY As Integer) As Boolean
-        Dim b1 As Boolean = False
+        Dim batterOnBase As Boolean = False
         ' Every batter action counts as a plate appearance and a batter faced, sacrifices
         ' included.
         CurrentBatter.GameStats.H_PA += 1
@@ -454,22 +454,22 @@ Public Class Driver
             Case BatterActionType.FlyOut
                 ' this assumes we only have one run senario
                 Me.Out()
-                b1 = False
+                batterOnBase = False
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_FB += 1
                 End If
             Case BatterActionType.GroundOut
                 Me.Out()
-                b1 = False
+                batterOnBase = False
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_GB += 1
                 End If
             Case BatterActionType.GIDP
                 Me.Out()
-                b1 = False
+                batterOnBase = False
                 CurrentBatter.GameStats.H_GIDP += 1
             Case BatterActionType.Dropped3rdStrike
-                b1 = False
+                batterOnBase = False
                 CurrentBatter.GameStats.H_K += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_K += 1
@@ -478,50 +478,50 @@ Public Class Driver
                 Me.Out()
             Case BatterActionType.SacFly
                 Me.Out()
-                b1 = False
+                batterOnBase = False
                 CurrentBatter.GameStats.H_SF += 1
             Case BatterActionType.SacBunt
                 Me.Out()
-                b1 = False
+                batterOnBase = False
                 CurrentBatter.GameStats.H_SAC += 1
             ' Hits only update stats. The batter's base comes from batterBaseAction in
             ' BatterAction.
             Case BatterActionType.Single1B
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_1B += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_1B += 1
                 End If
             Case BatterActionType.Double2B
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_2B += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_2B += 1
                 End If
             Case BatterActionType.Triple3B
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_3B += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_3B += 1
                 End If
             Case BatterActionType.HomeRun
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_HR += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_HR += 1
                 End If
             Case BatterActionType.HBP
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_HBP += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_HBP += 1
                 End If
             ' ROE and FC add nothing to the pitcher's hit totals.
             Case BatterActionType.ROE
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_ROE += 1
             Case BatterActionType.FC
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_FC += 1
         End Select
         CurrentGameInningAtBat.Result = baString
@@ -529,7 +529,7 @@ Public Class Driver
         CurrentGameInningAtBat.HitY = hitY
         ' "A" marks the pitch that was put in play.
         CurrentGameInningAtBat.PitchSequence += "A"
-        Return b1
+        Return batterOnBase
     End Function
 
     ''' <summary>
