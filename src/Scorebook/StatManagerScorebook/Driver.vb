@@ -633,27 +633,27 @@ Public Class Driver
     Public Sub ChangePosition(ByVal pl As Player, ByVal newPos As Integer)
 
         Dim i As Integer
-        Dim par As Player
+        Dim candidate As Player
 
         For i = 1 To (CurrentHomePosition.Count - 1)
-            par = CurrentHomePosition(i)
-            If par Is pl Then
+            candidate = CurrentHomePosition(i)
+            If candidate Is pl Then
                 CurrentHomePosition(i) = Nothing
                 Exit For
             End If
         Next
         'Let see the guest
         For i = 1 To (CurrentVisitorPosition.Count - 1)
-            par = CurrentVisitorPosition(i)
-            If par Is pl Then
+            candidate = CurrentVisitorPosition(i)
+            If candidate Is pl Then
                 CurrentVisitorPosition(i) = Nothing
                 Exit For
             End If
         Next
 
         For i = 0 To (Game.HomeTeam.Roster.Count - 1)
-            par = Game.HomeTeam.Roster(i)
-            If par Is pl Then
+            candidate = Game.HomeTeam.Roster(i)
+            If candidate Is pl Then
                 ' The displaced player gets CurrentPosition 0 but is not placed in any other slot.
                 Dim op As Player = CurrentHomePosition(newPos)
                 If Not op Is Nothing Then
@@ -661,23 +661,23 @@ Public Class Driver
                 End If
 
                 'found the right player now swap
-                CurrentHomePosition(newPos) = par
-                par.CurrentPosition = newPos
+                CurrentHomePosition(newPos) = candidate
+                candidate.CurrentPosition = newPos
                 Exit For
             End If
         Next
 
         'Let see the guest
         For i = 0 To (Game.VisitingTeam.Roster.Count - 1)
-            par = Game.VisitingTeam.Roster(i)
-            If par Is pl Then
+            candidate = Game.VisitingTeam.Roster(i)
+            If candidate Is pl Then
                 'found the right player now swap
                 Dim vp As Player = CurrentVisitorPosition(newPos)
                 If Not vp Is Nothing Then
                     vp.CurrentPosition = 0
                 End If
-                CurrentVisitorPosition(newPos) = par
-                par.CurrentPosition = newPos
+                CurrentVisitorPosition(newPos) = candidate
+                candidate.CurrentPosition = newPos
 
                 Exit For
             End If
