@@ -109,7 +109,6 @@ Public Class frmScorebookImport
     End Sub
 
     Private Sub frmScorebookImport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim krigi As New ComponentFactory.Krypton.Toolkit.KryptonListItem
         Dim gs As Games = New Games(DBConnection)
 
         gs.GetObjects()
