@@ -689,57 +689,57 @@ Public Class Driver
     ''' playerIn takes playerOut's spot in each.
     ''' </summary>
     Public Sub SubPlayer(ByVal playerIn As Player, ByVal playerOut As Player)
-        Dim battingOrder As Integer = 0
+        Dim slot As Integer = 0
         Dim player As Player
         For Each bo As Integer In CurrentHomeBattingOrder.Keys
             player = CurrentHomeBattingOrder.Item(bo)
             If player Is playerOut Then
-                battingOrder = bo
+                slot = bo
                 Exit For
             End If
         Next
         'Now we will just sub the player in at the same spot as the out player
-        If battingOrder > 0 Then
-            CurrentHomeBattingOrder.Item(battingOrder) = playerIn
+        If slot > 0 Then
+            CurrentHomeBattingOrder.Item(slot) = playerIn
         End If
 
         'Now lets sub in home defense position
-        battingOrder = 0
+        slot = 0
         For i As Integer = 1 To CurrentHomePosition.Count - 1
             player = CurrentHomePosition(i)
             If player Is playerOut Then
-                battingOrder = i
+                slot = i
                 Exit For
             End If
         Next
-        If battingOrder > 0 Then
-            CurrentHomePosition(battingOrder) = playerIn
+        If slot > 0 Then
+            CurrentHomePosition(slot) = playerIn
         End If
 
         'Now lets check guest.
         'First we will check batter order
-        battingOrder = 0
+        slot = 0
         For Each bo As Integer In CurrentVisitorBattingOrder.Keys
             player = CurrentVisitorBattingOrder.Item(bo)
             If player Is playerOut Then
-                battingOrder = bo
+                slot = bo
             End If
         Next
         'Now we will just sub the player in at the same spot as the out player
-        If battingOrder > 0 Then
-            CurrentVisitorBattingOrder.Item(battingOrder) = playerIn
+        If slot > 0 Then
+            CurrentVisitorBattingOrder.Item(slot) = playerIn
         End If
 
         'Now lets sub in guest defense position
-        battingOrder = 0
+        slot = 0
         For i As Integer = 1 To CurrentVisitorPosition.Count - 1
             player = CurrentVisitorPosition(i)
             If player Is playerOut Then
-                battingOrder = i
+                slot = i
             End If
         Next
-        If battingOrder > 0 Then
-            CurrentVisitorPosition(battingOrder) = playerIn
+        If slot > 0 Then
+            CurrentVisitorPosition(slot) = playerIn
         End If
         'need to figure out if batter, pitcher, or on base we need to sub too.
         If Me.CurrentBatter Is playerOut Then
