@@ -441,7 +441,7 @@ Public Class Driver
     End Sub
     ' Returns True if current batter on base
     Private Function ProcessBatterAction(ByVal ba As BatterActionType, ByVal baString As String, ByVal hitX As Integer, ByVal hitY As Integer) As Boolean
-        Dim b1 As Boolean = False
+        Dim batterOnBase As Boolean = False
         ' Every batter action counts as a plate appearance and a batter faced, sacrifices
         ' included.
         CurrentBatter.GameStats.H_PA += 1
@@ -454,22 +454,22 @@ Public Class Driver
             Case BatterActionType.FlyOut
                 ' this assumes we only have one run senario
                 Me.Out()
-                b1 = False
+                batterOnBase = False
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_FB += 1
                 End If
             Case BatterActionType.GroundOut
                 Me.Out()
-                b1 = False
+                batterOnBase = False
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_GB += 1
                 End If
             Case BatterActionType.GIDP
                 Me.Out()
-                b1 = False
+                batterOnBase = False
                 CurrentBatter.GameStats.H_GIDP += 1
             Case BatterActionType.Dropped3rdStrike
-                b1 = False
+                batterOnBase = False
                 CurrentBatter.GameStats.H_K += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_K += 1
@@ -478,50 +478,50 @@ Public Class Driver
                 Me.Out()
             Case BatterActionType.SacFly
                 Me.Out()
-                b1 = False
+                batterOnBase = False
                 CurrentBatter.GameStats.H_SF += 1
             Case BatterActionType.SacBunt
                 Me.Out()
-                b1 = False
+                batterOnBase = False
                 CurrentBatter.GameStats.H_SAC += 1
             ' Hits only update stats. The batter's base comes from batterBaseAction in
             ' BatterAction.
             Case BatterActionType.Single1B
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_1B += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_1B += 1
                 End If
             Case BatterActionType.Double2B
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_2B += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_2B += 1
                 End If
             Case BatterActionType.Triple3B
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_3B += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_3B += 1
                 End If
             Case BatterActionType.HomeRun
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_HR += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_HR += 1
                 End If
             Case BatterActionType.HBP
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_HBP += 1
                 If Not CurrentPitcher Is Nothing Then
                     CurrentPitcher.GameStats.P_HBP += 1
                 End If
             ' ROE and FC add nothing to the pitcher's hit totals.
             Case BatterActionType.ROE
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_ROE += 1
             Case BatterActionType.FC
-                b1 = True
+                batterOnBase = True
                 CurrentBatter.GameStats.H_FC += 1
         End Select
         CurrentGameInningAtBat.Result = baString
@@ -529,7 +529,7 @@ Public Class Driver
         CurrentGameInningAtBat.HitY = hitY
         ' "A" marks the pitch that was put in play.
         CurrentGameInningAtBat.PitchSequence += "A"
-        Return b1
+        Return batterOnBase
     End Function
 
     ''' <summary>
@@ -538,35 +538,35 @@ Public Class Driver
     Private Sub ProcessRunnerAction(ByVal ra As RunnerActionType, ByVal p As Player, ByVal gameInningAtBat As GameInningAtBat, Optional ByVal startLocation As String = "")
         Dim bOnBase As Boolean = True
         Dim bOut As Boolean = False
-        Dim ria As New RunnerAction
+        Dim runnerRecord As New RunnerAction
         If p Is Nothing Or ra = RunnerActionType.NoAction Then
             Exit Sub
         End If
-        ria.PlayerID = p.PlayerGUID
-        ria.StartLocation = startLocation
-        gameInningAtBat.RunnerActions.Add(ria)
+        runnerRecord.PlayerID = p.PlayerGUID
+        runnerRecord.StartLocation = startLocation
+        gameInningAtBat.RunnerActions.Add(runnerRecord)
         Select Case ra
             Case RunnerActionType.AdvancedToFirst
                 CurrentOnFirst = p
                 bOnBase = True
                 bOut = True
-                ria.Result = "S1"
+                runnerRecord.Result = "S1"
             Case RunnerActionType.AdvancedToSecond
                 CurrentOnSecond = p
                 bOnBase = True
                 bOut = True
-                ria.Result = "S2"
+                runnerRecord.Result = "S2"
             Case RunnerActionType.AdvancedToThird
                 CurrentOnThird = p
                 bOnBase = True
                 bOut = True
-                ria.Result = "S3"
+                runnerRecord.Result = "S3"
             ' The run is credited to p and charged to CurrentPitcher as both a run and an earned
             ' run. The RBI goes to CurrentBatter, not to p.
             Case RunnerActionType.AdvancedHome
                 bOnBase = True
                 bOut = True
-                ria.Result = "SH"
+                runnerRecord.Result = "SH"
                 p.GameStats.H_R += 1
                 CurrentBatter.GameStats.H_RBI += 1
                 If Not CurrentPitcher Is Nothing Then
@@ -578,22 +578,22 @@ Public Class Driver
                 Out()
                 bOnBase = False
                 bOut = True
-                ria.Result = "O1"
+                runnerRecord.Result = "O1"
             Case RunnerActionType.OutAtSecond
                 Out()
                 bOnBase = False
                 bOut = True
-                ria.Result = "O2"
+                runnerRecord.Result = "O2"
             Case RunnerActionType.OutAtThird
                 Out()
                 bOnBase = False
                 bOut = True
-                ria.Result = "O3"
+                runnerRecord.Result = "O3"
             Case RunnerActionType.OutAtHome
                 Out()
                 bOnBase = False
                 bOut = True
-                ria.Result = "OH"
+                runnerRecord.Result = "OH"
             ' A steal takes the runner one base on from startLocation; a steal of home scores him.
             Case RunnerActionType.SB
                 p.GameStats.H_SB += 1
@@ -601,12 +601,12 @@ Public Class Driver
                 Select Case startLocation
                     Case "S1"
                         CurrentOnSecond = p
-                        ria.Result = "S2"
+                        runnerRecord.Result = "S2"
                     Case "S2"
                         CurrentOnThird = p
-                        ria.Result = "S3"
+                        runnerRecord.Result = "S3"
                     Case "S3"
-                        ria.Result = "SH"
+                        runnerRecord.Result = "SH"
                         p.GameStats.H_R += 1
                         If Not CurrentPitcher Is Nothing Then
                             CurrentPitcher.GameStats.P_ER += 1
@@ -618,12 +618,12 @@ Public Class Driver
                 Out()
                 p.GameStats.H_CS += 1
                 bOnBase = False
-                ria.Result = "O" & "23H".Substring(CInt(startLocation.Substring(1)) - 1, 1)
+                runnerRecord.Result = "O" & "23H".Substring(CInt(startLocation.Substring(1)) - 1, 1)
             ' Picked off at the base he stood on: S1 gives O1.
             Case RunnerActionType.PickedOff
                 Out()
                 bOnBase = False
-                ria.Result = "O" & startLocation.Substring(1)
+                runnerRecord.Result = "O" & startLocation.Substring(1)
         End Select
     End Sub
     ''' <summary>
@@ -633,27 +633,27 @@ Public Class Driver
     Public Sub ChangePosition(ByVal pl As Player, ByVal newPos As Integer)
 
         Dim i As Integer
-        Dim par As Player
+        Dim candidate As Player
 
         For i = 1 To (CurrentHomePosition.Count - 1)
-            par = CurrentHomePosition(i)
-            If par Is pl Then
+            candidate = CurrentHomePosition(i)
+            If candidate Is pl Then
                 CurrentHomePosition(i) = Nothing
                 Exit For
             End If
         Next
         'Let see the guest
         For i = 1 To (CurrentVisitorPosition.Count - 1)
-            par = CurrentVisitorPosition(i)
-            If par Is pl Then
+            candidate = CurrentVisitorPosition(i)
+            If candidate Is pl Then
                 CurrentVisitorPosition(i) = Nothing
                 Exit For
             End If
         Next
 
         For i = 0 To (Game.HomeTeam.Roster.Count - 1)
-            par = Game.HomeTeam.Roster(i)
-            If par Is pl Then
+            candidate = Game.HomeTeam.Roster(i)
+            If candidate Is pl Then
                 ' The displaced player gets CurrentPosition 0 but is not placed in any other slot.
                 Dim op As Player = CurrentHomePosition(newPos)
                 If Not op Is Nothing Then
@@ -661,23 +661,23 @@ Public Class Driver
                 End If
 
                 'found the right player now swap
-                CurrentHomePosition(newPos) = par
-                par.CurrentPosition = newPos
+                CurrentHomePosition(newPos) = candidate
+                candidate.CurrentPosition = newPos
                 Exit For
             End If
         Next
 
         'Let see the guest
         For i = 0 To (Game.VisitingTeam.Roster.Count - 1)
-            par = Game.VisitingTeam.Roster(i)
-            If par Is pl Then
+            candidate = Game.VisitingTeam.Roster(i)
+            If candidate Is pl Then
                 'found the right player now swap
                 Dim vp As Player = CurrentVisitorPosition(newPos)
                 If Not vp Is Nothing Then
                     vp.CurrentPosition = 0
                 End If
-                CurrentVisitorPosition(newPos) = par
-                par.CurrentPosition = newPos
+                CurrentVisitorPosition(newPos) = candidate
+                candidate.CurrentPosition = newPos
 
                 Exit For
             End If
@@ -689,57 +689,57 @@ Public Class Driver
     ''' playerIn takes playerOut's spot in each.
     ''' </summary>
     Public Sub SubPlayer(ByVal playerIn As Player, ByVal playerOut As Player)
-        Dim battingOrder As Integer = 0
+        Dim slot As Integer = 0
         Dim player As Player
         For Each bo As Integer In CurrentHomeBattingOrder.Keys
             player = CurrentHomeBattingOrder.Item(bo)
             If player Is playerOut Then
-                battingOrder = bo
+                slot = bo
                 Exit For
             End If
         Next
         'Now we will just sub the player in at the same spot as the out player
-        If battingOrder > 0 Then
-            CurrentHomeBattingOrder.Item(battingOrder) = playerIn
+        If slot > 0 Then
+            CurrentHomeBattingOrder.Item(slot) = playerIn
         End If
 
         'Now lets sub in home defense position
-        battingOrder = 0
+        slot = 0
         For i As Integer = 1 To CurrentHomePosition.Count - 1
             player = CurrentHomePosition(i)
             If player Is playerOut Then
-                battingOrder = i
+                slot = i
                 Exit For
             End If
         Next
-        If battingOrder > 0 Then
-            CurrentHomePosition(battingOrder) = playerIn
+        If slot > 0 Then
+            CurrentHomePosition(slot) = playerIn
         End If
 
         'Now lets check guest.
         'First we will check batter order
-        battingOrder = 0
+        slot = 0
         For Each bo As Integer In CurrentVisitorBattingOrder.Keys
             player = CurrentVisitorBattingOrder.Item(bo)
             If player Is playerOut Then
-                battingOrder = bo
+                slot = bo
             End If
         Next
         'Now we will just sub the player in at the same spot as the out player
-        If battingOrder > 0 Then
-            CurrentVisitorBattingOrder.Item(battingOrder) = playerIn
+        If slot > 0 Then
+            CurrentVisitorBattingOrder.Item(slot) = playerIn
         End If
 
         'Now lets sub in guest defense position
-        battingOrder = 0
+        slot = 0
         For i As Integer = 1 To CurrentVisitorPosition.Count - 1
             player = CurrentVisitorPosition(i)
             If player Is playerOut Then
-                battingOrder = i
+                slot = i
             End If
         Next
-        If battingOrder > 0 Then
-            CurrentVisitorPosition(battingOrder) = playerIn
+        If slot > 0 Then
+            CurrentVisitorPosition(slot) = playerIn
         End If
         'need to figure out if batter, pitcher, or on base we need to sub too.
         If Me.CurrentBatter Is playerOut Then
@@ -862,23 +862,23 @@ Public Class Driver
                                    ByRef battingorder As Dictionary(Of Integer, Player))
         Dim bAdd As Boolean
         For Each p As Player In team.Roster
-            Dim piv As LineupPlayer
-            piv = New LineupPlayer
+            Dim entry As LineupPlayer
+            entry = New LineupPlayer
 
-            piv.Order = 0
+            entry.Order = 0
             ' p.Number must convert to Integer, or CInt throws.
-            piv.JerseyNumber = CInt(p.Number)
-            piv.PlayerGuid = p.PlayerGUID
-            piv.PlayerName = p.PlayerName
-            piv.Player = p
-            piv.Position = ""
+            entry.JerseyNumber = CInt(p.Number)
+            entry.PlayerGuid = p.PlayerGUID
+            entry.PlayerName = p.PlayerName
+            entry.Player = p
+            entry.Position = ""
 
             'Set the position
             For iInt As Integer = 1 To 10
                 ' Slot 0 is not checked, so players at position 0 get an empty Position.
                 Dim po As Player = position(iInt)
-                If Not po Is Nothing AndAlso po.PlayerGUID = piv.PlayerGuid Then
-                    piv.Position = Driver.HelperPositionNumberToString(iInt)
+                If Not po Is Nothing AndAlso po.PlayerGUID = entry.PlayerGuid Then
+                    entry.Position = Driver.HelperPositionNumberToString(iInt)
                     Exit For
                 End If
             Next
@@ -887,9 +887,9 @@ Public Class Driver
             bAdd = False
             For iInt As Integer = 1 To battingorder.Count
                 Dim po As Player = battingorder(iInt)
-                If Not po Is Nothing AndAlso po.PlayerGUID = piv.PlayerGuid Then
-                    piv.Order = iInt
-                    startingLineup.Add(piv)
+                If Not po Is Nothing AndAlso po.PlayerGUID = entry.PlayerGuid Then
+                    entry.Order = iInt
+                    startingLineup.Add(entry)
                     bAdd = True
                     Exit For
                 End If
@@ -898,7 +898,7 @@ Public Class Driver
             startingLineup.Sort(New LineupPlayerComparerByBattingOrder)
 
             If bAdd = False Then
-                bench.Add(piv)
+                bench.Add(entry)
             End If
         Next
     End Sub
@@ -907,18 +907,18 @@ Public Class Driver
     ''' Requires StartGame to have run, since it reads the current positions and batting orders.
     ''' </summary>
     Public Function GetLineupData() As LineupData
-        Dim piv As LineupData
-        piv = New LineupData
+        Dim lineups As LineupData
+        lineups = New LineupData
 
-        piv.HomeBench = New List(Of LineupPlayer)
-        piv.HomeStartingLineup = New List(Of LineupPlayer)
-        piv.VisitorBench = New List(Of LineupPlayer)
-        piv.VisitorStartingLineup = New List(Of LineupPlayer)
+        lineups.HomeBench = New List(Of LineupPlayer)
+        lineups.HomeStartingLineup = New List(Of LineupPlayer)
+        lineups.VisitorBench = New List(Of LineupPlayer)
+        lineups.VisitorStartingLineup = New List(Of LineupPlayer)
 
-        GetLineupDataHelper(piv.HomeStartingLineup, piv.HomeBench, Game.HomeTeam, CurrentHomePosition, CurrentHomeBattingOrder)
-        GetLineupDataHelper(piv.VisitorStartingLineup, piv.VisitorBench, Game.VisitingTeam, CurrentVisitorPosition, CurrentVisitorBattingOrder)
+        GetLineupDataHelper(lineups.HomeStartingLineup, lineups.HomeBench, Game.HomeTeam, CurrentHomePosition, CurrentHomeBattingOrder)
+        GetLineupDataHelper(lineups.VisitorStartingLineup, lineups.VisitorBench, Game.VisitingTeam, CurrentVisitorPosition, CurrentVisitorBattingOrder)
 
-        Return piv
+        Return lineups
     End Function
 
 End Class
