@@ -377,10 +377,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Inherits DataGridView
     End Class
 
-    Public Class KryptonListItem
-        Inherits Component
-    End Class
-
 #End Region
 
 #Region "Panels and groups"
