@@ -255,7 +255,7 @@ Public Class GameLineups
     ''' </summary>
     Public Function GetLineupReportData() As String()
         Dim lineup(239) As String
-        Dim mCurrBase As Integer = 0
+        Dim baseIndex As Integer = 0
 
         ' Unfilled entries stay as empty strings.
         For i As Integer = 0 To 239
@@ -267,14 +267,14 @@ Public Class GameLineups
             Dim rItems As List(Of GameLineup) = mItems.FindAll(AddressOf FindByBatOrder)
             If Not rItems Is Nothing AndAlso rItems.Count > 0 Then
                 rItems.Sort(New GameLineupComparerBySubOrder)
-                mCurrBase = (i - 1) * 16
+                baseIndex = (i - 1) * 16
                 Dim lastID As Integer
                 ' Only an inning-1 row fills entry 0. Otherwise entry 0 stays blank.
                 If rItems(0).Inning = 1 Then
-                    lineup(mCurrBase) = rItems(0).PlayerName()
-                    lineup(mCurrBase + 1) = rItems(0).Position()
-                    lineup(mCurrBase + 2) = rItems(0).Inning
-                    lineup(mCurrBase + 3) = rItems(0).PlayerNumber()
+                    lineup(baseIndex) = rItems(0).PlayerName()
+                    lineup(baseIndex + 1) = rItems(0).Position()
+                    lineup(baseIndex + 2) = rItems(0).Inning
+                    lineup(baseIndex + 3) = rItems(0).PlayerNumber()
                     lastID = rItems(0).PlayerID
                 Else
                     lastID = -1    'force the first player
@@ -286,11 +286,11 @@ Public Class GameLineups
                     If rItems(j).PlayerID <> lastID Then
                         lastID = rItems(j).PlayerID
                         subOrder += 1
-                        mCurrBase = (i - 1) * 16 + (subOrder * 4)
-                        lineup(mCurrBase) = rItems(j).PlayerName()
-                        lineup(mCurrBase + 1) = rItems(j).Position()
-                        lineup(mCurrBase + 2) = rItems(j).Inning
-                        lineup(mCurrBase + 3) = rItems(j).PlayerNumber()
+                        baseIndex = (i - 1) * 16 + (subOrder * 4)
+                        lineup(baseIndex) = rItems(j).PlayerName()
+                        lineup(baseIndex + 1) = rItems(j).Position()
+                        lineup(baseIndex + 2) = rItems(j).Inning
+                        lineup(baseIndex + 3) = rItems(j).PlayerNumber()
                         ' Stopping at entry 3 keeps the index inside this slot's 16 strings.
                         If subOrder = 3 Then
                             Exit For
