@@ -153,6 +153,18 @@ Public Class ScorebookTests
         frm.Dispose()
     End Sub
 
+    ''' <summary>Clicks Open 6-4-3 File and presses the open dialog's button kept in the named field.</summary>
+    Private Shared Sub OpenFileAndPress(ByVal f As frmScorebookImport, ByVal buttonField As String)
+        Using t As New Timer() With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   CType(GetType(FileDialog).GetField(buttonField, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f.OpenFileDialog1), Button).PerformClick()
+                               End Sub
+            t.Start()
+            f.btnOpenFile.PerformClick()
+        End Using
+    End Sub
+
     Private Shared Function TeamXml(ByVal name As String) As String
         Dim slots As String = String.Concat(Enumerable.Range(1, 10).Select(Function(i) $"<lineupslot><slot>{If(i = 10, 1, i)}</slot><player><id>{i}</id><uuid>{Guid.NewGuid()}</uuid><number>{i}</number><playername>{If(i = 10, "Pinch Runner", name & " " & i)}</playername><positions><positionplayed><position>{i Mod 10}</position></positionplayed></positions></player></lineupslot>"))
         Return $"<team><team_id>1</team_id><name>{name}</name><lineup>{slots}</lineup></team>"
@@ -167,14 +179,7 @@ Public Class ScorebookTests
         f.Show()
         Dim open = Sub(name As String)
                        f.OpenFileDialog1.FileName = name
-                       Using t As New Timer() With {.Interval = 200}
-                           AddHandler t.Tick, Sub()
-                                                  t.Stop()
-                                                  CType(GetType(FileDialog).GetField("openSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f.OpenFileDialog1), Button).PerformClick()
-                                              End Sub
-                           t.Start()
-                           f.btnOpenFile.PerformClick()
-                       End Using
+                       OpenFileAndPress(f, "openSaveButton")
                    End Sub
         ' A file that is not a whole game is refused with a message.
         Dim badName As String = Path.Combine(COMMON_APP_PATH, "bad.xml")
@@ -196,14 +201,7 @@ Public Class ScorebookTests
         Dim f As New frmScorebookImport()
         f.Show()
         Dim batter As String = f.lblBatter.Text
-        Using t As New Timer() With {.Interval = 200}
-            AddHandler t.Tick, Sub()
-                                   t.Stop()
-                                   CType(GetType(FileDialog).GetField("cancelButton", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f.OpenFileDialog1), Button).PerformClick()
-                               End Sub
-            t.Start()
-            f.btnOpenFile.PerformClick()
-        End Using
+        OpenFileAndPress(f, "cancelButton")
         Assert.Equal(batter, f.lblBatter.Text)
         ' With no game the at-bat and Substitute buttons do nothing.
         f.KryptonButton2.PerformClick()
